@@ -1,0 +1,654 @@
+Imports System.IO
+Imports System.Text
+Imports elparanoico
+
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+
+    ''' <summary>
+    ''' Each byte becomes its binary digits left-padded to 10 places. ASCII bytes need at most 7
+    ''' digits, so every group starts with at least three zeros: 'A' (65) gives "0001000001".
+    ''' Encoding.ASCII turns characters outside ASCII into '?' (63).
+    ''' </summary>
+    Private Function Convert2String(ByVal str As String) As String
+        Dim sb As New StringBuilder
+        Dim tbt() As Byte = System.Text.Encoding.ASCII.GetBytes(str)
+        For i As Integer = 0 To tbt.Length - 1
+            Dim b As Byte = tbt(i)
+            sb.Append(Convert.ToString(b, 2).PadLeft(10, "0"c))
+        Next
+        Convert2String = sb.ToString
+    End Function
+
+    ''' <summary>
+    ''' Writes the same full layout as SalvarToolStripMenuItem_Click. A second dialog then writes
+    ''' only the first header and RichTextBox1, and it opens even when the first dialog is
+    ''' cancelled.
+    ''' </summary>
+    Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs)
+
+        Dim result As DialogResult = SaveDialog.ShowDialog()
+
+        If (result = DialogResult.OK) Then
+
+
+            Dim w As StreamWriter
+            w = New StreamWriter(SaveDialog.FileName, False)
+            w.Write(ResourceStrings.uc(857912302))
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(RichTextBox1.Text)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(ResourceStrings.uc(857912266))
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(ClipboardLabel.Text)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(ResourceStrings.uc(857912214))
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(GetLabel01.Text)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(ResourceStrings.uc(857912178))
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(PlainTextBox.Text)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(ResourceStrings.uc(857912174))
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(KeyTextBox.Text)
+            w.Close()
+        End If
+
+        Dim result1 As DialogResult = ExportDialog.ShowDialog()
+
+        If (result1 = DialogResult.OK) Then
+
+
+            Dim w As StreamWriter
+            w = New StreamWriter(ExportDialog.FileName, False)
+            w.Write(ResourceStrings.uc(857912302))
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(RichTextBox1.Text)
+            w.Close()
+        End If
+
+
+    End Sub
+
+    ''' <summary>
+    ''' When text is selected, the whole text is copied first and then replaced on the clipboard by
+    ''' the selection, so the message appears twice.
+    ''' </summary>
+    Private Sub CopyToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+        If PlainTextBox.Text = Nothing Then
+            MsgBox(ResourceStrings.uc(857912155))
+
+        Else
+            Clipboard.Clear()
+            Clipboard.SetText(PlainTextBox.Text)
+
+
+            MsgBox(ResourceStrings.uc(857912123), MsgBoxStyle.Information, ResourceStrings.uc(857908806))
+        End If
+
+        If PlainTextBox.SelectedText <> String.Empty Then
+
+            Clipboard.SetText(PlainTextBox.SelectedText)
+
+            MsgBox(ResourceStrings.uc(857912123), MsgBoxStyle.Information, ResourceStrings.uc(857908806))
+        End If
+    End Sub
+
+    Private Sub PegarToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+
+        Dim iData As IDataObject = Clipboard.GetDataObject()
+        If iData.GetDataPresent(DataFormats.Text) Then
+            ' Assigning SelectedText replaces the current selection, or inserts at the caret when
+            ' nothing is selected.
+            PlainTextBox.SelectedText = CStr(iData.GetData(DataFormats.Text))
+
+
+
+        Else
+
+            MsgBox(ResourceStrings.uc(857912087))
+
+        End If
+
+
+    End Sub
+
+    Private Sub LimparTudoToolStripMenuItem_Click(sender As Object, e As EventArgs)
+
+
+        PlainTextBox.Clear()
+        KeyTextBox.Clear()
+        GetProgressBar.Value = 0
+        DecryptLabel.Enabled = True
+
+
+    End Sub
+
+    ''' <summary>
+    ''' End stops the process at once, without raising form closing events.
+    ''' </summary>
+    Private Sub SairToolStripMenuItem_Click(sender As Object, e As EventArgs)
+
+        End
+
+    End Sub
+
+    ''' <summary>
+    ''' Each value follows its header after blank lines. The values land on fixed lines:
+    ''' RichTextBox1 on 4, ClipboardLabel on 10, GetLabel01 on 15, PlainTextBox on 21 and KeyTextBox
+    ''' on 26. AbrirToolStripMenuItem_Click reads them from those lines. A line break inside any
+    ''' value shifts every later field.
+    ''' </summary>
+    Private Sub SalvarToolStripMenuItem_Click(sender As Object, e As EventArgs)
+
+
+        Dim result As DialogResult = SaveDialog.ShowDialog()
+
+        If (result = DialogResult.OK) Then
+
+
+            Dim w As StreamWriter
+            w = New StreamWriter(SaveDialog.FileName, False)
+            w.Write(ResourceStrings.uc(857912302))
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(RichTextBox1.Text)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(ResourceStrings.uc(857912266))
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(ClipboardLabel.Text)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(ResourceStrings.uc(857912214))
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(GetLabel01.Text)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(ResourceStrings.uc(857912178))
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(PlainTextBox.Text)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(ResourceStrings.uc(857912174))
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(KeyTextBox.Text)
+            w.Close()
+        End If
+
+    End Sub
+
+    Private Sub SalvarToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+
+
+        Dim result As DialogResult = SaveDialog.ShowDialog()
+
+        If (result = DialogResult.OK) Then
+
+
+            Dim w As StreamWriter
+            w = New StreamWriter(SaveDialog.FileName, False)
+            w.Write(ResourceStrings.uc(857912302))
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(RichTextBox1.Text)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(ResourceStrings.uc(857912266))
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(ClipboardLabel.Text)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(ResourceStrings.uc(857912214))
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(GetLabel01.Text)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(ResourceStrings.uc(857912174))
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(KeyTextBox.Text)
+            w.Close()
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Reads by fixed line position to match the full save layout. Past the end of a shorter file,
+    ''' ReadLine returns Nothing for the remaining fields.
+    ''' </summary>
+    Private Sub AbrirToolStripMenuItem_Click(sender As Object, e As EventArgs)
+
+        Dim result As DialogResult = OpenDialog.ShowDialog()
+
+        If (result = DialogResult.OK) Then
+
+
+            Dim r As StreamReader
+            r = New StreamReader(OpenDialog.FileName)
+            r.ReadLine()
+            r.ReadLine()
+            r.ReadLine()
+            RichTextBox1.Text = r.ReadLine()
+            r.ReadLine()
+            r.ReadLine()
+            r.ReadLine()
+            r.ReadLine()
+            r.ReadLine()
+            ClipboardLabel.Text = r.ReadLine()
+            r.ReadLine()
+            r.ReadLine()
+            r.ReadLine()
+            r.ReadLine()
+            GetLabel01.Text = r.ReadLine()
+            r.ReadLine()
+            r.ReadLine()
+            r.ReadLine()
+            r.ReadLine()
+            r.ReadLine()
+            PlainTextBox.Text = r.ReadLine()
+            r.ReadLine()
+            r.ReadLine()
+            r.ReadLine()
+            r.ReadLine()
+            KeyTextBox.Text = r.ReadLine()
+            r.Close()
+        End If
+
+    End Sub
+
+    Private Sub AlterarFontsToolStripMenuItem_Click(sender As Object, e As EventArgs)
+
+        OutputLabel.Font = FontResources.es(22, FontStyle.Regular)
+        TagLabel.Font = FontResources.es(22, FontStyle.Regular)
+
+        SaltLabel.Font = FontResources.es(22, FontStyle.Regular)
+        CounterLabel.Font = FontResources.es(22, FontStyle.Regular)
+
+        NonceLabel.Font = FontResources.es(22, FontStyle.Regular)
+        InputLabel.Font = FontResources.es(22, FontStyle.Regular)
+        ClipboardTimer.Stop()
+
+
+    End Sub
+
+    Private Sub EditorToolStripMenuItem_Click(sender As Object, e As EventArgs)
+
+
+    End Sub
+
+    Private Sub RestaurarToolStripMenuItem_Click(sender As Object, e As EventArgs)
+
+        FormManager.aih().aio().Show()
+    End Sub
+
+    Private Sub CopiarToolStripMenuItem_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
+    ''' <summary>
+    ''' Swallows Ctrl+C and Ctrl+V so those keys never reach the control. Other shortcuts pass
+    ''' through.
+    ''' </summary>
+    Private Sub RichTextBox2_KeyDown(sender As Object, e As KeyEventArgs)
+        'desativado.
+        Dim blnCtrlSuppressed As Integer
+        If e.Control AndAlso (e.KeyCode = Keys.V OrElse e.KeyCode = Keys.C) Then
+            blnCtrlSuppressed = 1
+        Else : blnCtrlSuppressed = 0
+        End If
+
+        If blnCtrlSuppressed <> 0 Then e.SuppressKeyPress = True
+    End Sub
+
+    Private Sub ÚltimaFraseToolStripMenuItem_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
+    Private Sub SalvarTextoCriptografadoToolStripMenuItem_Click(sender As Object, e As EventArgs)
+
+        Dim result As DialogResult = SaveDialog.ShowDialog()
+
+        If (result = DialogResult.OK) Then
+
+
+            Dim w As StreamWriter
+            w = New StreamWriter(SaveDialog.FileName, False)
+
+            w.Write(ResourceStrings.uc(857912178))
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(PlainTextBox.Text)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Close()
+        End If
+
+    End Sub
+
+    Private Sub SalvarHexToolStripMenuItem_Click(sender As Object, e As EventArgs)
+
+        Dim result As DialogResult = SaveDialog.ShowDialog()
+
+        If (result = DialogResult.OK) Then
+
+
+            Dim w As StreamWriter
+            w = New StreamWriter(SaveDialog.FileName, False)
+
+
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(ResourceStrings.uc(857912174))
+            w.Write(Environment.NewLine)
+            w.Write(Environment.NewLine)
+            w.Write(KeyTextBox.Text)
+            w.Close()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Each character is looked up in the table built from itself. In effect, control codes 0–31
+    ''' stay as they are, printable codes 32–126 become 158 minus the code ('A', 65, becomes ']',
+    ''' 93), and codes 127 and above match no index and are dropped. The mapping is its own inverse,
+    ''' so Button9_Click runs this same routine to undo Button7_Click. Dropped characters cannot be
+    ''' restored.
+    ''' </summary>
+    Private Sub EncriptarToolStripMenuItem_Hex()
+        Dim chars As String = PlainTextBox.Text
+        Dim x(chars.Length - 1)() As Char
+
+        For i As Integer = 0 To chars.Length - 1
+            x(i) = getLayer(chars(i))
+        Next
+        Dim layerIndex As Integer = 0
+        Dim sb As New StringBuilder
+        For Each c As Char In PlainTextBox.Text
+            For i As Integer = 0 To 126
+                If x(layerIndex)(i) = c Then
+                    sb.Append(ChrW(i))
+                    Exit For
+                End If
+            Next
+            layerIndex += 1
+            If layerIndex = chars.Length Then layerIndex = 0
+        Next
+        PlainTextBox.Text = sb.ToString
+        ' The result goes to the clipboard as well as back into the text box.
+        Clipboard.SetDataObject(sb.ToString)
+    End Sub
+    ''' <summary>
+    ''' Builds a 128-entry table for one character. Codes 0–31 map to themselves. Each higher index
+    ''' j shifts up by the character's code while the sum stays under 127, and otherwise folds back
+    ''' to 158 - j (127 + 31 - j). For offset 'A' (65), index 32 gives 'a' (97) and index 62 folds
+    ''' to 96.
+    ''' </summary>
+    Private Function getLayer(ByVal offset As Char) As Char()
+        Dim n(127) As Char
+        For j As Integer = 0 To 31
+            n(j) = ChrW(j)
+        Next
+
+        For j As Integer = 32 To 127
+            If j + AscW(offset) < 127 Then
+                n(j) = ChrW(j + AscW(offset))
+            Else
+                n(j) = ChrW(127 - j + 31)
+            End If
+        Next
+        Return n
+    End Function
+
+    Private Sub AboutToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+        'nada
+    End Sub
+
+    Private Sub ReopçõesToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+        'nada
+    End Sub
+
+
+    Private Sub ColorirTextoToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        'nada
+    End Sub
+
+    Private Sub AlterarFonteTextoCriptografadoToolStripMenuItem_Click(sender As Object, e As EventArgs)
+
+        DecryptLabel.Font = FontResources.es(26, FontStyle.Regular)
+        Button2.Font = FontResources.es(26, FontStyle.Regular)
+        ClearLabel.Font = FontResources.es(26, FontStyle.Regular)
+        RichTextBox1.Font = FontResources.es(12, FontStyle.Regular)
+        ClipboardLabel.Font = FontResources.es(12, FontStyle.Regular)
+        GetLabel01.Font = FontResources.es(12, FontStyle.Regular)
+        PreviewLabel.Font = FontResources.es(28, FontStyle.Regular)
+        GetTimer.Stop()
+    End Sub
+
+
+    ''' <summary>
+    ''' Button10_Click reverses these layers step for step (2 AES, DecryptText, 2 chain passes, 3
+    ''' AES). Changing a count or the order on one side needs the same change on the other. Both
+    ''' sides key AesCipher from GetLabel01.Text, so it must hold the same value when decrypting.
+    ''' </summary>
+    Private Sub ButtonClick(sender As Object, e As EventArgs)
+
+        'Encriptar
+        Try
+            Dim bits As AesCipher.KeySize = CType(AesCipher.KeySize.AES256, AesCipher.KeySize)
+            Dim acv2 As New AesCipher(bits, GetLabel01.Text)
+            ' In Visual Basic, = against Nothing is also true for "", so an empty box takes this
+            ' branch.
+            If PlainTextBox.Text = Nothing Then
+
+                MsgBox(ResourceStrings.uc(857912659), MsgBoxStyle.Information, ResourceStrings.uc(857912635))
+
+            Else
+
+                ComputeTextStatistics()
+
+                For i As Integer = 1 To 3
+
+                    PlainTextBox.Text = acv2.Encrypt(PlainTextBox.Text)
+
+                Next
+
+
+                For i As Integer = 1 To 2
+
+                    ChainEncryptOutput()
+
+                Next
+
+                EncryptText()
+
+                For i As Integer = 1 To 2
+
+                    PlainTextBox.Text = acv2.Encrypt(PlainTextBox.Text)
+                Next
+
+            End If
+
+
+        Catch ex As Exception
+
+            ' Any exception from any layer shows the message and then ends the whole application.
+            MsgBox(ResourceStrings.uc(857912616), MsgBoxStyle.Critical, ResourceStrings.uc(857908935))
+            End
+
+        End Try
+
+    End Sub
+
+    Private Sub Button10_Click(sender As Object, e As EventArgs)
+
+        'Descriptar
+
+        Try
+
+            Dim bits As AesCipher.KeySize = CType(AesCipher.KeySize.AES256, AesCipher.KeySize)
+            Dim acv2 As New AesCipher(bits, GetLabel01.Text)
+            If PlainTextBox.Text = Nothing Then
+
+                MsgBox(ResourceStrings.uc(857912020), MsgBoxStyle.Critical, ResourceStrings.uc(857908935))
+
+            Else
+
+
+                For i As Integer = 1 To 2
+                    PlainTextBox.Text = acv2.Decrypt(PlainTextBox.Text)
+                Next
+
+                DecryptText()
+
+                For i As Integer = 1 To 2
+
+                    ChainDecryptOutput()
+
+                Next
+
+                For i As Integer = 1 To 3
+
+                    PlainTextBox.Text = acv2.Decrypt(PlainTextBox.Text)
+
+                Next
+                FinishDecryption()
+
+            End If
+
+        Catch ex As Exception
+            MsgBox(ResourceStrings.uc(857912616), MsgBoxStyle.Critical, ResourceStrings.uc(857908935))
+            End
+        End Try
+
+
+    End Sub
+
+    Private Sub ToolStripTextBox1_Click(sender As Object, e As EventArgs)
+
+        ' TextLength counts UTF-16 characters, not bytes.
+        GetLabel16.Text = CStr(PlainTextBox.TextLength)
+
+
+    End Sub
+
+    Private Sub AbrirOutroToolStripMenuItem_Click(sender As Object, e As EventArgs)
+
+        FormManager.aih().aip().Show()
+    End Sub
+
+    Private Sub LimparTudoToolStripMenuItem_Click_1(sender As Object, e As EventArgs)
+
+        SessionManager.qd().Reset()
+
+    End Sub
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs)
+    End Sub
+
+    ''' <summary>
+    ''' Lighter pair with Button9_Click: one AES round, one chain pass, then the character mapping.
+    ''' Button9_Click undoes them in reverse order and then clears KeyTextBox.
+    ''' </summary>
+    Private Sub Button7_Click(sender As Object, e As EventArgs)
+
+        Try
+            Dim bits As AesCipher.KeySize = CType(AesCipher.KeySize.AES256, AesCipher.KeySize)
+            Dim acv2 As New AesCipher(bits, GetLabel01.Text)
+            If PlainTextBox.Text = Nothing Then
+
+                MsgBox(ResourceStrings.uc(857912659), MsgBoxStyle.Information, ResourceStrings.uc(857912635))
+
+            Else
+
+                ComputeTextStatistics()
+
+                PlainTextBox.Text = acv2.Encrypt(PlainTextBox.Text)
+
+                ChainEncryptOutput()
+
+                EncriptarToolStripMenuItem_Hex()
+
+            End If
+
+
+        Catch ex As Exception
+
+            MsgBox(ResourceStrings.uc(857912616), MsgBoxStyle.Critical, ResourceStrings.uc(857908935))
+            End
+
+        End Try
+    End Sub
+
+    Private Sub Button9_Click(sender As Object, e As EventArgs)
+
+        Try
+
+            Dim bits As AesCipher.KeySize = CType(AesCipher.KeySize.AES256, AesCipher.KeySize)
+            Dim acv2 As New AesCipher(bits, GetLabel01.Text)
+            If PlainTextBox.Text = Nothing Then
+
+                MsgBox(ResourceStrings.uc(857912020), MsgBoxStyle.Critical, ResourceStrings.uc(857908935))
+
+            Else
+
+                EncriptarToolStripMenuItem_Hex()
+                ChainDecryptOutput()
+                PlainTextBox.Text = acv2.Decrypt(PlainTextBox.Text)
+                FinishDecryption()
+                KeyTextBox.Clear()
+
+            End If
+
+        Catch ex As Exception
+            MsgBox(ResourceStrings.uc(857912616), MsgBoxStyle.Critical, ResourceStrings.uc(857908935))
+            End
+        End Try
+
+    End Sub
+
+End Class
