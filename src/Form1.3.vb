@@ -108,7 +108,7 @@ Partial Public Class Form1
     End Function
 
     ''' <summary>
-    ''' This omits the symbol set, so the key written to label1Caption holds only letters and
+    ''' This omits the symbol set, so the key written to GetLabel01 holds only letters and
     ''' digits.
     ''' </summary>
     Private Function GenerateIntoLabel() As Object
@@ -136,7 +136,7 @@ Partial Public Class Form1
             Final &= Mid(MyChar, RandomIndex(Len(MyChar)) + 1, 1)
         Next
 
-        label1Caption.Text = Final
+        GetLabel01.Text = Final
 
     End Function
 
@@ -167,7 +167,7 @@ Partial Public Class Form1
             Final &= Mid(MyChar, RandomIndex(Len(MyChar)) + 1, 1)
         Next
 
-        TextBox11.Text = Final
+        ResultLabel.Text = Final
 
     End Sub
 
@@ -178,7 +178,7 @@ Partial Public Class Form1
         GenerateAndDisplay()
         GenerateIntoTextBox()
         GenerateIntoLabel()
-        TextBox5.Enabled = True
+        PreviewLabel.Enabled = True
     End Sub
 
 
@@ -188,7 +188,7 @@ Partial Public Class Form1
             Do While i <= 3
                 ' Each round encrypts the previous round's output with the same key and mode. A
                 ' mode that isn't a number throws here.
-                TextBox11.Text = _keyManager.Encrypt(TextBox11.Text, label1Caption.Text, Integer.Parse(CipherModeSelector.Text))
+                ResultLabel.Text = _keyManager.Encrypt(ResultLabel.Text, GetLabel01.Text, Integer.Parse(CipherModeSelector.Text))
                 i = i + 1
             Loop
             EncodeKeyField()

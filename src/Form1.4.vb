@@ -11,11 +11,11 @@ Partial Public Class Form1
 
         Try
 
-            ' Two shift passes using PassKeyTextBox as key. A parse or encode failure shows a
+            ' Two shift passes using ResultLabel as key. A parse or encode failure shows a
             ' message and skips EncodeTextA.
             For index = 1 To 2
 
-                ClipboardLabel.Text = _keyManager.ShiftEncode(ClipboardLabel.Text, PassKeyTextBox.Text, Integer.Parse(CipherModeSelector.Text))
+                ClipboardLabel.Text = _keyManager.ShiftEncode(ClipboardLabel.Text, ResultLabel.Text, Integer.Parse(CipherModeSelector.Text))
 
             Next
 
@@ -99,14 +99,14 @@ Partial Public Class Form1
         EncryptAllRounds()
         RunShiftPassOne()
         RunShiftPassTwo()
-        EncryptButton.Enabled = False
+        PreviewLabel.Enabled = False
     End Sub
 
     Private Sub EncodeKeyField()
         Try
             ' CInt throws on a non-numeric shift value; the message box shows the error and the
             ' field keeps its text.
-            PassKeyTextBox.Text = _caesarEngine.codificar(PassKeyTextBox.Text.Trim, CInt(CipherTextBox.Text.Trim))
+            ResultLabel.Text = _caesarEngine.codificar(ResultLabel.Text.Trim, CInt(CipherTextBox.Text.Trim))
         Catch ex As Exception
             MessageBox.Show(ex.Message, ResourceStrings.GetString(857908935), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -144,7 +144,7 @@ Partial Public Class Form1
             ' still goes on to the XOR step.
             For index = 1 To 1
 
-                PlainTextBox.Text = _chainCipher.EncryptString(PlainTextBox.Text, PassKeyTextBox.Text, Integer.Parse(CipherModeSelector.Text))
+                PlainTextBox.Text = _chainCipher.EncryptString(PlainTextBox.Text, ResultLabel.Text, Integer.Parse(CipherModeSelector.Text))
 
             Next
 
@@ -173,7 +173,7 @@ Partial Public Class Form1
                 ' moved here has to be mirrored there.
                 ChainEncryptOutput()
                 XorEncryptOutput()
-                TransformOutput()
+                EncriptarToolStripMenuItem_Hex()
             End If
         Catch fe As Exception
 
@@ -225,7 +225,7 @@ Partial Public Class Form1
                 MsgBox(ResourceStrings.GetString(857912020), MsgBoxStyle.Critical, ResourceStrings.GetString(857908935))
             Else
                 ' Reverse of EncryptWithAes: transform, XOR, chain, AES, then decoding.
-                TransformOutput()
+                EncriptarToolStripMenuItem_Hex()
                 XorDecryptOutput()
                 ChainDecryptOutput()
 
@@ -267,7 +267,7 @@ Partial Public Class Form1
 
         If GetCheckBox02.Checked Then
             LX.SetPrefix(GetTextBox06.Text)
-            LX.SetSuffix(SuffixTextBox.Text)
+            LX.SetSuffix(SetTextBox03.Text)
         End If
 
         LX.PlainText(PlainTextBox.Text)
@@ -275,7 +275,7 @@ Partial Public Class Form1
 
         PlainTextBox.Text = LX.EncodedText()
         GetTextBox05.Text = LX.InputLength().ToString
-        OutputLengthTextBox.Text = LX.OutputLength().ToString
+        SetTextBox04.Text = LX.OutputLength().ToString
         GetTextBox02.Text = LX.Ratio().ToString
         ' The bar shows only for ratios in (0, 1]. A ratio of 0.42 gives a value of 42.
         If LX.Ratio() <= 1 And LX.Ratio() > 0 Then
@@ -319,7 +319,7 @@ Partial Public Class Form1
 
             For index = 1 To 1
 
-                PlainTextBox.Text = _chainCipher.DecryptString(PlainTextBox.Text, PassKeyTextBox.Text, Integer.Parse(CipherModeSelector.Text))
+                PlainTextBox.Text = _chainCipher.DecryptString(PlainTextBox.Text, ResultLabel.Text, Integer.Parse(CipherModeSelector.Text))
 
             Next
 
@@ -337,7 +337,7 @@ Partial Public Class Form1
 
         If GetCheckBox02.Checked Then
             LX.SetPrefix(GetTextBox06.Text)
-            LX.SetSuffix(SuffixTextBox.Text)
+            LX.SetSuffix(SetTextBox03.Text)
         End If
 
         LX.EncodedText(PlainTextBox.Text)
@@ -359,7 +359,7 @@ Partial Public Class Form1
         Else
             DecryptWithAes()
             ' Encrypt is re-enabled only after a decryption, since OnFormLoad disables it.
-            EncryptButton.Enabled = True
+            PreviewLabel.Enabled = True
             DecryptLabel.Enabled = True
         End If
     End Sub
@@ -420,7 +420,7 @@ Partial Public Class Form1
 
     Private Sub InitializeForm(sender As Object, e As EventArgs) Handles MyBase.Load
         ClipboardTimer.Start()
-        GetTimer.Start()
+        SetTimer.Start()
 
         ApplyFonts()
 
@@ -441,7 +441,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PasteIntoKey(sender As Object, e As MouseEventArgs)
-        PassKeyTextBox.Text = Clipboard.GetText()
+        ResultLabel.Text = Clipboard.GetText()
         MsgBox(ResourceStrings.GetString(857912676))
     End Sub
 
@@ -533,7 +533,7 @@ Partial Public Class Form1
         Return pad
     End Function
     Private Sub XorEncryptOutput()
-        Dim calculoxor As String = TextToBinary(PlainTextBox.Text)
+        Dim calculoxor As String = Convert2String(PlainTextBox.Text)
 
         If KeyTextBox.Text = String.Empty Then
             ' Ten pad symbols per character, matching the ten-character groups BinaryToText reads.

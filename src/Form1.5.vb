@@ -24,7 +24,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Writes the same full layout as SalvarToolStripMenuItem_Click. A second dialog then writes
-    ''' only the first header and RichTextBox1, and it opens even when the first dialog is
+    ''' only the first header and ResultLabel, and it opens even when the first dialog is
     ''' cancelled.
     ''' </summary>
     Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs)
@@ -40,7 +40,7 @@ Partial Public Class Form1
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
-            w.Write(RichTextBox1.Text)
+            w.Write(ResultLabel.Text)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
@@ -85,7 +85,7 @@ Partial Public Class Form1
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
-            w.Write(RichTextBox1.Text)
+            w.Write(ResultLabel.Text)
             w.Close()
         End If
 
@@ -157,7 +157,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Each value follows its header after blank lines. The values land on fixed lines:
-    ''' RichTextBox1 on 4, ClipboardLabel on 10, GetLabel01 on 15, PlainTextBox on 21 and KeyTextBox
+    ''' ResultLabel on 4, ClipboardLabel on 10, GetLabel01 on 15, PlainTextBox on 21 and KeyTextBox
     ''' on 26. AbrirToolStripMenuItem_Click reads them from those lines. A line break inside any
     ''' value shifts every later field.
     ''' </summary>
@@ -175,7 +175,7 @@ Partial Public Class Form1
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
-            w.Write(RichTextBox1.Text)
+            w.Write(ResultLabel.Text)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
@@ -225,7 +225,7 @@ Partial Public Class Form1
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
-            w.Write(RichTextBox1.Text)
+            w.Write(ResultLabel.Text)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
@@ -271,7 +271,7 @@ Partial Public Class Form1
             r.ReadLine()
             r.ReadLine()
             r.ReadLine()
-            RichTextBox1.Text = r.ReadLine()
+            ResultLabel.Text = r.ReadLine()
             r.ReadLine()
             r.ReadLine()
             r.ReadLine()
@@ -301,14 +301,14 @@ Partial Public Class Form1
 
     Private Sub AlterarFontsToolStripMenuItem_Click(sender As Object, e As EventArgs)
 
-        OutputLabel.Font = FontResources.es(22, FontStyle.Regular)
-        TagLabel.Font = FontResources.es(22, FontStyle.Regular)
+        OutputLabel.Font = FontResources.GetFont(22, FontStyle.Regular)
+        TagLabel.Font = FontResources.GetFont(22, FontStyle.Regular)
 
-        SaltLabel.Font = FontResources.es(22, FontStyle.Regular)
-        CounterLabel.Font = FontResources.es(22, FontStyle.Regular)
+        SaltLabel.Font = FontResources.GetFont(22, FontStyle.Regular)
+        CounterLabel.Font = FontResources.GetFont(22, FontStyle.Regular)
 
-        NonceLabel.Font = FontResources.es(22, FontStyle.Regular)
-        InputLabel.Font = FontResources.es(22, FontStyle.Regular)
+        NonceLabel.Font = FontResources.GetFont(22, FontStyle.Regular)
+        InputLabel.Font = FontResources.GetFont(22, FontStyle.Regular)
         ClipboardTimer.Stop()
 
 
@@ -459,14 +459,14 @@ Partial Public Class Form1
 
     Private Sub AlterarFonteTextoCriptografadoToolStripMenuItem_Click(sender As Object, e As EventArgs)
 
-        DecryptLabel.Font = FontResources.es(26, FontStyle.Regular)
-        Button2.Font = FontResources.es(26, FontStyle.Regular)
-        ClearLabel.Font = FontResources.es(26, FontStyle.Regular)
-        RichTextBox1.Font = FontResources.es(12, FontStyle.Regular)
-        ClipboardLabel.Font = FontResources.es(12, FontStyle.Regular)
-        GetLabel01.Font = FontResources.es(12, FontStyle.Regular)
-        PreviewLabel.Font = FontResources.es(28, FontStyle.Regular)
-        GetTimer.Stop()
+        DecryptLabel.Font = FontResources.GetFont(26, FontStyle.Regular)
+        ActionLabel.Font = FontResources.GetFont(26, FontStyle.Regular)
+        ClearLabel.Font = FontResources.GetFont(26, FontStyle.Regular)
+        ResultLabel.Font = FontResources.GetFont(12, FontStyle.Regular)
+        ClipboardLabel.Font = FontResources.GetFont(12, FontStyle.Regular)
+        GetLabel01.Font = FontResources.GetFont(12, FontStyle.Regular)
+        PreviewLabel.Font = FontResources.GetFont(28, FontStyle.Regular)
+        SetTimer.Stop()
     End Sub
 
 

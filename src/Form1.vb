@@ -56,7 +56,7 @@ Partial Public Class Form1
     Friend WithEvents Lblminutos As System.Windows.Forms.Label
     Friend WithEvents Lblbarra1 As System.Windows.Forms.Label
     Friend WithEvents Claveprimaria As System.Windows.Forms.TextBox
-    Friend WithEvents MdContextMenuStrip1 As PopupMenu
+    Friend WithEvents MdContextMenuStrip1 As ContextMenuControl
     Friend WithEvents AbirClaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GuardarClaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CopiarToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem

@@ -25,7 +25,7 @@ Partial Class Form2
         Me.components = New System.ComponentModel.Container()
         Me.FileDialog = New System.Windows.Forms.OpenFileDialog()
         Me.UpdateTimer = New System.Windows.Forms.Timer(Me.components)
-        Me.SkinPanel = New Global.ThemedTitleBar()
+        Me.SkinPanel = New ThemedTitleBar()
         Me.Label11 = New System.Windows.Forms.Label()
         Me.WarningLabelBottom = New System.Windows.Forms.Label()
         Me.TopBorderLabel = New System.Windows.Forms.Label()
@@ -50,7 +50,7 @@ Partial Class Form2
         Me.SourceLabel = New System.Windows.Forms.Label()
         Me.SecondarySourceLabel = New System.Windows.Forms.Label()
         Me.TertiaryLabel = New System.Windows.Forms.Label()
-        Me.ProgressBar = New Global.GradientProgressBar()
+        Me.ProgressBar = New GradientProgressBar()
         Me.ProgressCaptionLabel = New System.Windows.Forms.Label()
         Me.DecryptDestinationBox = New System.Windows.Forms.TextBox()
         Me.EncryptDestinationLabel = New System.Windows.Forms.Label()
@@ -457,8 +457,8 @@ Partial Class Form2
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents SkinPanel As Global.ThemedTitleBar
-    Friend WithEvents ProgressBar As Global.GradientProgressBar
+    Friend WithEvents SkinPanel As ThemedTitleBar
+    Friend WithEvents ProgressBar As GradientProgressBar
     Friend WithEvents DestinationEncryptBox As System.Windows.Forms.TextBox
     Friend WithEvents EncryptDestinationLabel As System.Windows.Forms.Label
     Friend WithEvents DecryptDestinationBox As System.Windows.Forms.TextBox

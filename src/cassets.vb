@@ -159,7 +159,9 @@ Module EmbeddedFonts
     Private Manager As PrivateFontCollection = Nothing
     Public Function CreateFont(ByVal size As Single, ByVal style As FontStyle) As Font
         If Manager Is Nothing Then : LoadFont()
-        End If : Return New Font(Manager.Families(0), size, style) : End Function
+        ' By family name: Mono's libgdiplus cannot measure a font made from a private collection's
+        ' FontFamily, and the name finds the same face among the installed fonts.
+        End If : Return New Font(Manager.Families(0).Name, size, style) : End Function
     Private Sub LoadFont()
         ' Any failure shows a message and End stops the application.
         Try : Manager = New PrivateFontCollection()

@@ -13,6 +13,15 @@ Friend Structure NamedColor
 End Structure
 
 Public NotInheritable Class EmptyHost
+    Private ReadOnly _cipher As New RijndaelCipher
+
+    Public Function Encrypt(ByVal text As String, ByVal key As String, ByVal bits As Integer) As String
+        Return _cipher.EncryptString(text, key, bits)
+    End Function
+
+    Public Function ShiftEncode(ByVal text As String, ByVal key As String, ByVal bits As Integer) As String
+        Return _cipher.EncryptString(text, key, bits)
+    End Function
 End Class
 
 Partial Public NotInheritable Class TextExtractor

@@ -39,6 +39,34 @@ Friend NotInheritable Class ThemedTitleBar : Inherits ContainerControl
     Private LineColors As Color
     Private BoxColors As Color
     Public HighlightColor As Color
+    Public Property BaseColor As Color
+        Get
+            Return MainColors
+        End Get
+        Set(ByVal value As Color)
+            MainColors = value : Invalidate()
+        End Set
+    End Property
+    Public Property BorderColor As Color
+        Get
+            Return BaseShadow
+        End Get
+        Set(ByVal value As Color)
+            BaseShadow = value : Invalidate()
+        End Set
+    End Property
+    Public Property HeaderColor As Color
+        Get
+            Return HeaderColors
+        End Get
+        Set(ByVal value As Color)
+            HeaderColors = value : Invalidate()
+        End Set
+    End Property
+    Public Property HeaderMaximize As Boolean
+    Public Property HeaderMinimize As Boolean
+    Public Property ExitButtonFlatAppearanceColor As Color
+    Public Property MaximizeButtonFlatAppearanceColor As Color
 
     Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
         MyBase.OnMouseDown(e)

@@ -1,0 +1,13 @@
+Imports Aes_Hacker_Edition
+
+Public Class Form1Tests
+    <Fact>
+    Public Sub MainWindowStartsWithThreeKeysAndTheTrialCount()
+        Dim window As Form1 = TestWindows.Main()
+        Assert.True(window.Visible)
+        Assert.NotEmpty(window.ResultLabel.Text)
+        Assert.NotEmpty(window.ClipboardLabel.Text)
+        Assert.NotEmpty(window.GetLabel01.Text)
+        Assert.Equal(Aes_Hacker_Edition.My.MySettings.Default.trial.ToString(), window.GetLabel10.Text)
+    End Sub
+End Class
