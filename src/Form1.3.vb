@@ -174,7 +174,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Each call draws on its own, so the three outputs differ even with the same settings.
     ''' </summary>
-    Private Sub OnGenerateClick(sender As Object, e As MouseEventArgs)
+    Private Sub OnGenerateClick(sender As Object, e As MouseEventArgs) Handles InputLabel.MouseClick
         GenerateAndDisplay()
         GenerateIntoTextBox()
         GenerateIntoLabel()

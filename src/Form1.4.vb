@@ -81,19 +81,19 @@ Partial Public Class Form1
 
     End Function
 
-    Private Sub PasteIntoTextA(sender As Object, e As MouseEventArgs)
+    Private Sub PasteIntoTextA(sender As Object, e As MouseEventArgs) Handles ClipboardLabel.MouseClick
 
         ' Clipboard.GetText returns an empty string when the clipboard holds no text.
         ClipboardLabel.Text = Clipboard.GetText()
         MsgBox(ResourceStrings.GetString(857912676))
     End Sub
 
-    Private Sub PasteIntoTextB(sender As Object, e As MouseEventArgs)
+    Private Sub PasteIntoTextB(sender As Object, e As MouseEventArgs) Handles GetLabel01.MouseClick
         GetLabel01.Text = Clipboard.GetText()
         MsgBox(ResourceStrings.GetString(857912676))
     End Sub
 
-    Private Sub OnFormLoad(sender As Object, e As EventArgs)
+    Private Sub OnFormLoad(sender As Object, e As EventArgs) Handles PreviewLabel.Click
         ' Order matters: pass two uses ClipboardLabel's text, the output of pass one, as its key.
         ' GetLabel01 then becomes the AES and hex XOR key.
         EncryptAllRounds()
@@ -288,7 +288,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub OnTrialTick(sender As Object, e As EventArgs)
+    Private Sub OnTrialTick(sender As Object, e As EventArgs) Handles DecryptLabel.Click
         ' The use is counted and saved before the check, so it stays spent even if the following
         ' encryption ends the process.
         My.Settings.trial -= 1
@@ -348,7 +348,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub OnTrialCheck(sender As Object, e As EventArgs)
+    Private Sub OnTrialCheck(sender As Object, e As EventArgs) Handles ClearLabel.Click
         My.Settings.trial -= 1
         My.Settings.Save()
         GetLabel10.Text = My.Settings.trial
@@ -364,7 +364,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub UpdateClock(sender As Object, e As EventArgs)
+    Private Sub UpdateClock(sender As Object, e As EventArgs) Handles RefreshTimer.Tick
 
         OutputLabel.Text = Hour(TimeOfDay)
 
@@ -385,13 +385,13 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub OnFileDrop(sender As Object, e As DragEventArgs)
+    Private Sub OnFileDrop(sender As Object, e As DragEventArgs) Handles PlainTextBox.DragDrop
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
 
             ' Only the first dropped file is read.
             Dim droppedFile As Object = (CType(e.Data.GetData(DataFormats.FileDrop), String()))(0)
 
-            If droppedFile.Count <> 0 Then
+            If droppedFile.Length <> 0 Then
                 Dim ext As Object = Path.GetExtension(droppedFile)
                 ' Path.GetExtension includes the dot. The match is exact and case-sensitive, so
                 ' ".TXT" differs from ".txt".
@@ -409,7 +409,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OnFileDragEnter(sender As Object, e As DragEventArgs)
+    Private Sub OnFileDragEnter(sender As Object, e As DragEventArgs) Handles PlainTextBox.DragEnter
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             ' Without Copy, Windows Forms refuses the drop and OnFileDrop never fires.
             e.Effect = DragDropEffects.Copy
@@ -440,7 +440,7 @@ Partial Public Class Form1
         GetLabel10.Text = My.Settings.trial
     End Sub
 
-    Private Sub PasteIntoKey(sender As Object, e As MouseEventArgs)
+    Private Sub PasteIntoKey(sender As Object, e As MouseEventArgs) Handles ResultLabel.MouseClick
         ResultLabel.Text = Clipboard.GetText()
         MsgBox(ResourceStrings.GetString(857912676))
     End Sub
@@ -452,7 +452,7 @@ Partial Public Class Form1
         IvLabel.Font = EmbeddedFonts.CreateFont(22, Drawing.FontStyle.Regular)
     End Sub
 
-    Private Sub OnFormClosed(sender As Object, e As EventArgs)
+    Private Sub OnFormClosed(sender As Object, e As EventArgs) Handles MyBase.FormClosed
         End
     End Sub
 

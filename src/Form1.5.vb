@@ -27,7 +27,7 @@ Partial Public Class Form1
     ''' only the first header and ResultLabel, and it opens even when the first dialog is
     ''' cancelled.
     ''' </summary>
-    Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SetMenuItem01.Click
 
         Dim result As DialogResult = SaveDialog.ShowDialog()
 
@@ -96,7 +96,7 @@ Partial Public Class Form1
     ''' When text is selected, the whole text is copied first and then replaced on the clipboard by
     ''' the selection, so the message appears twice.
     ''' </summary>
-    Private Sub CopyToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub CopyToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles CopyMenuItem.Click
         If PlainTextBox.Text = Nothing Then
             MsgBox(ResourceStrings.uc(857912155))
 
@@ -116,7 +116,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub PegarToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub PegarToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles EditMenuItem.Click
 
         Dim iData As IDataObject = Clipboard.GetDataObject()
         If iData.GetDataPresent(DataFormats.Text) Then
@@ -135,7 +135,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub LimparTudoToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub LimparTudoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ActionLabel.Click
 
 
         PlainTextBox.Clear()
@@ -149,7 +149,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' End stops the process at once, without raising form closing events.
     ''' </summary>
-    Private Sub SairToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SairToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitMenuItem.Click
 
         End
 
@@ -161,7 +161,7 @@ Partial Public Class Form1
     ''' on 26. AbrirToolStripMenuItem_Click reads them from those lines. A line break inside any
     ''' value shifts every later field.
     ''' </summary>
-    Private Sub SalvarToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SalvarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutMenuItem.Click
 
 
         Dim result As DialogResult = SaveDialog.ShowDialog()
@@ -259,7 +259,7 @@ Partial Public Class Form1
     ''' Reads by fixed line position to match the full save layout. Past the end of a shorter file,
     ''' ReadLine returns Nothing for the remaining fields.
     ''' </summary>
-    Private Sub AbrirToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AbrirToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HelpMenuItem.Click
 
         Dim result As DialogResult = OpenDialog.ShowDialog()
 
@@ -299,7 +299,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub AlterarFontsToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AlterarFontsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClipboardTimer.Tick
 
         OutputLabel.Font = FontResources.GetFont(22, FontStyle.Regular)
         TagLabel.Font = FontResources.GetFont(22, FontStyle.Regular)
@@ -319,7 +319,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub RestaurarToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub RestaurarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SettingsMenuItem.Click
 
         FormManager.aih().aio().Show()
     End Sub
@@ -347,7 +347,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub SalvarTextoCriptografadoToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SalvarTextoCriptografadoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GetMenuItem02.Click
 
         Dim result As DialogResult = SaveDialog.ShowDialog()
 
@@ -370,7 +370,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub SalvarHexToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SalvarHexToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GetMenuItem03.Click
 
         Dim result As DialogResult = SaveDialog.ShowDialog()
 
@@ -457,7 +457,7 @@ Partial Public Class Form1
         'nada
     End Sub
 
-    Private Sub AlterarFonteTextoCriptografadoToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AlterarFonteTextoCriptografadoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SetTimer.Tick
 
         DecryptLabel.Font = FontResources.GetFont(26, FontStyle.Regular)
         ActionLabel.Font = FontResources.GetFont(26, FontStyle.Regular)
@@ -475,7 +475,7 @@ Partial Public Class Form1
     ''' AES). Changing a count or the order on one side needs the same change on the other. Both
     ''' sides key AesCipher from GetLabel01.Text, so it must hold the same value when decrypting.
     ''' </summary>
-    Private Sub ButtonClick(sender As Object, e As EventArgs)
+    Private Sub ButtonClick(sender As Object, e As EventArgs) Handles GetMenuItem10.Click
 
         'Encriptar
         Try
@@ -524,7 +524,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button10_Click(sender As Object, e As EventArgs)
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles GetMenuItem11.Click
 
         'Descriptar
 
@@ -576,7 +576,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub AbrirOutroToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AbrirOutroToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GetMenuItem09.Click
 
         FormManager.aih().aip().Show()
     End Sub
@@ -594,7 +594,7 @@ Partial Public Class Form1
     ''' Lighter pair with Button9_Click: one AES round, one chain pass, then the character mapping.
     ''' Button9_Click undoes them in reverse order and then clears KeyTextBox.
     ''' </summary>
-    Private Sub Button7_Click(sender As Object, e As EventArgs)
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles GetMenuItem07.Click
 
         Try
             Dim bits As AesCipher.KeySize = CType(AesCipher.KeySize.AES256, AesCipher.KeySize)
@@ -624,7 +624,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub Button9_Click(sender As Object, e As EventArgs)
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles SetMenuItem08.Click
 
         Try
 

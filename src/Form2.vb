@@ -266,7 +266,19 @@ Public Class Form2
     End Sub
 
     Private Sub txtFileToEncrypt_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtFileToEncrypt.MouseClick
-
+        FileDialog.FileName = String.Empty                                                          ' Select File to Encrypt
+        FileDialog.Title = "Select a file to encrypt"
+        FileDialog.Filter = "All Files |*.*"
+        If FileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
+            ArchiveAddEncrypt = FileDialog.FileName
+            txtFileToEncrypt.Text = ArchiveAddEncrypt
+            RanName = String.Empty                                                                  ' 4 random characters the decrypt side cuts with ".aes"
+            Dim random As New Random()
+            For i As Integer = 1 To 4
+                RanName &= ChrW(AscW("a"c) + random.Next(26))
+            Next
+            DestinationEncryptBox.Text = IO.Path.Combine(IO.Path.GetDirectoryName(ArchiveAddEncrypt), IO.Path.GetFileName(ArchiveAddEncrypt).Replace(".", "_") & RanName & ".aes")
+        End If
     End Sub
 
     Private Sub Label9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

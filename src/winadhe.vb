@@ -31,7 +31,7 @@ Friend NotInheritable Class ThemedTitleBar : Inherits ContainerControl
     Private IsLight As Boolean
     Private AccentColor As Color
     Private _SubText As String
-    Private _SubFont As Object
+    Private _SubFont As Object = New Font(FontFamily.GenericSansSerif, 8)
     Private HeaderColors As Color
     Private MainColors As Color
     Private BaseShadow As Color
@@ -122,7 +122,7 @@ Friend NotInheritable Class ThemedTitleBar : Inherits ContainerControl
             .FillRectangle(New SolidBrush(MainColors), AreaEntire) : .FillRectangle(New SolidBrush(HeaderColors), AreaCap)
             .DrawString(Text, Font, New SolidBrush(TextColors), New Rectangle(23, 10, EntW, EntH), GraphicsState._leftTopFormat)
             ' Anchored 120 px from the right and 15 px from the bottom. On a 400x300 form it
-            ' starts at (280,285). _SubFont must hold a Font.
+            ' starts at (280,285).
             .DrawString(_SubText, DirectCast(_SubFont, Font), New SolidBrush(Color.DimGray), New Rectangle(EntW - 120, EntH - 15, EntW, EntH), GraphicsState._leftTopFormat)
             ' Accent bar sits directly under the 40 px header.
             .FillRectangle(New SolidBrush(AccentColor), New Rectangle(1, 40, 12, 50))
