@@ -39,6 +39,12 @@ Public Class Form2Tests
         Assert.False(File.Exists(original))
         Assert.Empty(window.DecryptPasswordBox.Text)
 
+        window.DecryptPasswordBox.Text = "errada"
+        window.ConfirmDecryptPasswordBox.Text = "errada"
+        Assert.Equal(1, TestWindows.Answering(Sub() window.DecryptButton.PerformClick()))
+        Assert.False(File.Exists(original))
+        Assert.True(File.Exists(sealed))
+
         window.DecryptPasswordBox.Text = "senha"
         window.ConfirmDecryptPasswordBox.Text = "senha"
         Assert.Equal(1, TestWindows.Answering(Sub() window.DecryptButton.PerformClick()))
