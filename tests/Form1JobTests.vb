@@ -29,6 +29,18 @@ Public Class Form1JobTests
         Assert.Equal("texto guardado", window.PlainTextBox.Text)
         Assert.Equal("0101", window.KeyTextBox.Text)
     End Sub
+
+    <Fact>
+    Public Sub CopyTheTextThenPasteItBack()
+        Dim window As Form1 = TestWindows.Main()
+        window.PlainTextBox.Text = "texto copiado"
+        window.PlainTextBox.Select(0, 0)
+        Assert.Equal(1, TestWindows.Answering(Sub() window.CopyMenuItem.PerformClick()))
+        Assert.Equal("texto copiado", Clipboard.GetText())
+        window.PlainTextBox.Clear()
+        Assert.Equal(0, TestWindows.Answering(Sub() window.EditMenuItem.PerformClick()))
+        Assert.Equal("texto copiado", window.PlainTextBox.Text)
+    End Sub
 End Class
 
 Public Class Form1MoreJobTests
@@ -44,6 +56,24 @@ Public Class Form1MoreJobTests
             Assert.NotEqual(before(i), after(i))
         Next
         Assert.True(window.PreviewLabel.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub DeriveTheKeysChangesTheThreeRowsOrReportsAMissingMode()
+        Dim window As Form1 = TestWindows.Main()
+        window.CipherTextBox.Text = "3"
+        window.CipherModeSelector.Text = String.Empty
+        Dim before = {window.ResultLabel.Text, window.ClipboardLabel.Text, window.GetLabel01.Text}
+        Assert.Equal(3, TestWindows.Answering(Sub() TestWindows.Raise(window.PreviewLabel, "OnClick", EventArgs.Empty)))
+        Assert.Equal(before, {window.ResultLabel.Text, window.ClipboardLabel.Text, window.GetLabel01.Text})
+        window.CipherModeSelector.Text = "256"
+        window.PreviewLabel.Enabled = True
+        Assert.Equal(0, TestWindows.Answering(Sub() TestWindows.Raise(window.PreviewLabel, "OnClick", EventArgs.Empty)))
+        Dim after = {window.ResultLabel.Text, window.ClipboardLabel.Text, window.GetLabel01.Text}
+        For i As Integer = 0 To 2
+            Assert.NotEqual(before(i), after(i))
+        Next
+        Assert.False(window.PreviewLabel.Enabled)
     End Sub
 
     <Fact>
@@ -95,6 +125,17 @@ Public Class Form1CipherJobTests
         Assert.NotEqual("texto secreto", sealed)
         Assert.Equal(0, TestWindows.Answering(Sub() window.SetMenuItem08.PerformClick()))
         Assert.Equal("texto secreto", window.PlainTextBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ParanoidEncryptMakesALongerText()
+        Dim window As Form1 = TestWindows.Main()
+        window.GetComboBox.Text = "utf-8"
+        window.CipherModeSelector.Text = "256"
+        window.PlainTextBox.Text = "texto paranoico"
+        Assert.Equal(0, TestWindows.Answering(Sub() window.GetMenuItem10.PerformClick()))
+        Assert.NotEqual("texto paranoico", window.PlainTextBox.Text)
+        Assert.True(window.PlainTextBox.Text.Length > "texto paranoico".Length)
     End Sub
 
     <Fact>
