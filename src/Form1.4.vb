@@ -199,7 +199,7 @@ Partial Public Class Form1
 
             ' With no match, LastIndexOf is -1 and the loop does not run. Each pass moves len one
             ' past the match just found.
-            While len < PlainTextBox.Text.LastIndexOf(searchText)
+            While len <= PlainTextBox.Text.LastIndexOf(searchText)
 
                 PlainTextBox.Find(searchText, len, PlainTextBox.TextLength, RichTextBoxFinds.None)
 
@@ -216,6 +216,7 @@ Partial Public Class Form1
     Private Sub DecryptWithAes()
         Dim kseize As Object
         Dim Key As AesCipher
+        Dim textoCifrado As String = PlainTextBox.Text
         Try
             kseize = AesCipher.KeySize.AES256
 
@@ -223,6 +224,9 @@ Partial Public Class Form1
 
             If PlainTextBox.Text = vbNullString Then
                 MsgBox(ResourceStrings.GetString(857912020), MsgBoxStyle.Critical, ResourceStrings.GetString(857908935))
+            ElseIf KeyTextBox.Text = String.Empty Then
+                ' Without the pad the XOR layer cannot be undone, so nothing is decrypted.
+                MessageBox.Show(ResourceStrings.GetString(857908935))
             Else
                 ' Reverse of EncryptWithAes: transform, XOR, chain, AES, then decoding.
                 EncriptarToolStripMenuItem_Hex()
@@ -237,8 +241,9 @@ Partial Public Class Form1
                 KeyTextBox.Clear()
             End If
         Catch fe As Exception
+            ' The text goes back to the cipher text it was, and the program stays open.
             MsgBox(ResourceStrings.GetString(857912616), MsgBoxStyle.Critical, ResourceStrings.GetString(857908935))
-            End
+            PlainTextBox.Text = textoCifrado
         End Try
 
     End Sub
@@ -463,7 +468,7 @@ Partial Public Class Form1
 
             Dim droppedFile As Object = (CType(e.Data.GetData(DataFormats.FileDrop), String()))(0)
 
-            If droppedFile.Count <> 0 Then
+            If droppedFile.Length <> 0 Then
 
                 Dim ext As Object = Path.GetExtension(droppedFile)
 
@@ -535,15 +540,17 @@ Partial Public Class Form1
     Private Sub XorEncryptOutput()
         Dim calculoxor As String = Convert2String(PlainTextBox.Text)
 
-        If KeyTextBox.Text = String.Empty Then
+        If KeyTextBox.TextLength < calculoxor.Length Then
             ' Ten pad symbols per character, matching the ten-character groups BinaryToText reads.
-            ' 30 characters get a 300-symbol pad. A pad already in KeyTextBox is reused.
+            ' 30 characters get a 300-symbol pad. A pad already in KeyTextBox is reused when it is
+            ' long enough for the text.
             KeyTextBox.Text = createpad(PlainTextBox.TextLength * 10)
         End If
         PlainTextBox.Text = xorcode(calculoxor, KeyTextBox.Text)
     End Sub
     Private Sub XorDecryptOutput()
         ' If the pad is missing or too short, the text passes unchanged into ChainDecryptOutput.
+        ' DecryptWithAes, the one caller, stops before this when the pad is missing.
         If KeyTextBox.Text = String.Empty Then
             MessageBox.Show(ResourceStrings.GetString(857908935))
         Else

@@ -527,6 +527,7 @@ Partial Public Class Form1
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles GetMenuItem11.Click
 
         'Descriptar
+        Dim textoCifrado As String = PlainTextBox.Text
 
         Try
 
@@ -561,8 +562,9 @@ Partial Public Class Form1
             End If
 
         Catch ex As Exception
+            ' The text goes back to the cipher text it was, and the program stays open.
             MsgBox(ResourceStrings.uc(857912616), MsgBoxStyle.Critical, ResourceStrings.uc(857908935))
-            End
+            PlainTextBox.Text = textoCifrado
         End Try
 
 
@@ -625,6 +627,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles SetMenuItem08.Click
+        Dim textoCifrado As String = PlainTextBox.Text
 
         Try
 
@@ -645,8 +648,9 @@ Partial Public Class Form1
             End If
 
         Catch ex As Exception
+            ' The text goes back to the cipher text it was, and the program stays open.
             MsgBox(ResourceStrings.uc(857912616), MsgBoxStyle.Critical, ResourceStrings.uc(857908935))
-            End
+            PlainTextBox.Text = textoCifrado
         End Try
 
     End Sub

@@ -107,24 +107,28 @@ Public Class Form2
 
         Catch When Err.Number = 53 ' Error Control 
             MsgBox("The file or the afiliate path don´t exist,is possible that the file path has been changed.....", MsgBoxStyle.Exclamation, "The path don´t exist..")
-        Catch
-            ps.Close()
-            old.Close()
+        Catch ex As Exception
+            If ps IsNot Nothing Then ps.Close()
+            If old IsNot Nothing Then old.Close()
 
             If ext = CryptOperation.Decrypt Then
-                Dim FiDecrypted As New IO.FileInfo(DecryptDestinationBox.Text)
-                FiDecrypted.Delete()
+                If File.Exists(DecryptDestinationBox.Text) Then
+                    Dim FiDecrypted As New IO.FileInfo(DecryptDestinationBox.Text)
+                    FiDecrypted.Delete()
+                End If
                 ProgressBar.Value = 0
                 DecryptPasswordBox.Text = ("")
                 ConfirmDecryptPasswordBox.Text = ("")
                 MsgBox("Wrong, this password and/or file extension does not correspond because the file is encrypt.", MsgBoxStyle.Exclamation, "Error: Wrong Extension")
             Else
-                Dim FiEncrypted As New IO.FileInfo(DestinationEncryptBox.Text)
-                FiEncrypted.Delete()
+                If File.Exists(DestinationEncryptBox.Text) Then
+                    Dim FiEncrypted As New IO.FileInfo(DestinationEncryptBox.Text)
+                    FiEncrypted.Delete()
+                End If
                 ProgressBar.Value = 0
                 EncryptPasswordBox.Text = ("")
                 ConfirmEncryptPasswordBox.Text = ("")
-                MsgBox("Passwords do not match", MsgBoxStyle.Exclamation, "Error: The passwords don´t match")
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error")
             End If
 
         End Try
@@ -237,7 +241,7 @@ Public Class Form2
 
         FileDialog.FileName = String.Empty                                                          ' Select File Encrypt
         FileDialog.Title = "Select a encrypted file AES to decrypt File"                              ' FileDialog Title
-        FileDialog.InitialDirectory = "\Desktop\"
+        FileDialog.InitialDirectory = GetFolderPath(SpecialFolder.Desktop)
         FileDialog.Filter = "AES Files |*.aes"
         If FileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
             ArchiveAddDecrypt = FileDialog.FileName             ' Copy the path of file to a var.

@@ -75,6 +75,7 @@ Public NotInheritable Class RijndaelCipher
 
         Catch ex As Exception
             MsgBox(ResourceStrings.uc(857900173), MsgBoxStyle.Information, ResourceStrings.uc(857900143))
+            Throw
         End Try
 
 
@@ -111,6 +112,7 @@ Public NotInheritable Class RijndaelCipher
 
         Catch ex As Exception
             MsgBox(ResourceStrings.uc(857900102), MsgBoxStyle.Information, ResourceStrings.uc(857908935))
+            Throw
         End Try
     End Function
 

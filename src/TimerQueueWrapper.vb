@@ -45,7 +45,7 @@ Friend NotInheritable Class TimerQueueWrapper
         If Not (deleted OrElse Marshal.GetLastWin32Error = 997) Then ' ERROR_IO_PENDING = 997
             ThrowWin32Error(ResourceStrings.uc(857900809))
         End If
-        isRunning = Not deleted
+        isRunning = False
     End Sub
 
     Private Sub ThrowWin32Error(message As String)

@@ -25,6 +25,7 @@ Public Class CipherTests
             Assert.NotEqual("mensaje", sealed)
             Assert.Equal("mensaje", cipher.DecryptString(sealed, "senha", bits))
         Next
+        Assert.Throws(Of FormatException)(Sub() TestWindows.Answering(Sub() cipher.DecryptString("no es base64!", "senha", 256)))
     End Sub
 
     <Fact>

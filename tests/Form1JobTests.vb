@@ -96,6 +96,9 @@ Public Class Form1MoreJobTests
         Assert.Equal(DragDropEffects.Copy, entering.Effect)
         TestWindows.Raise(window.PlainTextBox, "OnDragDrop", New DragEventArgs(data, 0, 5, 5, DragDropEffects.Copy, DragDropEffects.Copy))
         Assert.Equal("texto soltado", window.PlainTextBox.Text)
+        window.PlainTextBox.Clear()
+        GetType(Form1).GetMethod("OnFileDropRead", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(window, {window, New DragEventArgs(data, 0, 5, 5, DragDropEffects.Copy, DragDropEffects.Copy)})
+        Assert.Equal("texto soltado", window.PlainTextBox.Text)
     End Sub
 End Class
 
@@ -125,10 +128,12 @@ Public Class Form1CipherJobTests
         Assert.NotEqual("texto secreto", sealed)
         Assert.Equal(0, TestWindows.Answering(Sub() window.SetMenuItem08.PerformClick()))
         Assert.Equal("texto secreto", window.PlainTextBox.Text)
+        TestWindows.Answering(Sub() window.SetMenuItem08.PerformClick())
+        Assert.Equal("texto secreto", window.PlainTextBox.Text)
     End Sub
 
     <Fact>
-    Public Sub ParanoidEncryptMakesALongerText()
+    Public Sub ParanoidEncryptMakesALongerTextAndDecryptKeepsATextItCannotOpen()
         Dim window As Form1 = TestWindows.Main()
         window.GetComboBox.Text = "utf-8"
         window.CipherModeSelector.Text = "256"
@@ -136,6 +141,9 @@ Public Class Form1CipherJobTests
         Assert.Equal(0, TestWindows.Answering(Sub() window.GetMenuItem10.PerformClick()))
         Assert.NotEqual("texto paranoico", window.PlainTextBox.Text)
         Assert.True(window.PlainTextBox.Text.Length > "texto paranoico".Length)
+        window.PlainTextBox.Text = "texto paranoico"
+        Assert.Equal(1, TestWindows.Answering(Sub() window.GetMenuItem11.PerformClick()))
+        Assert.Equal("texto paranoico", window.PlainTextBox.Text)
     End Sub
 
     <Fact>
@@ -150,5 +158,12 @@ Public Class Form1CipherJobTests
         Assert.Equal(1, TestWindows.Answering(Sub() TestWindows.Raise(window.ClearLabel, "OnClick", EventArgs.Empty)))
         Assert.Equal((trial - 2).ToString(), window.GetLabel10.Text)
         Assert.True(window.DecryptLabel.Enabled)
+        window.PlainTextBox.Text = "texto cifrado"
+        window.KeyTextBox.Clear()
+        Assert.Equal(1, TestWindows.Answering(Sub() TestWindows.Raise(window.ClearLabel, "OnClick", EventArgs.Empty)))
+        Assert.Equal("texto cifrado", window.PlainTextBox.Text)
+        window.KeyTextBox.Text = "01"
+        TestWindows.Answering(Sub() TestWindows.Raise(window.ClearLabel, "OnClick", EventArgs.Empty))
+        Assert.Equal("texto cifrado", window.PlainTextBox.Text)
     End Sub
 End Class

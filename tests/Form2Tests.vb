@@ -17,6 +17,7 @@ Public Class Form2Tests
     <Fact>
     Public Sub EncryptThenDecryptAFileGivesTheSameBytes()
         Dim window As Form2 = OpenFileWindow()
+        Assert.All(New Control() {window.txtFileToEncrypt, window.EncryptButton, window.DecryptFileBox, window.DecryptButton}, Sub(c) Assert.Same(window, c.FindForm()))
         Dim bytes(10000) As Byte
         Dim random As New Random(7)
         random.NextBytes(bytes)
@@ -61,5 +62,14 @@ Public Class Form2Tests
         Assert.Equal(0, TestWindows.Answering(Sub() window.EncryptButton.PerformClick()))
         Assert.False(File.Exists(window.DestinationEncryptBox.Text))
         Assert.True(File.Exists(original))
+    End Sub
+
+    <Fact>
+    Public Sub EncryptOrDecryptWithNoFileChosenOnlyReportsIt()
+        Using window As New Form2()
+            window.Show()
+            Assert.Equal(1, TestWindows.Answering(Sub() window.EncryptButton.PerformClick()))
+            Assert.Equal(1, TestWindows.Answering(Sub() window.DecryptButton.PerformClick()))
+        End Using
     End Sub
 End Class
