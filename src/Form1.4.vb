@@ -224,9 +224,6 @@ Partial Public Class Form1
 
             If PlainTextBox.Text = vbNullString Then
                 MsgBox(ResourceStrings.GetString(857912020), MsgBoxStyle.Critical, ResourceStrings.GetString(857908935))
-            ElseIf KeyTextBox.Text = String.Empty Then
-                ' Without the pad the XOR layer cannot be undone, so nothing is decrypted.
-                MessageBox.Show(ResourceStrings.GetString(857908935))
             Else
                 ' Reverse of EncryptWithAes: transform, XOR, chain, AES, then decoding.
                 EncriptarToolStripMenuItem_Hex()
@@ -549,13 +546,15 @@ Partial Public Class Form1
         PlainTextBox.Text = xorcode(calculoxor, KeyTextBox.Text)
     End Sub
     Private Sub XorDecryptOutput()
-        ' If the pad is missing or too short, the text passes unchanged into ChainDecryptOutput.
-        ' DecryptWithAes, the one caller, stops before this when the pad is missing.
+        ' If the pad is missing or too short, the XOR layer cannot be undone: the message is
+        ' followed by an exception, and DecryptWithAes stops and puts the cipher text back.
         If KeyTextBox.Text = String.Empty Then
             MessageBox.Show(ResourceStrings.GetString(857908935))
+            Throw New InvalidOperationException(ResourceStrings.GetString(857908935))
         Else
             If PlainTextBox.TextLength > KeyTextBox.TextLength Then
                 MessageBox.Show(ResourceStrings.GetString(857911832))
+                Throw New InvalidOperationException(ResourceStrings.GetString(857911832))
             Else
                 PlainTextBox.Text = xorcode(PlainTextBox.Text, KeyTextBox.Text)
                 PlainTextBox.Text = BinaryToText(PlainTextBox.Text)

@@ -159,11 +159,10 @@ Public Class Form1CipherJobTests
         Assert.Equal((trial - 2).ToString(), window.GetLabel10.Text)
         Assert.True(window.DecryptLabel.Enabled)
         window.PlainTextBox.Text = "texto cifrado"
-        window.KeyTextBox.Clear()
-        Assert.Equal(1, TestWindows.Answering(Sub() TestWindows.Raise(window.ClearLabel, "OnClick", EventArgs.Empty)))
-        Assert.Equal("texto cifrado", window.PlainTextBox.Text)
-        window.KeyTextBox.Text = "01"
-        TestWindows.Answering(Sub() TestWindows.Raise(window.ClearLabel, "OnClick", EventArgs.Empty))
-        Assert.Equal("texto cifrado", window.PlainTextBox.Text)
+        For Each pad As String In {"", "01"}
+            window.KeyTextBox.Text = pad
+            Assert.Equal(2, TestWindows.Answering(Sub() TestWindows.Raise(window.ClearLabel, "OnClick", EventArgs.Empty)))
+            Assert.Equal("texto cifrado", window.PlainTextBox.Text)
+        Next
     End Sub
 End Class
