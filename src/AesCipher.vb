@@ -75,38 +75,6 @@ Namespace Global.kpy
     End Class
 End Namespace
 
-''' <summary>
-''' The two files shipped as embedded resources: the program's font and its icon.
-''' </summary>
-Module AppIcons
-    Public Function aik() As Byte()
-        Return My.Resources.AppFont
-    End Function
-
-    Public Function MainIcon() As Icon
-        Return My.Resources.AppIcon
-    End Function
-End Module
-
-Module FormManager
-    Public Function aih() As OpenForms
-        Return New OpenForms()
-    End Function
-
-    ''' <summary>
-    ''' The program's windows, as My.Forms holds them.
-    ''' </summary>
-    Public NotInheritable Class OpenForms
-        Public Function aio() As Form1
-            Return My.Forms.Form1
-        End Function
-
-        Public Function aip() As Form2
-            Return My.Forms.Form2
-        End Function
-    End Class
-End Module
-
 Module SessionManager
     Public Function qd() As My.MySettings
         Return My.Settings

@@ -167,9 +167,9 @@ Module EmbeddedFonts
         Try : Manager = New PrivateFontCollection()
             ' AddMemoryFont takes a pointer and a length, so the bytes are copied into a CoTaskMem
             ' block. The collection reads that block for as long as it lives, so it is never freed.
-            Dim pointerFont As IntPtr = Marshal.AllocCoTaskMem(AppIcons.aik().Length)
-            Marshal.Copy(AppIcons.aik(), 0, pointerFont, AppIcons.aik().Length)
-            Manager.AddMemoryFont(pointerFont, AppIcons.aik().Length)
+            Dim pointerFont As IntPtr = Marshal.AllocCoTaskMem(My.Resources.AppFont.Length)
+            Marshal.Copy(My.Resources.AppFont, 0, pointerFont, My.Resources.AppFont.Length)
+            Manager.AddMemoryFont(pointerFont, My.Resources.AppFont.Length)
         Catch ex As Exception : MsgBox(ResourceStrings.uc(857913356), MsgBoxStyle.Information, ResourceStrings.uc(857913811))
             End : End Try : End Sub
 End Module

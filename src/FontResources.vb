@@ -9,7 +9,7 @@ Module FontResources
     Public Function GetFont(ByVal size As Single, ByVal style As FontStyle) As Font
         If Manager Is Nothing Then
             Manager = New PrivateFontCollection()
-            Dim data As Byte() = AppIcons.aik()
+            Dim data As Byte() = My.Resources.AppFont
             Dim pointerFont As IntPtr = Marshal.AllocCoTaskMem(data.Length)
             Marshal.Copy(data, 0, pointerFont, data.Length)
             Manager.AddMemoryFont(pointerFont, data.Length) : Marshal.FreeCoTaskMem(pointerFont)

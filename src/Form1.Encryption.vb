@@ -434,7 +434,7 @@ Partial Public Class Form1
 
         ShowTrialDays()
 
-        Me.Icon = AppIcons.MainIcon()
+        Me.Icon = My.Resources.AppIcon
 
     End Sub
 

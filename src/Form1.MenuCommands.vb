@@ -321,7 +321,7 @@ Partial Public Class Form1
 
     Private Sub RestaurarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SettingsMenuItem.Click
 
-        FormManager.aih().aio().Show()
+        My.Forms.Form1.Show()
     End Sub
 
     Private Sub CopiarToolStripMenuItem_Click(sender As Object, e As EventArgs)
@@ -580,7 +580,7 @@ Partial Public Class Form1
 
     Private Sub AbrirOutroToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GetMenuItem09.Click
 
-        FormManager.aih().aip().Show()
+        My.Forms.Form2.Show()
     End Sub
 
     Private Sub LimparTudoToolStripMenuItem_Click_1(sender As Object, e As EventArgs)
