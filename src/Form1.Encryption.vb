@@ -7,38 +7,38 @@ Imports System.Security.Cryptography
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub RunShiftPassOne()
+    Private Sub DeriveSecondKey()
 
         Try
 
-            ' Two shift passes using ResultLabel as key. A parse or encode failure shows a
-            ' message and skips EncodeTextA.
+            ' Two Rijndael passes using ResultLabel as key. A parse or encode failure shows a
+            ' message and skips EncodeSecondKey.
             For index = 1 To 2
 
-                ClipboardLabel.Text = _keyManager.ShiftEncode(ClipboardLabel.Text, ResultLabel.Text, Integer.Parse(CipherModeSelector.Text))
+                ClipboardLabel.Text = _keyManager.Encrypt(ClipboardLabel.Text, ResultLabel.Text, Integer.Parse(CipherModeSelector.Text))
 
             Next
 
-            EncodeTextA()
+            EncodeSecondKey()
 
         Catch ex As Exception
             MsgBox(ResourceStrings.GetString(857912746), MsgBoxStyle.Information, ResourceStrings.GetString(857908935))
         End Try
     End Sub
 
-    Private Sub RunShiftPassTwo()
+    Private Sub DeriveThirdKey()
 
         Try
 
-            ' Three shift passes keyed by the text of ClipboardLabel, so RunShiftPassOne must run
+            ' Three Rijndael passes keyed by the text of ClipboardLabel, so DeriveSecondKey must run
             ' first.
             For index = 1 To 3
 
-                GetLabel01.Text = _keyManager.ShiftEncode(GetLabel01.Text, ClipboardLabel.Text, Integer.Parse(CipherModeSelector.Text))
+                GetLabel01.Text = _keyManager.Encrypt(GetLabel01.Text, ClipboardLabel.Text, Integer.Parse(CipherModeSelector.Text))
 
             Next
 
-            EncodeTextB()
+            EncodeThirdKey()
 
         Catch ex As Exception
             MsgBox(ResourceStrings.GetString(857912746), MsgBoxStyle.Information, ResourceStrings.GetString(857908935))
@@ -50,14 +50,14 @@ Partial Public Class Form1
         Dim Hex As String
 
         ' ** turn data into hex using XOR algorithm
-        For indexx As Long = 1 To Len(DataIn)
-            Byte1 = Asc(Mid(DataIn, indexx, 1))
+        For index As Long = 1 To Len(DataIn)
+            Byte1 = Asc(Mid(DataIn, index, 1))
             ' Character i uses key character (i Mod keyLength) + 1. With a 3-character key, data
             ' positions 1, 2, 3 use key characters 2, 3, 1. An empty CodeKey makes the Mod divide
             ' by zero.
-            Byte2 = Asc(Mid(CodeKey, ((indexx Mod Len(CodeKey)) + 1), 1))
+            Byte2 = Asc(Mid(CodeKey, ((index Mod Len(CodeKey)) + 1), 1))
             XorByte = Byte1 Xor Byte2
-            Hex = CStr(Conversion.Hex(XorByte))
+            Hex = Conversion.Hex(XorByte)
             ' Conversion.Hex gives one digit for values below 16. Those get a prefix, and
             ' Decrypted reads the hex back two characters at a time.
             If Len(Hex) = 1 Then
@@ -81,28 +81,28 @@ Partial Public Class Form1
 
     End Function
 
-    Private Sub PasteIntoTextA(sender As Object, e As MouseEventArgs) Handles ClipboardLabel.MouseClick
+    Private Sub PasteIntoSecondKey(sender As Object, e As MouseEventArgs) Handles ClipboardLabel.MouseClick
 
         ' Clipboard.GetText returns an empty string when the clipboard holds no text.
         ClipboardLabel.Text = Clipboard.GetText()
         MsgBox(ResourceStrings.GetString(857912676))
     End Sub
 
-    Private Sub PasteIntoTextB(sender As Object, e As MouseEventArgs) Handles GetLabel01.MouseClick
+    Private Sub PasteIntoThirdKey(sender As Object, e As MouseEventArgs) Handles GetLabel01.MouseClick
         GetLabel01.Text = Clipboard.GetText()
         MsgBox(ResourceStrings.GetString(857912676))
     End Sub
 
-    Private Sub OnFormLoad(sender As Object, e As EventArgs) Handles PreviewLabel.Click
+    Private Sub OnDeriveKeysClick(sender As Object, e As EventArgs) Handles PreviewLabel.Click
         ' Order matters: pass two uses ClipboardLabel's text, the output of pass one, as its key.
         ' GetLabel01 then becomes the AES and hex XOR key.
-        EncryptAllRounds()
-        RunShiftPassOne()
-        RunShiftPassTwo()
+        DeriveFirstKey()
+        DeriveSecondKey()
+        DeriveThirdKey()
         PreviewLabel.Enabled = False
     End Sub
 
-    Private Sub EncodeKeyField()
+    Private Sub EncodeFirstKey()
         Try
             ' CInt throws on a non-numeric shift value; the message box shows the error and the
             ' field keeps its text.
@@ -112,7 +112,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub EncodeTextA()
+    Private Sub EncodeSecondKey()
         Try
             ClipboardLabel.Text = _caesarEngine.codificar(ClipboardLabel.Text.Trim, CInt(CipherTextBox.Text.Trim))
         Catch ex As Exception
@@ -120,7 +120,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub EncodeTextB()
+    Private Sub EncodeThirdKey()
         Try
             GetLabel01.Text = _caesarEngine.codificar(GetLabel01.Text.Trim, CInt(CipherTextBox.Text.Trim))
         Catch ex As Exception
@@ -154,26 +154,23 @@ Partial Public Class Form1
     End Sub
 
     Private Sub EncryptWithAes()
-        Dim kseize As Object
-        Dim Key As AesCipher
+        Dim cipher As AesCipher
         Try
-            kseize = AesCipher.KeySize.AES256
-
-            Key = New AesCipher(kseize, GetLabel01.Text)
+            cipher = New AesCipher(AesCipher.KeySize.AES256, GetLabel01.Text)
 
             If PlainTextBox.Text = vbNullString Then
                 MsgBox(ResourceStrings.GetString(857912659), MsgBoxStyle.Information, ResourceStrings.GetString(857912635))
             Else
                 ' Encoding runs before AES, so FinishDecryption must undo it after AES decryption.
-                ComputeTextStatistics()
+                CompressText()
 
-                PlainTextBox.Text = Key.Encrypt(PlainTextBox.Text)
+                PlainTextBox.Text = cipher.Encrypt(PlainTextBox.Text)
 
                 ' DecryptWithAes runs these stages in exact reverse order. Any stage added or
                 ' moved here has to be mirrored there.
                 ChainEncryptOutput()
                 XorEncryptOutput()
-                EncriptarToolStripMenuItem_Hex()
+                TransformOutput()
             End If
         Catch fe As Exception
 
@@ -214,23 +211,20 @@ Partial Public Class Form1
     End Sub
 
     Private Sub DecryptWithAes()
-        Dim kseize As Object
-        Dim Key As AesCipher
+        Dim cipher As AesCipher
         Dim textoCifrado As String = PlainTextBox.Text
         Try
-            kseize = AesCipher.KeySize.AES256
-
-            Key = New AesCipher(kseize, GetLabel01.Text)
+            cipher = New AesCipher(AesCipher.KeySize.AES256, GetLabel01.Text)
 
             If PlainTextBox.Text = vbNullString Then
                 MsgBox(ResourceStrings.GetString(857912020), MsgBoxStyle.Critical, ResourceStrings.GetString(857908935))
             Else
                 ' Reverse of EncryptWithAes: transform, XOR, chain, AES, then decoding.
-                EncriptarToolStripMenuItem_Hex()
+                TransformOutput()
                 XorDecryptOutput()
                 ChainDecryptOutput()
 
-                PlainTextBox.Text = Key.Decrypt(PlainTextBox.Text)
+                PlainTextBox.Text = cipher.Decrypt(PlainTextBox.Text)
 
                 FinishDecryption()
                 ' Clearing the pad makes XorEncryptOutput generate a new one on the next
@@ -246,44 +240,40 @@ Partial Public Class Form1
     End Sub
 
     Private Sub EncryptText()
-        Dim caso As String = GetLabel01.Text
-
-        PlainTextBox.Text = Encrypted(caso, PlainTextBox.Text)
+        PlainTextBox.Text = Encrypted(GetLabel01.Text, PlainTextBox.Text)
 
     End Sub
 
     Private Sub DecryptText()
-        Dim caso As String = GetLabel01.Text
-
-        PlainTextBox.Text = Decrypted(caso, PlainTextBox.Text)
+        PlainTextBox.Text = Decrypted(GetLabel01.Text, PlainTextBox.Text)
 
     End Sub
 
-    Private Sub ComputeTextStatistics()
+    Private Sub CompressText()
         ' Encoding.GetEncoding throws ArgumentException for an unknown name in GetComboBox.
-        Dim LX As TextExtractor = New TextExtractor(Encoding.GetEncoding(GetComboBox.Text.ToLower()))
+        Dim extractor As TextExtractor = New TextExtractor(Encoding.GetEncoding(GetComboBox.Text.ToLower()))
 
         If GetCheckBox01.Checked Then
-            LX.SetExtra(GetTextBox01.Text)
+            extractor.SetExtra(GetTextBox01.Text)
         End If
 
         If GetCheckBox02.Checked Then
-            LX.SetPrefix(GetTextBox06.Text)
-            LX.SetSuffix(SetTextBox03.Text)
+            extractor.SetPrefix(GetTextBox06.Text)
+            extractor.SetSuffix(SetTextBox03.Text)
         End If
 
-        LX.PlainText(PlainTextBox.Text)
+        extractor.PlainText(PlainTextBox.Text)
 
 
-        PlainTextBox.Text = LX.EncodedText()
-        GetTextBox05.Text = LX.InputLength().ToString
-        SetTextBox04.Text = LX.OutputLength().ToString
-        GetTextBox02.Text = LX.Ratio().ToString
+        PlainTextBox.Text = extractor.EncodedText()
+        GetTextBox05.Text = extractor.InputLength().ToString
+        SetTextBox04.Text = extractor.OutputLength().ToString
+        GetTextBox02.Text = extractor.Ratio().ToString
         ' The bar shows only for ratios in (0, 1]. A ratio of 0.42 gives a value of 42.
-        If LX.Ratio() <= 1 And LX.Ratio() > 0 Then
+        If extractor.Ratio() <= 1 And extractor.Ratio() > 0 Then
             GetProgressBar.Visible = True
             GetProgressBar.Maximum = 100
-            GetProgressBar.Value = Int(LX.Ratio() * 100)
+            GetProgressBar.Value = Int(extractor.Ratio() * 100)
         Else
             GetProgressBar.Visible = False
         End If
@@ -331,21 +321,21 @@ Partial Public Class Form1
     End Sub
 
     Private Sub FinishDecryption()
-        Dim LX As TextExtractor = New TextExtractor(Encoding.GetEncoding(GetComboBox.Text.ToLower()))
+        Dim extractor As TextExtractor = New TextExtractor(Encoding.GetEncoding(GetComboBox.Text.ToLower()))
 
         If GetCheckBox01.Checked Then
-            LX.SetExtra(GetTextBox01.Text)
+            extractor.SetExtra(GetTextBox01.Text)
         End If
 
         If GetCheckBox02.Checked Then
-            LX.SetPrefix(GetTextBox06.Text)
-            LX.SetSuffix(SetTextBox03.Text)
+            extractor.SetPrefix(GetTextBox06.Text)
+            extractor.SetSuffix(SetTextBox03.Text)
         End If
 
-        LX.EncodedText(PlainTextBox.Text)
+        extractor.EncodedText(PlainTextBox.Text)
 
-        PlainTextBox.Text = LX.PlainText()
-        GetTextBox05.Text = LX.InputLength().ToString
+        PlainTextBox.Text = extractor.PlainText()
+        GetTextBox05.Text = extractor.InputLength().ToString
         GetProgressBar.Value = 0
 
     End Sub
@@ -360,7 +350,7 @@ Partial Public Class Form1
             Close()
         Else
             DecryptWithAes()
-            ' Encrypt is re-enabled only after a decryption, since OnFormLoad disables it.
+            ' Encrypt is re-enabled only after a decryption, since OnDeriveKeysClick disables it.
             PreviewLabel.Enabled = True
             DecryptLabel.Enabled = True
         End If
@@ -426,11 +416,11 @@ Partial Public Class Form1
 
         ApplyFonts()
 
-        GenerateAndDisplay()
+        GenerateFirstKey()
 
-        GenerateIntoTextBox()
+        GenerateSecondKey()
 
-        GenerateIntoLabel()
+        GenerateThirdKey()
 
         ShowTrialDays()
 
@@ -442,7 +432,7 @@ Partial Public Class Form1
         GetLabel10.Text = My.Settings.trial
     End Sub
 
-    Private Sub PasteIntoKey(sender As Object, e As MouseEventArgs) Handles ResultLabel.MouseClick
+    Private Sub PasteIntoFirstKey(sender As Object, e As MouseEventArgs) Handles ResultLabel.MouseClick
         ResultLabel.Text = Clipboard.GetText()
         MsgBox(ResourceStrings.GetString(857912676))
     End Sub
@@ -535,7 +525,7 @@ Partial Public Class Form1
         Return pad
     End Function
     Private Sub XorEncryptOutput()
-        Dim calculoxor As String = Convert2String(PlainTextBox.Text)
+        Dim calculoxor As String = TextToBinary(PlainTextBox.Text)
 
         If KeyTextBox.TextLength < calculoxor.Length Then
             ' Ten pad symbols per character, matching the ten-character groups BinaryToText reads.

@@ -67,7 +67,7 @@ Partial Public Class Form1
         End Using
     End Function
 
-    Private Function GenerateIntoTextBox() As Object
+    Private Function GenerateSecondKey() As Object
 
         Dim MyChar As String = ""
         Dim Final As String = ""
@@ -111,7 +111,7 @@ Partial Public Class Form1
     ''' This omits the symbol set, so the key written to GetLabel01 holds only letters and
     ''' digits.
     ''' </summary>
-    Private Function GenerateIntoLabel() As Object
+    Private Function GenerateThirdKey() As Object
         Dim MyChar As String = ""
         Dim Final As String = ""
 
@@ -140,7 +140,7 @@ Partial Public Class Form1
 
     End Function
 
-    Private Sub GenerateAndDisplay()
+    Private Sub GenerateFirstKey()
 
         Dim MyChar As String = ""
         Dim Final As String = ""
@@ -175,14 +175,14 @@ Partial Public Class Form1
     ''' Each call draws on its own, so the three outputs differ even with the same settings.
     ''' </summary>
     Private Sub OnGenerateClick(sender As Object, e As MouseEventArgs) Handles InputLabel.MouseClick
-        GenerateAndDisplay()
-        GenerateIntoTextBox()
-        GenerateIntoLabel()
+        GenerateFirstKey()
+        GenerateSecondKey()
+        GenerateThirdKey()
         PreviewLabel.Enabled = True
     End Sub
 
 
-    Private Sub EncryptAllRounds()
+    Private Sub DeriveFirstKey()
         Try
             Dim i As Integer = 1
             Do While i <= 3
@@ -191,7 +191,7 @@ Partial Public Class Form1
                 ResultLabel.Text = _keyManager.Encrypt(ResultLabel.Text, GetLabel01.Text, Integer.Parse(CipherModeSelector.Text))
                 i = i + 1
             Loop
-            EncodeKeyField()
+            EncodeFirstKey()
         Catch ex As Exception
             MsgBox(ResourceStrings.uc(857912746), MsgBoxStyle.Information, ResourceStrings.uc(857908935))
         End Try

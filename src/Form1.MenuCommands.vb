@@ -12,14 +12,14 @@ Partial Public Class Form1
     ''' digits, so every group starts with at least three zeros: 'A' (65) gives "0001000001".
     ''' Encoding.ASCII turns characters outside ASCII into '?' (63).
     ''' </summary>
-    Private Function Convert2String(ByVal str As String) As String
+    Private Function TextToBinary(ByVal str As String) As String
         Dim sb As New StringBuilder
         Dim tbt() As Byte = System.Text.Encoding.ASCII.GetBytes(str)
         For i As Integer = 0 To tbt.Length - 1
             Dim b As Byte = tbt(i)
             sb.Append(Convert.ToString(b, 2).PadLeft(10, "0"c))
         Next
-        Convert2String = sb.ToString
+        TextToBinary = sb.ToString
     End Function
 
     ''' <summary>
@@ -399,7 +399,7 @@ Partial Public Class Form1
     ''' so Button9_Click runs this same routine to undo Button7_Click. Dropped characters cannot be
     ''' restored.
     ''' </summary>
-    Private Sub EncriptarToolStripMenuItem_Hex()
+    Private Sub TransformOutput()
         Dim chars As String = PlainTextBox.Text
         Dim x(chars.Length - 1)() As Char
 
@@ -479,8 +479,7 @@ Partial Public Class Form1
 
         'Encriptar
         Try
-            Dim bits As AesCipher.KeySize = CType(AesCipher.KeySize.AES256, AesCipher.KeySize)
-            Dim acv2 As New AesCipher(bits, GetLabel01.Text)
+            Dim cipher As New AesCipher(AesCipher.KeySize.AES256, GetLabel01.Text)
             ' In Visual Basic, = against Nothing is also true for "", so an empty box takes this
             ' branch.
             If PlainTextBox.Text = Nothing Then
@@ -489,11 +488,11 @@ Partial Public Class Form1
 
             Else
 
-                ComputeTextStatistics()
+                CompressText()
 
                 For i As Integer = 1 To 3
 
-                    PlainTextBox.Text = acv2.Encrypt(PlainTextBox.Text)
+                    PlainTextBox.Text = cipher.Encrypt(PlainTextBox.Text)
 
                 Next
 
@@ -508,7 +507,7 @@ Partial Public Class Form1
 
                 For i As Integer = 1 To 2
 
-                    PlainTextBox.Text = acv2.Encrypt(PlainTextBox.Text)
+                    PlainTextBox.Text = cipher.Encrypt(PlainTextBox.Text)
                 Next
 
             End If
@@ -531,8 +530,7 @@ Partial Public Class Form1
 
         Try
 
-            Dim bits As AesCipher.KeySize = CType(AesCipher.KeySize.AES256, AesCipher.KeySize)
-            Dim acv2 As New AesCipher(bits, GetLabel01.Text)
+            Dim cipher As New AesCipher(AesCipher.KeySize.AES256, GetLabel01.Text)
             If PlainTextBox.Text = Nothing Then
 
                 MsgBox(ResourceStrings.uc(857912020), MsgBoxStyle.Critical, ResourceStrings.uc(857908935))
@@ -541,7 +539,7 @@ Partial Public Class Form1
 
 
                 For i As Integer = 1 To 2
-                    PlainTextBox.Text = acv2.Decrypt(PlainTextBox.Text)
+                    PlainTextBox.Text = cipher.Decrypt(PlainTextBox.Text)
                 Next
 
                 DecryptText()
@@ -554,7 +552,7 @@ Partial Public Class Form1
 
                 For i As Integer = 1 To 3
 
-                    PlainTextBox.Text = acv2.Decrypt(PlainTextBox.Text)
+                    PlainTextBox.Text = cipher.Decrypt(PlainTextBox.Text)
 
                 Next
                 FinishDecryption()
@@ -599,21 +597,20 @@ Partial Public Class Form1
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles GetMenuItem07.Click
 
         Try
-            Dim bits As AesCipher.KeySize = CType(AesCipher.KeySize.AES256, AesCipher.KeySize)
-            Dim acv2 As New AesCipher(bits, GetLabel01.Text)
+            Dim cipher As New AesCipher(AesCipher.KeySize.AES256, GetLabel01.Text)
             If PlainTextBox.Text = Nothing Then
 
                 MsgBox(ResourceStrings.uc(857912659), MsgBoxStyle.Information, ResourceStrings.uc(857912635))
 
             Else
 
-                ComputeTextStatistics()
+                CompressText()
 
-                PlainTextBox.Text = acv2.Encrypt(PlainTextBox.Text)
+                PlainTextBox.Text = cipher.Encrypt(PlainTextBox.Text)
 
                 ChainEncryptOutput()
 
-                EncriptarToolStripMenuItem_Hex()
+                TransformOutput()
 
             End If
 
@@ -631,17 +628,16 @@ Partial Public Class Form1
 
         Try
 
-            Dim bits As AesCipher.KeySize = CType(AesCipher.KeySize.AES256, AesCipher.KeySize)
-            Dim acv2 As New AesCipher(bits, GetLabel01.Text)
+            Dim cipher As New AesCipher(AesCipher.KeySize.AES256, GetLabel01.Text)
             If PlainTextBox.Text = Nothing Then
 
                 MsgBox(ResourceStrings.uc(857912020), MsgBoxStyle.Critical, ResourceStrings.uc(857908935))
 
             Else
 
-                EncriptarToolStripMenuItem_Hex()
+                TransformOutput()
                 ChainDecryptOutput()
-                PlainTextBox.Text = acv2.Decrypt(PlainTextBox.Text)
+                PlainTextBox.Text = cipher.Decrypt(PlainTextBox.Text)
                 FinishDecryption()
                 KeyTextBox.Clear()
 

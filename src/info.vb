@@ -18,10 +18,6 @@ Public NotInheritable Class EmptyHost
     Public Function Encrypt(ByVal text As String, ByVal key As String, ByVal bits As Integer) As String
         Return _cipher.EncryptString(text, key, bits)
     End Function
-
-    Public Function ShiftEncode(ByVal text As String, ByVal key As String, ByVal bits As Integer) As String
-        Return _cipher.EncryptString(text, key, bits)
-    End Function
 End Class
 
 Partial Public NotInheritable Class TextExtractor
