@@ -23,13 +23,13 @@ Partial Public Class Form1
         Me.SaveDialog = New System.Windows.Forms.SaveFileDialog()
         Me.OpenDialog = New System.Windows.Forms.OpenFileDialog()
         Me.ExportDialog = New System.Windows.Forms.SaveFileDialog()
-        Me.ClipboardTimer = New System.Windows.Forms.Timer(Me._components)
+        Me.ClockFontTimer = New System.Windows.Forms.Timer(Me._components)
         Me.SetBackgroundWorker = New System.ComponentModel.BackgroundWorker()
-        Me.SetTimer = New System.Windows.Forms.Timer(Me._components)
-        Me.RunButton = New SkinControl()
+        Me.KeyFontTimer = New System.Windows.Forms.Timer(Me._components)
+        Me.WindowSkin = New SkinControl()
         Me.GetLabel18 = New System.Windows.Forms.Label()
         Me.GetLabel17 = New System.Windows.Forms.Label()
-        Me.GetLabel16 = New System.Windows.Forms.Label()
+        Me.TextLengthLabel = New System.Windows.Forms.Label()
         Me.GetLabel15 = New System.Windows.Forms.Label()
         Me.GetLabel13 = New System.Windows.Forms.Label()
         Me.GetLabel10 = New System.Windows.Forms.Label()
@@ -38,39 +38,39 @@ Partial Public Class Form1
         Me.SeparatorLabel = New System.Windows.Forms.Label()
         Me.SetGroupBox = New System.Windows.Forms.GroupBox()
         Me.GetLabel02 = New System.Windows.Forms.Label()
-        Me.GetCheckBox01 = New System.Windows.Forms.CheckBox()
-        Me.GetProgressBar = New System.Windows.Forms.ProgressBar()
+        Me.useEncryptionCheck = New System.Windows.Forms.CheckBox()
+        Me.compressionProgressBar = New System.Windows.Forms.ProgressBar()
         Me.GetLabel03 = New System.Windows.Forms.Label()
         Me.GetLabel04 = New System.Windows.Forms.Label()
-        Me.GetTextBox01 = New System.Windows.Forms.TextBox()
-        Me.GetTextBox02 = New System.Windows.Forms.TextBox()
+        Me.passphraseBox = New System.Windows.Forms.TextBox()
+        Me.compressionRatioBox = New System.Windows.Forms.TextBox()
         Me.GetLabel05 = New System.Windows.Forms.Label()
         Me.GetLabel06 = New System.Windows.Forms.Label()
-        Me.SetTextBox03 = New System.Windows.Forms.TextBox()
-        Me.SetTextBox04 = New System.Windows.Forms.TextBox()
+        Me.suffixBox = New System.Windows.Forms.TextBox()
+        Me.compressedSizeBox = New System.Windows.Forms.TextBox()
         Me.GetLabel07 = New System.Windows.Forms.Label()
-        Me.GetCheckBox02 = New System.Windows.Forms.CheckBox()
-        Me.GetTextBox05 = New System.Windows.Forms.TextBox()
-        Me.GetTextBox06 = New System.Windows.Forms.TextBox()
+        Me.usePrefixSuffixCheck = New System.Windows.Forms.CheckBox()
+        Me.uncompressedSizeBox = New System.Windows.Forms.TextBox()
+        Me.prefixBox = New System.Windows.Forms.TextBox()
         Me.GetLabel08 = New System.Windows.Forms.Label()
-        Me.GetComboBox = New System.Windows.Forms.ComboBox()
+        Me.encodingComboBox = New System.Windows.Forms.ComboBox()
         Me.OptionLabel = New System.Windows.Forms.Label()
         Me.SettingsGroup = New System.Windows.Forms.GroupBox()
-        Me.CipherTextBox = New System.Windows.Forms.TextBox()
-        Me.KeyInputBox = New System.Windows.Forms.TextBox()
-        Me.ThresholdInput = New System.Windows.Forms.NumericUpDown()
-        Me.CipherModeSelector = New System.Windows.Forms.DomainUpDown()
-        Me.ShowKeyCheckBox = New System.Windows.Forms.CheckBox()
-        Me.ShowIvCheckBox = New System.Windows.Forms.CheckBox()
-        Me.UseBase64CheckBox = New System.Windows.Forms.CheckBox()
+        Me.KeyShiftTextBox = New System.Windows.Forms.TextBox()
+        Me.TextShiftTextBox = New System.Windows.Forms.TextBox()
+        Me.KeyLengthInput = New System.Windows.Forms.NumericUpDown()
+        Me.CipherSizeSelector = New System.Windows.Forms.DomainUpDown()
+        Me.SmallLettersCheckBox = New System.Windows.Forms.CheckBox()
+        Me.CapitalLettersCheckBox = New System.Windows.Forms.CheckBox()
+        Me.DigitsCheckBox = New System.Windows.Forms.CheckBox()
         Me.UpperCaseCheckBox = New System.Windows.Forms.CheckBox()
-        Me.AutoPadCheckBox = New System.Windows.Forms.CheckBox()
+        Me.SymbolsCheckBox = New System.Windows.Forms.CheckBox()
         Me.KeySizeInput = New System.Windows.Forms.NumericUpDown()
-        Me.GetLabel01 = New System.Windows.Forms.Label()
-        Me.KeyTextBox = New System.Windows.Forms.TextBox()
-        Me.SaltLabel = New System.Windows.Forms.Label()
+        Me.ThirdKeyLabel = New System.Windows.Forms.Label()
+        Me.PadTextBox = New System.Windows.Forms.TextBox()
+        Me.SecondLabel = New System.Windows.Forms.Label()
         Me.NonceLabel = New System.Windows.Forms.Label()
-        Me.TagLabel = New System.Windows.Forms.Label()
+        Me.MinuteLabel = New System.Windows.Forms.Label()
         Me.CounterLabel = New System.Windows.Forms.Label()
         Me.FooterLabel = New System.Windows.Forms.Label()
         Me.ValidationLabel = New System.Windows.Forms.Label()
@@ -79,41 +79,41 @@ Partial Public Class Form1
         Me.PlainTextBox = New System.Windows.Forms.RichTextBox()
         Me.ExportOptions = New ContextMenuControl()
         Me.FileMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AboutMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OpenMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetMenuItem02 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetMenuItem03 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HelpMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.saveEncryptedTextMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SavePadMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OpenKeysAndTextMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SetMenuItem01 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetMenuItem09 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveAndExportMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FileWindowMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GetMenuItem04 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetMenuItem05 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.paranoidModeMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SetMenuItem06 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetMenuItem07 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SetMenuItem08 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SettingsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MappedEncryptMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MappedDecryptMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RestoreMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EditMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PasteMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CopyMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.InputLabel = New System.Windows.Forms.Label()
-        Me.OutputLabel = New System.Windows.Forms.Label()
-        Me.ClearLabel = New System.Windows.Forms.Label()
+        Me.GenerateKeysLabel = New System.Windows.Forms.Label()
+        Me.HourLabel = New System.Windows.Forms.Label()
         Me.DecryptLabel = New System.Windows.Forms.Label()
-        Me.ActionLabel = New System.Windows.Forms.Label()
+        Me.EncryptLabel = New System.Windows.Forms.Label()
+        Me.ClearLabel = New System.Windows.Forms.Label()
         Me.IvLabel = New System.Windows.Forms.Label()
         Me.KeyLabel = New System.Windows.Forms.Label()
         Me.HintLabel = New System.Windows.Forms.Label()
-        Me.PreviewLabel = New System.Windows.Forms.Label()
-        Me.ResultLabel = New System.Windows.Forms.Label()
-        Me.ClipboardLabel = New System.Windows.Forms.Label()
+        Me.DeriveKeysLabel = New System.Windows.Forms.Label()
+        Me.FirstKeyLabel = New System.Windows.Forms.Label()
+        Me.SecondKeyLabel = New System.Windows.Forms.Label()
         Me.StatusLabel = New System.Windows.Forms.Label()
-        Me.GetMenuItem10 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GetMenuItem11 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RunButton.SuspendLayout()
+        Me.ParanoidEncryptMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ParanoidDecryptMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WindowSkin.SuspendLayout()
         Me.SetGroupBox.SuspendLayout()
         Me.SettingsGroup.SuspendLayout()
-        CType(Me.ThresholdInput, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.KeyLengthInput, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.KeySizeInput, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ExportOptions.SuspendLayout()
         Me.SuspendLayout()
@@ -143,55 +143,55 @@ Partial Public Class Form1
         Me.ExportDialog.RestoreDirectory = True
         Me.ExportDialog.Title = ResourceStrings.GetString(857908806)
         '
-        'RunButton
+        'WindowSkin
         '
-        Me.RunButton.BackColor = System.Drawing.Color.DimGray
-        Me.RunButton.SetStartColor(System.Drawing.Color.FromArgb(0, 0, 0))
-        Me.RunButton.SetEndColor(System.Drawing.Color.FromArgb(200, 200, 200))
-        Me.RunButton.Controls.Add(Me.GetLabel18)
-        Me.RunButton.Controls.Add(Me.GetLabel17)
-        Me.RunButton.Controls.Add(Me.GetLabel16)
-        Me.RunButton.Controls.Add(Me.GetLabel15)
-        Me.RunButton.Controls.Add(Me.GetLabel13)
-        Me.RunButton.Controls.Add(Me.GetLabel10)
-        Me.RunButton.Controls.Add(Me.GetLabel14)
-        Me.RunButton.Controls.Add(Me.GetLabel11)
-        Me.RunButton.Controls.Add(Me.SeparatorLabel)
-        Me.RunButton.Controls.Add(Me.SetGroupBox)
-        Me.RunButton.Controls.Add(Me.GetLabel01)
-        Me.RunButton.Controls.Add(Me.KeyTextBox)
-        Me.RunButton.Controls.Add(Me.SaltLabel)
-        Me.RunButton.Controls.Add(Me.NonceLabel)
-        Me.RunButton.Controls.Add(Me.TagLabel)
-        Me.RunButton.Controls.Add(Me.CounterLabel)
-        Me.RunButton.Controls.Add(Me.FooterLabel)
-        Me.RunButton.Controls.Add(Me.ValidationLabel)
-        Me.RunButton.Controls.Add(Me.TitleLabel)
-        Me.RunButton.Controls.Add(Me.VersionLabel)
-        Me.RunButton.Controls.Add(Me.PlainTextBox)
-        Me.RunButton.Controls.Add(Me.InputLabel)
-        Me.RunButton.Controls.Add(Me.OutputLabel)
-        Me.RunButton.Controls.Add(Me.ClearLabel)
-        Me.RunButton.Controls.Add(Me.DecryptLabel)
-        Me.RunButton.Controls.Add(Me.ActionLabel)
-        Me.RunButton.Controls.Add(Me.IvLabel)
-        Me.RunButton.Controls.Add(Me.KeyLabel)
-        Me.RunButton.Controls.Add(Me.HintLabel)
-        Me.RunButton.Controls.Add(Me.PreviewLabel)
-        Me.RunButton.Controls.Add(Me.ResultLabel)
-        Me.RunButton.Controls.Add(Me.ClipboardLabel)
-        Me.RunButton.Controls.Add(Me.StatusLabel)
-        Me.RunButton.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.RunButton.SetBorderColor(System.Drawing.Color.MediumSpringGreen)
-        Me.RunButton.Font = New System.Drawing.Font(ResourceStrings.GetString(857908893), 12.0!)
-        Me.RunButton.SetShadowColor(System.Drawing.Color.FromArgb(0, 0, 0))
-        Me.RunButton.SetShadow(False)
-        Me.RunButton.SetGradient(False)
-        Me.RunButton.Location = New System.Drawing.Point(0, 0)
-        Me.RunButton.SetTitleColor(System.Drawing.Color.MediumSpringGreen)
-        Me.RunButton.Name = ResourceStrings.GetString(857908791)
-        Me.RunButton.Size = New System.Drawing.Size(914, 602)
-        Me.RunButton.TabIndex = 0
+        Me.WindowSkin.BackColor = System.Drawing.Color.DimGray
+        Me.WindowSkin.SetStartColor(System.Drawing.Color.FromArgb(0, 0, 0))
+        Me.WindowSkin.SetEndColor(System.Drawing.Color.FromArgb(200, 200, 200))
+        Me.WindowSkin.Controls.Add(Me.GetLabel18)
+        Me.WindowSkin.Controls.Add(Me.GetLabel17)
+        Me.WindowSkin.Controls.Add(Me.TextLengthLabel)
+        Me.WindowSkin.Controls.Add(Me.GetLabel15)
+        Me.WindowSkin.Controls.Add(Me.GetLabel13)
+        Me.WindowSkin.Controls.Add(Me.GetLabel10)
+        Me.WindowSkin.Controls.Add(Me.GetLabel14)
+        Me.WindowSkin.Controls.Add(Me.GetLabel11)
+        Me.WindowSkin.Controls.Add(Me.SeparatorLabel)
+        Me.WindowSkin.Controls.Add(Me.SetGroupBox)
+        Me.WindowSkin.Controls.Add(Me.ThirdKeyLabel)
+        Me.WindowSkin.Controls.Add(Me.PadTextBox)
+        Me.WindowSkin.Controls.Add(Me.SecondLabel)
+        Me.WindowSkin.Controls.Add(Me.NonceLabel)
+        Me.WindowSkin.Controls.Add(Me.MinuteLabel)
+        Me.WindowSkin.Controls.Add(Me.CounterLabel)
+        Me.WindowSkin.Controls.Add(Me.FooterLabel)
+        Me.WindowSkin.Controls.Add(Me.ValidationLabel)
+        Me.WindowSkin.Controls.Add(Me.TitleLabel)
+        Me.WindowSkin.Controls.Add(Me.VersionLabel)
+        Me.WindowSkin.Controls.Add(Me.PlainTextBox)
+        Me.WindowSkin.Controls.Add(Me.GenerateKeysLabel)
+        Me.WindowSkin.Controls.Add(Me.HourLabel)
+        Me.WindowSkin.Controls.Add(Me.DecryptLabel)
+        Me.WindowSkin.Controls.Add(Me.EncryptLabel)
+        Me.WindowSkin.Controls.Add(Me.ClearLabel)
+        Me.WindowSkin.Controls.Add(Me.IvLabel)
+        Me.WindowSkin.Controls.Add(Me.KeyLabel)
+        Me.WindowSkin.Controls.Add(Me.HintLabel)
+        Me.WindowSkin.Controls.Add(Me.DeriveKeysLabel)
+        Me.WindowSkin.Controls.Add(Me.FirstKeyLabel)
+        Me.WindowSkin.Controls.Add(Me.SecondKeyLabel)
+        Me.WindowSkin.Controls.Add(Me.StatusLabel)
+        Me.WindowSkin.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.WindowSkin.SetBorderColor(System.Drawing.Color.MediumSpringGreen)
+        Me.WindowSkin.Font = New System.Drawing.Font(ResourceStrings.GetString(857908893), 12.0!)
+        Me.WindowSkin.SetShadowColor(System.Drawing.Color.FromArgb(0, 0, 0))
+        Me.WindowSkin.SetShadow(False)
+        Me.WindowSkin.SetGradient(False)
+        Me.WindowSkin.Location = New System.Drawing.Point(0, 0)
+        Me.WindowSkin.SetTitleColor(System.Drawing.Color.MediumSpringGreen)
+        Me.WindowSkin.Name = ResourceStrings.GetString(857908791)
+        Me.WindowSkin.Size = New System.Drawing.Size(914, 602)
+        Me.WindowSkin.TabIndex = 0
         '
         'GetLabel18
         '
@@ -218,19 +218,19 @@ Partial Public Class Form1
         Me.GetLabel17.TabIndex = 127
         Me.GetLabel17.Text = ResourceStrings.GetString(857909245)
         '
-        'GetLabel16
+        'TextLengthLabel
         '
-        Me.GetLabel16.AutoSize = True
-        Me.GetLabel16.BackColor = System.Drawing.Color.Black
-        Me.GetLabel16.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GetLabel16.Font = New System.Drawing.Font(ResourceStrings.GetString(857908775), 26.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetLabel16.ForeColor = System.Drawing.Color.MediumSpringGreen
-        Me.GetLabel16.Location = New System.Drawing.Point(993, 427)
-        Me.GetLabel16.Name = ResourceStrings.GetString(857909216)
-        Me.GetLabel16.Size = New System.Drawing.Size(169, 44)
-        Me.GetLabel16.TabIndex = 126
-        Me.GetLabel16.Text = ResourceStrings.GetString(857909202)
-        Me.GetLabel16.UseCompatibleTextRendering = True
+        Me.TextLengthLabel.AutoSize = True
+        Me.TextLengthLabel.BackColor = System.Drawing.Color.Black
+        Me.TextLengthLabel.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.TextLengthLabel.Font = New System.Drawing.Font(ResourceStrings.GetString(857908775), 26.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextLengthLabel.ForeColor = System.Drawing.Color.MediumSpringGreen
+        Me.TextLengthLabel.Location = New System.Drawing.Point(993, 427)
+        Me.TextLengthLabel.Name = ResourceStrings.GetString(857909216)
+        Me.TextLengthLabel.Size = New System.Drawing.Size(169, 44)
+        Me.TextLengthLabel.TabIndex = 126
+        Me.TextLengthLabel.Text = ResourceStrings.GetString(857909202)
+        Me.TextLengthLabel.UseCompatibleTextRendering = True
         '
         'GetLabel15
         '
@@ -309,22 +309,22 @@ Partial Public Class Form1
         'SetGroupBox
         '
         Me.SetGroupBox.Controls.Add(Me.GetLabel02)
-        Me.SetGroupBox.Controls.Add(Me.GetCheckBox01)
-        Me.SetGroupBox.Controls.Add(Me.GetProgressBar)
+        Me.SetGroupBox.Controls.Add(Me.useEncryptionCheck)
+        Me.SetGroupBox.Controls.Add(Me.compressionProgressBar)
         Me.SetGroupBox.Controls.Add(Me.GetLabel03)
         Me.SetGroupBox.Controls.Add(Me.GetLabel04)
-        Me.SetGroupBox.Controls.Add(Me.GetTextBox01)
-        Me.SetGroupBox.Controls.Add(Me.GetTextBox02)
+        Me.SetGroupBox.Controls.Add(Me.passphraseBox)
+        Me.SetGroupBox.Controls.Add(Me.compressionRatioBox)
         Me.SetGroupBox.Controls.Add(Me.GetLabel05)
         Me.SetGroupBox.Controls.Add(Me.GetLabel06)
-        Me.SetGroupBox.Controls.Add(Me.SetTextBox03)
-        Me.SetGroupBox.Controls.Add(Me.SetTextBox04)
+        Me.SetGroupBox.Controls.Add(Me.suffixBox)
+        Me.SetGroupBox.Controls.Add(Me.compressedSizeBox)
         Me.SetGroupBox.Controls.Add(Me.GetLabel07)
-        Me.SetGroupBox.Controls.Add(Me.GetCheckBox02)
-        Me.SetGroupBox.Controls.Add(Me.GetTextBox05)
-        Me.SetGroupBox.Controls.Add(Me.GetTextBox06)
+        Me.SetGroupBox.Controls.Add(Me.usePrefixSuffixCheck)
+        Me.SetGroupBox.Controls.Add(Me.uncompressedSizeBox)
+        Me.SetGroupBox.Controls.Add(Me.prefixBox)
         Me.SetGroupBox.Controls.Add(Me.GetLabel08)
-        Me.SetGroupBox.Controls.Add(Me.GetComboBox)
+        Me.SetGroupBox.Controls.Add(Me.encodingComboBox)
         Me.SetGroupBox.Controls.Add(Me.OptionLabel)
         Me.SetGroupBox.Controls.Add(Me.SettingsGroup)
         Me.SetGroupBox.FlatStyle = System.Windows.Forms.FlatStyle.Flat
@@ -345,26 +345,26 @@ Partial Public Class Form1
         Me.GetLabel02.TabIndex = 23
         Me.GetLabel02.Text = ResourceStrings.GetString(857909037)
         '
-        'GetCheckBox01
+        'useEncryptionCheck
         '
-        Me.GetCheckBox01.AutoSize = True
-        Me.GetCheckBox01.Location = New System.Drawing.Point(152, 14)
-        Me.GetCheckBox01.Name = ResourceStrings.GetString(857909019)
-        Me.GetCheckBox01.Size = New System.Drawing.Size(320, 25)
-        Me.GetCheckBox01.TabIndex = 21
-        Me.GetCheckBox01.Text = ResourceStrings.GetString(857908464)
-        Me.GetCheckBox01.UseVisualStyleBackColor = True
+        Me.useEncryptionCheck.AutoSize = True
+        Me.useEncryptionCheck.Location = New System.Drawing.Point(152, 14)
+        Me.useEncryptionCheck.Name = ResourceStrings.GetString(857909019)
+        Me.useEncryptionCheck.Size = New System.Drawing.Size(320, 25)
+        Me.useEncryptionCheck.TabIndex = 21
+        Me.useEncryptionCheck.Text = ResourceStrings.GetString(857908464)
+        Me.useEncryptionCheck.UseVisualStyleBackColor = True
         '
-        'GetProgressBar
+        'compressionProgressBar
         '
-        Me.GetProgressBar.BackColor = System.Drawing.Color.FromArgb(192, 255, 192)
-        Me.GetProgressBar.ForeColor = System.Drawing.Color.FromArgb(255, 255, 192)
-        Me.GetProgressBar.Location = New System.Drawing.Point(112, 103)
-        Me.GetProgressBar.Name = ResourceStrings.GetString(857908419)
-        Me.GetProgressBar.Size = New System.Drawing.Size(74, 23)
-        Me.GetProgressBar.Style = System.Windows.Forms.ProgressBarStyle.Continuous
-        Me.GetProgressBar.TabIndex = 17
-        Me.GetProgressBar.Visible = False
+        Me.compressionProgressBar.BackColor = System.Drawing.Color.FromArgb(192, 255, 192)
+        Me.compressionProgressBar.ForeColor = System.Drawing.Color.FromArgb(255, 255, 192)
+        Me.compressionProgressBar.Location = New System.Drawing.Point(112, 103)
+        Me.compressionProgressBar.Name = ResourceStrings.GetString(857908419)
+        Me.compressionProgressBar.Size = New System.Drawing.Size(74, 23)
+        Me.compressionProgressBar.Style = System.Windows.Forms.ProgressBarStyle.Continuous
+        Me.compressionProgressBar.TabIndex = 17
+        Me.compressionProgressBar.Visible = False
         '
         'GetLabel03
         '
@@ -384,27 +384,27 @@ Partial Public Class Form1
         Me.GetLabel04.TabIndex = 11
         Me.GetLabel04.Text = ResourceStrings.GetString(857908365)
         '
-        'GetTextBox01
+        'passphraseBox
         '
-        Me.GetTextBox01.BackColor = System.Drawing.Color.White
-        Me.GetTextBox01.Enabled = False
-        Me.GetTextBox01.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetTextBox01.Location = New System.Drawing.Point(280, 120)
-        Me.GetTextBox01.MaxLength = 214532767
-        Me.GetTextBox01.Name = ResourceStrings.GetString(857908350)
-        Me.GetTextBox01.Size = New System.Drawing.Size(141, 20)
-        Me.GetTextBox01.TabIndex = 22
+        Me.passphraseBox.BackColor = System.Drawing.Color.White
+        Me.passphraseBox.Enabled = False
+        Me.passphraseBox.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.passphraseBox.Location = New System.Drawing.Point(280, 120)
+        Me.passphraseBox.MaxLength = 214532767
+        Me.passphraseBox.Name = ResourceStrings.GetString(857908350)
+        Me.passphraseBox.Size = New System.Drawing.Size(141, 20)
+        Me.passphraseBox.TabIndex = 22
         '
-        'GetTextBox02
+        'compressionRatioBox
         '
-        Me.GetTextBox02.BackColor = System.Drawing.Color.FromArgb(255, 255, 192)
-        Me.GetTextBox02.Enabled = False
-        Me.GetTextBox02.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetTextBox02.Location = New System.Drawing.Point(29, 129)
-        Me.GetTextBox02.Name = ResourceStrings.GetString(857908331)
-        Me.GetTextBox02.Size = New System.Drawing.Size(51, 20)
-        Me.GetTextBox02.TabIndex = 10
-        Me.GetTextBox02.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.compressionRatioBox.BackColor = System.Drawing.Color.FromArgb(255, 255, 192)
+        Me.compressionRatioBox.Enabled = False
+        Me.compressionRatioBox.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.compressionRatioBox.Location = New System.Drawing.Point(29, 129)
+        Me.compressionRatioBox.Name = ResourceStrings.GetString(857908331)
+        Me.compressionRatioBox.Size = New System.Drawing.Size(51, 20)
+        Me.compressionRatioBox.TabIndex = 10
+        Me.compressionRatioBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'GetLabel05
         '
@@ -424,27 +424,27 @@ Partial Public Class Form1
         Me.GetLabel06.TabIndex = 7
         Me.GetLabel06.Text = ResourceStrings.GetString(857908372)
         '
-        'SetTextBox03
+        'suffixBox
         '
-        Me.SetTextBox03.BackColor = System.Drawing.Color.LightGray
-        Me.SetTextBox03.Enabled = False
-        Me.SetTextBox03.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SetTextBox03.Location = New System.Drawing.Point(223, 71)
-        Me.SetTextBox03.Name = ResourceStrings.GetString(857908247)
-        Me.SetTextBox03.Size = New System.Drawing.Size(141, 20)
-        Me.SetTextBox03.TabIndex = 19
-        Me.SetTextBox03.Text = ResourceStrings.GetString(857908228)
+        Me.suffixBox.BackColor = System.Drawing.Color.LightGray
+        Me.suffixBox.Enabled = False
+        Me.suffixBox.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.suffixBox.Location = New System.Drawing.Point(223, 71)
+        Me.suffixBox.Name = ResourceStrings.GetString(857908247)
+        Me.suffixBox.Size = New System.Drawing.Size(141, 20)
+        Me.suffixBox.TabIndex = 19
+        Me.suffixBox.Text = ResourceStrings.GetString(857908228)
         '
-        'SetTextBox04
+        'compressedSizeBox
         '
-        Me.SetTextBox04.BackColor = System.Drawing.Color.FromArgb(255, 255, 192)
-        Me.SetTextBox04.Enabled = False
-        Me.SetTextBox04.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SetTextBox04.Location = New System.Drawing.Point(92, 129)
-        Me.SetTextBox04.Name = ResourceStrings.GetString(857908720)
-        Me.SetTextBox04.Size = New System.Drawing.Size(100, 20)
-        Me.SetTextBox04.TabIndex = 6
-        Me.SetTextBox04.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.compressedSizeBox.BackColor = System.Drawing.Color.FromArgb(255, 255, 192)
+        Me.compressedSizeBox.Enabled = False
+        Me.compressedSizeBox.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.compressedSizeBox.Location = New System.Drawing.Point(92, 129)
+        Me.compressedSizeBox.Name = ResourceStrings.GetString(857908720)
+        Me.compressedSizeBox.Size = New System.Drawing.Size(100, 20)
+        Me.compressedSizeBox.TabIndex = 6
+        Me.compressedSizeBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'GetLabel07
         '
@@ -455,37 +455,37 @@ Partial Public Class Form1
         Me.GetLabel07.TabIndex = 18
         Me.GetLabel07.Text = ResourceStrings.GetString(857908699)
         '
-        'GetCheckBox02
+        'usePrefixSuffixCheck
         '
-        Me.GetCheckBox02.AutoSize = True
-        Me.GetCheckBox02.Location = New System.Drawing.Point(29, 163)
-        Me.GetCheckBox02.Name = ResourceStrings.GetString(857908685)
-        Me.GetCheckBox02.Size = New System.Drawing.Size(293, 25)
-        Me.GetCheckBox02.TabIndex = 16
-        Me.GetCheckBox02.Text = ResourceStrings.GetString(857908641)
-        Me.GetCheckBox02.UseVisualStyleBackColor = True
+        Me.usePrefixSuffixCheck.AutoSize = True
+        Me.usePrefixSuffixCheck.Location = New System.Drawing.Point(29, 163)
+        Me.usePrefixSuffixCheck.Name = ResourceStrings.GetString(857908685)
+        Me.usePrefixSuffixCheck.Size = New System.Drawing.Size(293, 25)
+        Me.usePrefixSuffixCheck.TabIndex = 16
+        Me.usePrefixSuffixCheck.Text = ResourceStrings.GetString(857908641)
+        Me.usePrefixSuffixCheck.UseVisualStyleBackColor = True
         '
-        'GetTextBox05
+        'uncompressedSizeBox
         '
-        Me.GetTextBox05.BackColor = System.Drawing.Color.FromArgb(192, 255, 192)
-        Me.GetTextBox05.Enabled = False
-        Me.GetTextBox05.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetTextBox05.Location = New System.Drawing.Point(6, 103)
-        Me.GetTextBox05.Name = ResourceStrings.GetString(857908594)
-        Me.GetTextBox05.Size = New System.Drawing.Size(100, 20)
-        Me.GetTextBox05.TabIndex = 8
-        Me.GetTextBox05.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.uncompressedSizeBox.BackColor = System.Drawing.Color.FromArgb(192, 255, 192)
+        Me.uncompressedSizeBox.Enabled = False
+        Me.uncompressedSizeBox.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.uncompressedSizeBox.Location = New System.Drawing.Point(6, 103)
+        Me.uncompressedSizeBox.Name = ResourceStrings.GetString(857908594)
+        Me.uncompressedSizeBox.Size = New System.Drawing.Size(100, 20)
+        Me.uncompressedSizeBox.TabIndex = 8
+        Me.uncompressedSizeBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'GetTextBox06
+        'prefixBox
         '
-        Me.GetTextBox06.BackColor = System.Drawing.Color.LightGray
-        Me.GetTextBox06.Enabled = False
-        Me.GetTextBox06.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetTextBox06.Location = New System.Drawing.Point(223, 45)
-        Me.GetTextBox06.Name = ResourceStrings.GetString(857908566)
-        Me.GetTextBox06.Size = New System.Drawing.Size(141, 20)
-        Me.GetTextBox06.TabIndex = 17
-        Me.GetTextBox06.Text = ResourceStrings.GetString(857908551)
+        Me.prefixBox.BackColor = System.Drawing.Color.LightGray
+        Me.prefixBox.Enabled = False
+        Me.prefixBox.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.prefixBox.Location = New System.Drawing.Point(223, 45)
+        Me.prefixBox.Name = ResourceStrings.GetString(857908566)
+        Me.prefixBox.Size = New System.Drawing.Size(141, 20)
+        Me.prefixBox.TabIndex = 17
+        Me.prefixBox.Text = ResourceStrings.GetString(857908551)
         '
         'GetLabel08
         '
@@ -496,18 +496,18 @@ Partial Public Class Form1
         Me.GetLabel08.TabIndex = 3
         Me.GetLabel08.Text = ResourceStrings.GetString(857908519)
         '
-        'GetComboBox
+        'encodingComboBox
         '
-        Me.GetComboBox.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
-        Me.GetComboBox.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.GetComboBox.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetComboBox.FormattingEnabled = True
-        Me.GetComboBox.Items.AddRange(New Object() {ResourceStrings.GetString(857908501), ResourceStrings.GetString(857908505), ResourceStrings.GetString(857908493), ResourceStrings.GetString(857907953), ResourceStrings.GetString(857907938)})
-        Me.GetComboBox.Location = New System.Drawing.Point(28, 40)
-        Me.GetComboBox.Name = ResourceStrings.GetString(857907927)
-        Me.GetComboBox.Size = New System.Drawing.Size(86, 21)
-        Me.GetComboBox.TabIndex = 14
-        Me.GetComboBox.Text = ResourceStrings.GetString(857908501)
+        Me.encodingComboBox.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
+        Me.encodingComboBox.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.encodingComboBox.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.encodingComboBox.FormattingEnabled = True
+        Me.encodingComboBox.Items.AddRange(New Object() {ResourceStrings.GetString(857908501), ResourceStrings.GetString(857908505), ResourceStrings.GetString(857908493), ResourceStrings.GetString(857907953), ResourceStrings.GetString(857907938)})
+        Me.encodingComboBox.Location = New System.Drawing.Point(28, 40)
+        Me.encodingComboBox.Name = ResourceStrings.GetString(857907927)
+        Me.encodingComboBox.Size = New System.Drawing.Size(86, 21)
+        Me.encodingComboBox.TabIndex = 14
+        Me.encodingComboBox.Text = ResourceStrings.GetString(857908501)
         '
         'OptionLabel
         '
@@ -520,15 +520,15 @@ Partial Public Class Form1
         '
         'SettingsGroup
         '
-        Me.SettingsGroup.Controls.Add(Me.CipherTextBox)
-        Me.SettingsGroup.Controls.Add(Me.KeyInputBox)
-        Me.SettingsGroup.Controls.Add(Me.ThresholdInput)
-        Me.SettingsGroup.Controls.Add(Me.CipherModeSelector)
-        Me.SettingsGroup.Controls.Add(Me.ShowKeyCheckBox)
-        Me.SettingsGroup.Controls.Add(Me.ShowIvCheckBox)
-        Me.SettingsGroup.Controls.Add(Me.UseBase64CheckBox)
+        Me.SettingsGroup.Controls.Add(Me.KeyShiftTextBox)
+        Me.SettingsGroup.Controls.Add(Me.TextShiftTextBox)
+        Me.SettingsGroup.Controls.Add(Me.KeyLengthInput)
+        Me.SettingsGroup.Controls.Add(Me.CipherSizeSelector)
+        Me.SettingsGroup.Controls.Add(Me.SmallLettersCheckBox)
+        Me.SettingsGroup.Controls.Add(Me.CapitalLettersCheckBox)
+        Me.SettingsGroup.Controls.Add(Me.DigitsCheckBox)
         Me.SettingsGroup.Controls.Add(Me.UpperCaseCheckBox)
-        Me.SettingsGroup.Controls.Add(Me.AutoPadCheckBox)
+        Me.SettingsGroup.Controls.Add(Me.SymbolsCheckBox)
         Me.SettingsGroup.Controls.Add(Me.KeySizeInput)
         Me.SettingsGroup.Location = New System.Drawing.Point(198, 108)
         Me.SettingsGroup.Name = ResourceStrings.GetString(857907872)
@@ -538,77 +538,77 @@ Partial Public Class Form1
         Me.SettingsGroup.Text = ResourceStrings.GetString(857907856)
         Me.SettingsGroup.Visible = False
         '
-        'CipherTextBox
+        'KeyShiftTextBox
         '
-        Me.CipherTextBox.Location = New System.Drawing.Point(5, 113)
-        Me.CipherTextBox.Name = ResourceStrings.GetString(857907843)
-        Me.CipherTextBox.Size = New System.Drawing.Size(59, 29)
-        Me.CipherTextBox.TabIndex = 87
-        Me.CipherTextBox.Text = ResourceStrings.GetString(857907829)
-        Me.CipherTextBox.UseSystemPasswordChar = True
-        Me.CipherTextBox.Visible = False
+        Me.KeyShiftTextBox.Location = New System.Drawing.Point(5, 113)
+        Me.KeyShiftTextBox.Name = ResourceStrings.GetString(857907843)
+        Me.KeyShiftTextBox.Size = New System.Drawing.Size(59, 29)
+        Me.KeyShiftTextBox.TabIndex = 87
+        Me.KeyShiftTextBox.Text = ResourceStrings.GetString(857907829)
+        Me.KeyShiftTextBox.UseSystemPasswordChar = True
+        Me.KeyShiftTextBox.Visible = False
         '
-        'KeyInputBox
+        'TextShiftTextBox
         '
-        Me.KeyInputBox.Location = New System.Drawing.Point(33, 43)
-        Me.KeyInputBox.Name = ResourceStrings.GetString(857907834)
-        Me.KeyInputBox.Size = New System.Drawing.Size(59, 29)
-        Me.KeyInputBox.TabIndex = 86
-        Me.KeyInputBox.Text = ResourceStrings.GetString(857907821)
-        Me.KeyInputBox.UseSystemPasswordChar = True
-        Me.KeyInputBox.Visible = False
+        Me.TextShiftTextBox.Location = New System.Drawing.Point(33, 43)
+        Me.TextShiftTextBox.Name = ResourceStrings.GetString(857907834)
+        Me.TextShiftTextBox.Size = New System.Drawing.Size(59, 29)
+        Me.TextShiftTextBox.TabIndex = 86
+        Me.TextShiftTextBox.Text = ResourceStrings.GetString(857907821)
+        Me.TextShiftTextBox.UseSystemPasswordChar = True
+        Me.TextShiftTextBox.Visible = False
         '
-        'ThresholdInput
+        'KeyLengthInput
         '
-        Me.ThresholdInput.Location = New System.Drawing.Point(36, 78)
-        Me.ThresholdInput.Minimum = New Decimal(New Integer() {50, 0, 0, 0})
-        Me.ThresholdInput.Name = ResourceStrings.GetString(857907794)
-        Me.ThresholdInput.Size = New System.Drawing.Size(61, 29)
-        Me.ThresholdInput.TabIndex = 32
-        Me.ThresholdInput.Value = New Decimal(New Integer() {80, 0, 0, 0})
+        Me.KeyLengthInput.Location = New System.Drawing.Point(36, 78)
+        Me.KeyLengthInput.Minimum = New Decimal(New Integer() {50, 0, 0, 0})
+        Me.KeyLengthInput.Name = ResourceStrings.GetString(857907794)
+        Me.KeyLengthInput.Size = New System.Drawing.Size(61, 29)
+        Me.KeyLengthInput.TabIndex = 32
+        Me.KeyLengthInput.Value = New Decimal(New Integer() {80, 0, 0, 0})
         '
-        'CipherModeSelector
+        'CipherSizeSelector
         '
-        Me.CipherModeSelector.Items.Add(ResourceStrings.GetString(857907791))
-        Me.CipherModeSelector.Items.Add(ResourceStrings.GetString(857907765))
-        Me.CipherModeSelector.Items.Add(ResourceStrings.GetString(857907771))
-        Me.CipherModeSelector.Location = New System.Drawing.Point(129, 91)
-        Me.CipherModeSelector.Name = ResourceStrings.GetString(857907745)
-        Me.CipherModeSelector.ReadOnly = True
-        Me.CipherModeSelector.Size = New System.Drawing.Size(120, 29)
-        Me.CipherModeSelector.TabIndex = 31
-        Me.CipherModeSelector.Text = ResourceStrings.GetString(857907771)
-        Me.CipherModeSelector.Visible = False
+        Me.CipherSizeSelector.Items.Add(ResourceStrings.GetString(857907791))
+        Me.CipherSizeSelector.Items.Add(ResourceStrings.GetString(857907765))
+        Me.CipherSizeSelector.Items.Add(ResourceStrings.GetString(857907771))
+        Me.CipherSizeSelector.Location = New System.Drawing.Point(129, 91)
+        Me.CipherSizeSelector.Name = ResourceStrings.GetString(857907745)
+        Me.CipherSizeSelector.ReadOnly = True
+        Me.CipherSizeSelector.Size = New System.Drawing.Size(120, 29)
+        Me.CipherSizeSelector.TabIndex = 31
+        Me.CipherSizeSelector.Text = ResourceStrings.GetString(857907771)
+        Me.CipherSizeSelector.Visible = False
         '
-        'ShowKeyCheckBox
+        'SmallLettersCheckBox
         '
-        Me.ShowKeyCheckBox.Checked = True
-        Me.ShowKeyCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.ShowKeyCheckBox.Location = New System.Drawing.Point(33, 136)
-        Me.ShowKeyCheckBox.Name = ResourceStrings.GetString(857907741)
-        Me.ShowKeyCheckBox.Size = New System.Drawing.Size(216, 25)
-        Me.ShowKeyCheckBox.TabIndex = 1
-        Me.ShowKeyCheckBox.Text = ResourceStrings.GetString(857907725)
+        Me.SmallLettersCheckBox.Checked = True
+        Me.SmallLettersCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.SmallLettersCheckBox.Location = New System.Drawing.Point(33, 136)
+        Me.SmallLettersCheckBox.Name = ResourceStrings.GetString(857907741)
+        Me.SmallLettersCheckBox.Size = New System.Drawing.Size(216, 25)
+        Me.SmallLettersCheckBox.TabIndex = 1
+        Me.SmallLettersCheckBox.Text = ResourceStrings.GetString(857907725)
         '
-        'ShowIvCheckBox
+        'CapitalLettersCheckBox
         '
-        Me.ShowIvCheckBox.Checked = True
-        Me.ShowIvCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.ShowIvCheckBox.Location = New System.Drawing.Point(33, 167)
-        Me.ShowIvCheckBox.Name = ResourceStrings.GetString(857908192)
-        Me.ShowIvCheckBox.Size = New System.Drawing.Size(216, 23)
-        Me.ShowIvCheckBox.TabIndex = 2
-        Me.ShowIvCheckBox.Text = ResourceStrings.GetString(857908176)
+        Me.CapitalLettersCheckBox.Checked = True
+        Me.CapitalLettersCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.CapitalLettersCheckBox.Location = New System.Drawing.Point(33, 167)
+        Me.CapitalLettersCheckBox.Name = ResourceStrings.GetString(857908192)
+        Me.CapitalLettersCheckBox.Size = New System.Drawing.Size(216, 23)
+        Me.CapitalLettersCheckBox.TabIndex = 2
+        Me.CapitalLettersCheckBox.Text = ResourceStrings.GetString(857908176)
         '
-        'UseBase64CheckBox
+        'DigitsCheckBox
         '
-        Me.UseBase64CheckBox.Checked = True
-        Me.UseBase64CheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.UseBase64CheckBox.Location = New System.Drawing.Point(36, 217)
-        Me.UseBase64CheckBox.Name = ResourceStrings.GetString(857908161)
-        Me.UseBase64CheckBox.Size = New System.Drawing.Size(216, 25)
-        Me.UseBase64CheckBox.TabIndex = 3
-        Me.UseBase64CheckBox.Text = ResourceStrings.GetString(857908145)
+        Me.DigitsCheckBox.Checked = True
+        Me.DigitsCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.DigitsCheckBox.Location = New System.Drawing.Point(36, 217)
+        Me.DigitsCheckBox.Name = ResourceStrings.GetString(857908161)
+        Me.DigitsCheckBox.Size = New System.Drawing.Size(216, 25)
+        Me.DigitsCheckBox.TabIndex = 3
+        Me.DigitsCheckBox.Text = ResourceStrings.GetString(857908145)
         '
         'UpperCaseCheckBox
         '
@@ -618,15 +618,15 @@ Partial Public Class Form1
         Me.UpperCaseCheckBox.TabIndex = 4
         Me.UpperCaseCheckBox.Text = ResourceStrings.GetString(857908115)
         '
-        'AutoPadCheckBox
+        'SymbolsCheckBox
         '
-        Me.AutoPadCheckBox.Checked = True
-        Me.AutoPadCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.AutoPadCheckBox.Location = New System.Drawing.Point(33, 298)
-        Me.AutoPadCheckBox.Name = ResourceStrings.GetString(857908082)
-        Me.AutoPadCheckBox.Size = New System.Drawing.Size(219, 25)
-        Me.AutoPadCheckBox.TabIndex = 5
-        Me.AutoPadCheckBox.Text = ResourceStrings.GetString(857908066)
+        Me.SymbolsCheckBox.Checked = True
+        Me.SymbolsCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.SymbolsCheckBox.Location = New System.Drawing.Point(33, 298)
+        Me.SymbolsCheckBox.Name = ResourceStrings.GetString(857908082)
+        Me.SymbolsCheckBox.Size = New System.Drawing.Size(219, 25)
+        Me.SymbolsCheckBox.TabIndex = 5
+        Me.SymbolsCheckBox.Text = ResourceStrings.GetString(857908066)
         '
         'KeySizeInput
         '
@@ -642,45 +642,45 @@ Partial Public Class Form1
         Me.KeySizeInput.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.KeySizeInput.Value = New Decimal(New Integer() {50, 0, 0, 0})
         '
-        'GetLabel01
+        'ThirdKeyLabel
         '
-        Me.GetLabel01.BackColor = System.Drawing.Color.Black
-        Me.GetLabel01.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GetLabel01.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetLabel01.ForeColor = System.Drawing.Color.MediumSpringGreen
-        Me.GetLabel01.Location = New System.Drawing.Point(58, 220)
-        Me.GetLabel01.Name = ResourceStrings.GetString(857908016)
-        Me.GetLabel01.Size = New System.Drawing.Size(712, 38)
-        Me.GetLabel01.TabIndex = 116
-        Me.GetLabel01.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.GetLabel01.UseCompatibleTextRendering = True
+        Me.ThirdKeyLabel.BackColor = System.Drawing.Color.Black
+        Me.ThirdKeyLabel.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ThirdKeyLabel.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ThirdKeyLabel.ForeColor = System.Drawing.Color.MediumSpringGreen
+        Me.ThirdKeyLabel.Location = New System.Drawing.Point(58, 220)
+        Me.ThirdKeyLabel.Name = ResourceStrings.GetString(857908016)
+        Me.ThirdKeyLabel.Size = New System.Drawing.Size(712, 38)
+        Me.ThirdKeyLabel.TabIndex = 116
+        Me.ThirdKeyLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.ThirdKeyLabel.UseCompatibleTextRendering = True
         '
-        'KeyTextBox
+        'PadTextBox
         '
-        Me.KeyTextBox.BackColor = System.Drawing.Color.Black
-        Me.KeyTextBox.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.KeyTextBox.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.KeyTextBox.ForeColor = System.Drawing.Color.MediumSpringGreen
-        Me.KeyTextBox.Location = New System.Drawing.Point(38, 397)
-        Me.KeyTextBox.MaxLength = 2147483647
-        Me.KeyTextBox.Multiline = True
-        Me.KeyTextBox.Name = ResourceStrings.GetString(857908005)
-        Me.KeyTextBox.ReadOnly = True
-        Me.KeyTextBox.Size = New System.Drawing.Size(775, 27)
-        Me.KeyTextBox.TabIndex = 115
+        Me.PadTextBox.BackColor = System.Drawing.Color.Black
+        Me.PadTextBox.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.PadTextBox.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PadTextBox.ForeColor = System.Drawing.Color.MediumSpringGreen
+        Me.PadTextBox.Location = New System.Drawing.Point(38, 397)
+        Me.PadTextBox.MaxLength = 2147483647
+        Me.PadTextBox.Multiline = True
+        Me.PadTextBox.Name = ResourceStrings.GetString(857908005)
+        Me.PadTextBox.ReadOnly = True
+        Me.PadTextBox.Size = New System.Drawing.Size(775, 27)
+        Me.PadTextBox.TabIndex = 115
         '
-        'SaltLabel
+        'SecondLabel
         '
-        Me.SaltLabel.AutoSize = True
-        Me.SaltLabel.BackColor = System.Drawing.Color.Black
-        Me.SaltLabel.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SaltLabel.ForeColor = System.Drawing.Color.MediumSpringGreen
-        Me.SaltLabel.Location = New System.Drawing.Point(121, 43)
-        Me.SaltLabel.Name = ResourceStrings.GetString(857907985)
-        Me.SaltLabel.Size = New System.Drawing.Size(43, 40)
-        Me.SaltLabel.TabIndex = 114
-        Me.SaltLabel.Text = ResourceStrings.GetString(857907983)
-        Me.SaltLabel.UseCompatibleTextRendering = True
+        Me.SecondLabel.AutoSize = True
+        Me.SecondLabel.BackColor = System.Drawing.Color.Black
+        Me.SecondLabel.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SecondLabel.ForeColor = System.Drawing.Color.MediumSpringGreen
+        Me.SecondLabel.Location = New System.Drawing.Point(121, 43)
+        Me.SecondLabel.Name = ResourceStrings.GetString(857907985)
+        Me.SecondLabel.Size = New System.Drawing.Size(43, 40)
+        Me.SecondLabel.TabIndex = 114
+        Me.SecondLabel.Text = ResourceStrings.GetString(857907983)
+        Me.SecondLabel.UseCompatibleTextRendering = True
         '
         'NonceLabel
         '
@@ -695,18 +695,18 @@ Partial Public Class Form1
         Me.NonceLabel.Text = ResourceStrings.GetString(857907428)
         Me.NonceLabel.UseCompatibleTextRendering = True
         '
-        'TagLabel
+        'MinuteLabel
         '
-        Me.TagLabel.AutoSize = True
-        Me.TagLabel.BackColor = System.Drawing.Color.Black
-        Me.TagLabel.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TagLabel.ForeColor = System.Drawing.Color.MediumSpringGreen
-        Me.TagLabel.Location = New System.Drawing.Point(70, 43)
-        Me.TagLabel.Name = ResourceStrings.GetString(857907436)
-        Me.TagLabel.Size = New System.Drawing.Size(43, 40)
-        Me.TagLabel.TabIndex = 112
-        Me.TagLabel.Text = ResourceStrings.GetString(857907983)
-        Me.TagLabel.UseCompatibleTextRendering = True
+        Me.MinuteLabel.AutoSize = True
+        Me.MinuteLabel.BackColor = System.Drawing.Color.Black
+        Me.MinuteLabel.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MinuteLabel.ForeColor = System.Drawing.Color.MediumSpringGreen
+        Me.MinuteLabel.Location = New System.Drawing.Point(70, 43)
+        Me.MinuteLabel.Name = ResourceStrings.GetString(857907436)
+        Me.MinuteLabel.Size = New System.Drawing.Size(43, 40)
+        Me.MinuteLabel.TabIndex = 112
+        Me.MinuteLabel.Text = ResourceStrings.GetString(857907983)
+        Me.MinuteLabel.UseCompatibleTextRendering = True
         '
         'CounterLabel
         '
@@ -790,7 +790,7 @@ Partial Public Class Form1
         '
         Me.ExportOptions.Font = New System.Drawing.Font(ResourceStrings.GetString(857908893), 8.0!)
         Me.ExportOptions.ForeColor = System.Drawing.Color.White
-        Me.ExportOptions.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenuItem, Me.OpenMenuItem, Me.ToolsMenuItem, Me.GetMenuItem04, Me.SetMenuItem01, Me.ExitMenuItem, Me.EditMenuItem, Me.CopyMenuItem})
+        Me.ExportOptions.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenuItem, Me.OpenMenuItem, Me.ToolsMenuItem, Me.GetMenuItem04, Me.SaveAndExportMenuItem, Me.ExitMenuItem, Me.PasteMenuItem, Me.CopyMenuItem})
         Me.ExportOptions.SetDropShadow(False)
         Me.ExportOptions.Name = ResourceStrings.GetString(857907339)
         Me.ExportOptions.ShowImageMargin = False
@@ -798,110 +798,110 @@ Partial Public Class Form1
         '
         'FileMenuItem
         '
-        Me.FileMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutMenuItem})
+        Me.FileMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SaveMenuItem})
         Me.FileMenuItem.Name = ResourceStrings.GetString(857907297)
         Me.FileMenuItem.Size = New System.Drawing.Size(134, 22)
         Me.FileMenuItem.Text = ResourceStrings.GetString(857907278)
         '
-        'AboutMenuItem
+        'SaveMenuItem
         '
-        Me.AboutMenuItem.ForeColor = System.Drawing.Color.MediumSpringGreen
-        Me.AboutMenuItem.Name = ResourceStrings.GetString(857907263)
-        Me.AboutMenuItem.Size = New System.Drawing.Size(250, 22)
-        Me.AboutMenuItem.Text = ResourceStrings.GetString(857907209)
+        Me.SaveMenuItem.ForeColor = System.Drawing.Color.MediumSpringGreen
+        Me.SaveMenuItem.Name = ResourceStrings.GetString(857907263)
+        Me.SaveMenuItem.Size = New System.Drawing.Size(250, 22)
+        Me.SaveMenuItem.Text = ResourceStrings.GetString(857907209)
         '
         'OpenMenuItem
         '
-        Me.OpenMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GetMenuItem02, Me.GetMenuItem03, Me.HelpMenuItem})
+        Me.OpenMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.saveEncryptedTextMenuItem, Me.SavePadMenuItem, Me.OpenKeysAndTextMenuItem})
         Me.OpenMenuItem.Name = ResourceStrings.GetString(857907678)
         Me.OpenMenuItem.Size = New System.Drawing.Size(134, 22)
         Me.OpenMenuItem.Text = ResourceStrings.GetString(857907642)
         '
-        'GetMenuItem02
+        'saveEncryptedTextMenuItem
         '
-        Me.GetMenuItem02.ForeColor = System.Drawing.Color.MediumSpringGreen
-        Me.GetMenuItem02.Name = ResourceStrings.GetString(857907606)
-        Me.GetMenuItem02.Size = New System.Drawing.Size(245, 22)
-        Me.GetMenuItem02.Text = ResourceStrings.GetString(857907576)
+        Me.saveEncryptedTextMenuItem.ForeColor = System.Drawing.Color.MediumSpringGreen
+        Me.saveEncryptedTextMenuItem.Name = ResourceStrings.GetString(857907606)
+        Me.saveEncryptedTextMenuItem.Size = New System.Drawing.Size(245, 22)
+        Me.saveEncryptedTextMenuItem.Text = ResourceStrings.GetString(857907576)
         '
-        'GetMenuItem03
+        'SavePadMenuItem
         '
-        Me.GetMenuItem03.ForeColor = System.Drawing.Color.MediumSpringGreen
-        Me.GetMenuItem03.Name = ResourceStrings.GetString(857907547)
-        Me.GetMenuItem03.Size = New System.Drawing.Size(245, 22)
-        Me.GetMenuItem03.Text = ResourceStrings.GetString(857907503)
+        Me.SavePadMenuItem.ForeColor = System.Drawing.Color.MediumSpringGreen
+        Me.SavePadMenuItem.Name = ResourceStrings.GetString(857907547)
+        Me.SavePadMenuItem.Size = New System.Drawing.Size(245, 22)
+        Me.SavePadMenuItem.Text = ResourceStrings.GetString(857907503)
         '
-        'HelpMenuItem
+        'OpenKeysAndTextMenuItem
         '
-        Me.HelpMenuItem.ForeColor = System.Drawing.Color.MediumSpringGreen
-        Me.HelpMenuItem.Name = ResourceStrings.GetString(857907456)
-        Me.HelpMenuItem.Size = New System.Drawing.Size(245, 22)
-        Me.HelpMenuItem.Text = ResourceStrings.GetString(857911005)
+        Me.OpenKeysAndTextMenuItem.ForeColor = System.Drawing.Color.MediumSpringGreen
+        Me.OpenKeysAndTextMenuItem.Name = ResourceStrings.GetString(857907456)
+        Me.OpenKeysAndTextMenuItem.Size = New System.Drawing.Size(245, 22)
+        Me.OpenKeysAndTextMenuItem.Text = ResourceStrings.GetString(857911005)
         '
         'ToolsMenuItem
         '
-        Me.ToolsMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SettingsMenuItem, Me.GetMenuItem09})
+        Me.ToolsMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RestoreMenuItem, Me.FileWindowMenuItem})
         Me.ToolsMenuItem.Name = ResourceStrings.GetString(857910949)
         Me.ToolsMenuItem.Size = New System.Drawing.Size(134, 22)
         Me.ToolsMenuItem.Text = ResourceStrings.GetString(857910938)
         '
-        'SettingsMenuItem
+        'RestoreMenuItem
         '
-        Me.SettingsMenuItem.Enabled = False
-        Me.SettingsMenuItem.ForeColor = System.Drawing.Color.MediumSpringGreen
-        Me.SettingsMenuItem.Name = ResourceStrings.GetString(857910921)
-        Me.SettingsMenuItem.Size = New System.Drawing.Size(203, 22)
-        Me.SettingsMenuItem.Text = ResourceStrings.GetString(857910868)
+        Me.RestoreMenuItem.Enabled = False
+        Me.RestoreMenuItem.ForeColor = System.Drawing.Color.MediumSpringGreen
+        Me.RestoreMenuItem.Name = ResourceStrings.GetString(857910921)
+        Me.RestoreMenuItem.Size = New System.Drawing.Size(203, 22)
+        Me.RestoreMenuItem.Text = ResourceStrings.GetString(857910868)
         '
-        'GetMenuItem09
+        'FileWindowMenuItem
         '
-        Me.GetMenuItem09.ForeColor = System.Drawing.Color.MediumSpringGreen
-        Me.GetMenuItem09.Name = ResourceStrings.GetString(857910851)
-        Me.GetMenuItem09.Size = New System.Drawing.Size(203, 22)
-        Me.GetMenuItem09.Text = ResourceStrings.GetString(857910804)
+        Me.FileWindowMenuItem.ForeColor = System.Drawing.Color.MediumSpringGreen
+        Me.FileWindowMenuItem.Name = ResourceStrings.GetString(857910851)
+        Me.FileWindowMenuItem.Size = New System.Drawing.Size(203, 22)
+        Me.FileWindowMenuItem.Text = ResourceStrings.GetString(857910804)
         '
         'GetMenuItem04
         '
-        Me.GetMenuItem04.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GetMenuItem05, Me.SetMenuItem06})
+        Me.GetMenuItem04.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.paranoidModeMenuItem, Me.SetMenuItem06})
         Me.GetMenuItem04.Name = ResourceStrings.GetString(857911287)
         Me.GetMenuItem04.Size = New System.Drawing.Size(134, 22)
         Me.GetMenuItem04.Text = ResourceStrings.GetString(857911248)
         '
-        'GetMenuItem05
+        'paranoidModeMenuItem
         '
-        Me.GetMenuItem05.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GetMenuItem10, Me.GetMenuItem11})
-        Me.GetMenuItem05.ForeColor = System.Drawing.Color.MediumSpringGreen
-        Me.GetMenuItem05.Name = ResourceStrings.GetString(857911245)
-        Me.GetMenuItem05.Size = New System.Drawing.Size(152, 22)
-        Me.GetMenuItem05.Text = ResourceStrings.GetString(857911200)
+        Me.paranoidModeMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ParanoidEncryptMenuItem, Me.ParanoidDecryptMenuItem})
+        Me.paranoidModeMenuItem.ForeColor = System.Drawing.Color.MediumSpringGreen
+        Me.paranoidModeMenuItem.Name = ResourceStrings.GetString(857911245)
+        Me.paranoidModeMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.paranoidModeMenuItem.Text = ResourceStrings.GetString(857911200)
         '
         'SetMenuItem06
         '
-        Me.SetMenuItem06.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GetMenuItem07, Me.SetMenuItem08})
+        Me.SetMenuItem06.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MappedEncryptMenuItem, Me.MappedDecryptMenuItem})
         Me.SetMenuItem06.ForeColor = System.Drawing.Color.MediumSpringGreen
         Me.SetMenuItem06.Name = ResourceStrings.GetString(857911190)
         Me.SetMenuItem06.Size = New System.Drawing.Size(152, 22)
         Me.SetMenuItem06.Text = ResourceStrings.GetString(857911156)
         '
-        'GetMenuItem07
+        'MappedEncryptMenuItem
         '
-        Me.GetMenuItem07.ForeColor = System.Drawing.Color.MediumSpringGreen
-        Me.GetMenuItem07.Name = ResourceStrings.GetString(857911162)
-        Me.GetMenuItem07.Size = New System.Drawing.Size(132, 22)
-        Me.GetMenuItem07.Text = ResourceStrings.GetString(857909202)
+        Me.MappedEncryptMenuItem.ForeColor = System.Drawing.Color.MediumSpringGreen
+        Me.MappedEncryptMenuItem.Name = ResourceStrings.GetString(857911162)
+        Me.MappedEncryptMenuItem.Size = New System.Drawing.Size(132, 22)
+        Me.MappedEncryptMenuItem.Text = ResourceStrings.GetString(857909202)
         '
-        'SetMenuItem08
+        'MappedDecryptMenuItem
         '
-        Me.SetMenuItem08.ForeColor = System.Drawing.Color.MediumSpringGreen
-        Me.SetMenuItem08.Name = ResourceStrings.GetString(857911131)
-        Me.SetMenuItem08.Size = New System.Drawing.Size(132, 22)
-        Me.SetMenuItem08.Text = ResourceStrings.GetString(857909163)
+        Me.MappedDecryptMenuItem.ForeColor = System.Drawing.Color.MediumSpringGreen
+        Me.MappedDecryptMenuItem.Name = ResourceStrings.GetString(857911131)
+        Me.MappedDecryptMenuItem.Size = New System.Drawing.Size(132, 22)
+        Me.MappedDecryptMenuItem.Text = ResourceStrings.GetString(857909163)
         '
-        'SetMenuItem01
+        'SaveAndExportMenuItem
         '
-        Me.SetMenuItem01.Name = ResourceStrings.GetString(857911078)
-        Me.SetMenuItem01.Size = New System.Drawing.Size(134, 22)
-        Me.SetMenuItem01.Text = ResourceStrings.GetString(857911065)
+        Me.SaveAndExportMenuItem.Name = ResourceStrings.GetString(857911078)
+        Me.SaveAndExportMenuItem.Size = New System.Drawing.Size(134, 22)
+        Me.SaveAndExportMenuItem.Text = ResourceStrings.GetString(857911065)
         '
         'ExitMenuItem
         '
@@ -909,11 +909,11 @@ Partial Public Class Form1
         Me.ExitMenuItem.Size = New System.Drawing.Size(134, 22)
         Me.ExitMenuItem.Text = ResourceStrings.GetString(857910508)
         '
-        'EditMenuItem
+        'PasteMenuItem
         '
-        Me.EditMenuItem.Name = ResourceStrings.GetString(857910480)
-        Me.EditMenuItem.Size = New System.Drawing.Size(134, 22)
-        Me.EditMenuItem.Text = ResourceStrings.GetString(857910450)
+        Me.PasteMenuItem.Name = ResourceStrings.GetString(857910480)
+        Me.PasteMenuItem.Size = New System.Drawing.Size(134, 22)
+        Me.PasteMenuItem.Text = ResourceStrings.GetString(857910450)
         '
         'CopyMenuItem
         '
@@ -921,43 +921,30 @@ Partial Public Class Form1
         Me.CopyMenuItem.Size = New System.Drawing.Size(134, 22)
         Me.CopyMenuItem.Text = ResourceStrings.GetString(857910425)
         '
-        'InputLabel
+        'GenerateKeysLabel
         '
-        Me.InputLabel.AutoSize = True
-        Me.InputLabel.BackColor = System.Drawing.Color.Black
-        Me.InputLabel.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.InputLabel.ForeColor = System.Drawing.Color.MediumSpringGreen
-        Me.InputLabel.Location = New System.Drawing.Point(0, 0)
-        Me.InputLabel.Name = ResourceStrings.GetString(857910413)
-        Me.InputLabel.Size = New System.Drawing.Size(111, 27)
-        Me.InputLabel.TabIndex = 103
-        Me.InputLabel.Text = ResourceStrings.GetString(857910398)
-        Me.InputLabel.UseCompatibleTextRendering = True
+        Me.GenerateKeysLabel.AutoSize = True
+        Me.GenerateKeysLabel.BackColor = System.Drawing.Color.Black
+        Me.GenerateKeysLabel.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.GenerateKeysLabel.ForeColor = System.Drawing.Color.MediumSpringGreen
+        Me.GenerateKeysLabel.Location = New System.Drawing.Point(0, 0)
+        Me.GenerateKeysLabel.Name = ResourceStrings.GetString(857910413)
+        Me.GenerateKeysLabel.Size = New System.Drawing.Size(111, 27)
+        Me.GenerateKeysLabel.TabIndex = 103
+        Me.GenerateKeysLabel.Text = ResourceStrings.GetString(857910398)
+        Me.GenerateKeysLabel.UseCompatibleTextRendering = True
         '
-        'OutputLabel
+        'HourLabel
         '
-        Me.OutputLabel.AutoSize = True
-        Me.OutputLabel.BackColor = System.Drawing.Color.Black
-        Me.OutputLabel.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OutputLabel.ForeColor = System.Drawing.Color.MediumSpringGreen
-        Me.OutputLabel.Location = New System.Drawing.Point(19, 42)
-        Me.OutputLabel.Name = ResourceStrings.GetString(857910379)
-        Me.OutputLabel.Size = New System.Drawing.Size(47, 33)
-        Me.OutputLabel.TabIndex = 102
-        Me.OutputLabel.Text = ResourceStrings.GetString(857907983)
-        '
-        'ClearLabel
-        '
-        Me.ClearLabel.AutoSize = True
-        Me.ClearLabel.BackColor = System.Drawing.Color.Black
-        Me.ClearLabel.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ClearLabel.ForeColor = System.Drawing.Color.MediumSpringGreen
-        Me.ClearLabel.Location = New System.Drawing.Point(604, 517)
-        Me.ClearLabel.Name = ResourceStrings.GetString(857910365)
-        Me.ClearLabel.Size = New System.Drawing.Size(88, 27)
-        Me.ClearLabel.TabIndex = 100
-        Me.ClearLabel.Text = ResourceStrings.GetString(857909163)
-        Me.ClearLabel.UseCompatibleTextRendering = True
+        Me.HourLabel.AutoSize = True
+        Me.HourLabel.BackColor = System.Drawing.Color.Black
+        Me.HourLabel.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.HourLabel.ForeColor = System.Drawing.Color.MediumSpringGreen
+        Me.HourLabel.Location = New System.Drawing.Point(19, 42)
+        Me.HourLabel.Name = ResourceStrings.GetString(857910379)
+        Me.HourLabel.Size = New System.Drawing.Size(47, 33)
+        Me.HourLabel.TabIndex = 102
+        Me.HourLabel.Text = ResourceStrings.GetString(857907983)
         '
         'DecryptLabel
         '
@@ -965,25 +952,38 @@ Partial Public Class Form1
         Me.DecryptLabel.BackColor = System.Drawing.Color.Black
         Me.DecryptLabel.Cursor = System.Windows.Forms.Cursors.Hand
         Me.DecryptLabel.ForeColor = System.Drawing.Color.MediumSpringGreen
-        Me.DecryptLabel.Location = New System.Drawing.Point(25, 517)
-        Me.DecryptLabel.Name = ResourceStrings.GetString(857910326)
-        Me.DecryptLabel.Size = New System.Drawing.Size(70, 27)
-        Me.DecryptLabel.TabIndex = 99
-        Me.DecryptLabel.Text = ResourceStrings.GetString(857909202)
+        Me.DecryptLabel.Location = New System.Drawing.Point(604, 517)
+        Me.DecryptLabel.Name = ResourceStrings.GetString(857910365)
+        Me.DecryptLabel.Size = New System.Drawing.Size(88, 27)
+        Me.DecryptLabel.TabIndex = 100
+        Me.DecryptLabel.Text = ResourceStrings.GetString(857909163)
         Me.DecryptLabel.UseCompatibleTextRendering = True
         '
-        'ActionLabel
+        'EncryptLabel
         '
-        Me.ActionLabel.AutoSize = True
-        Me.ActionLabel.BackColor = System.Drawing.Color.Black
-        Me.ActionLabel.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ActionLabel.ForeColor = System.Drawing.Color.MediumSpringGreen
-        Me.ActionLabel.Location = New System.Drawing.Point(306, 514)
-        Me.ActionLabel.Name = ResourceStrings.GetString(857910309)
-        Me.ActionLabel.Size = New System.Drawing.Size(89, 27)
-        Me.ActionLabel.TabIndex = 98
-        Me.ActionLabel.Text = ResourceStrings.GetString(857910868)
-        Me.ActionLabel.UseCompatibleTextRendering = True
+        Me.EncryptLabel.AutoSize = True
+        Me.EncryptLabel.BackColor = System.Drawing.Color.Black
+        Me.EncryptLabel.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.EncryptLabel.ForeColor = System.Drawing.Color.MediumSpringGreen
+        Me.EncryptLabel.Location = New System.Drawing.Point(25, 517)
+        Me.EncryptLabel.Name = ResourceStrings.GetString(857910326)
+        Me.EncryptLabel.Size = New System.Drawing.Size(70, 27)
+        Me.EncryptLabel.TabIndex = 99
+        Me.EncryptLabel.Text = ResourceStrings.GetString(857909202)
+        Me.EncryptLabel.UseCompatibleTextRendering = True
+        '
+        'ClearLabel
+        '
+        Me.ClearLabel.AutoSize = True
+        Me.ClearLabel.BackColor = System.Drawing.Color.Black
+        Me.ClearLabel.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ClearLabel.ForeColor = System.Drawing.Color.MediumSpringGreen
+        Me.ClearLabel.Location = New System.Drawing.Point(306, 514)
+        Me.ClearLabel.Name = ResourceStrings.GetString(857910309)
+        Me.ClearLabel.Size = New System.Drawing.Size(89, 27)
+        Me.ClearLabel.TabIndex = 98
+        Me.ClearLabel.Text = ResourceStrings.GetString(857910868)
+        Me.ClearLabel.UseCompatibleTextRendering = True
         '
         'IvLabel
         '
@@ -1021,44 +1021,44 @@ Partial Public Class Form1
         Me.HintLabel.Text = ResourceStrings.GetString(857910277)
         Me.HintLabel.UseCompatibleTextRendering = True
         '
-        'PreviewLabel
+        'DeriveKeysLabel
         '
-        Me.PreviewLabel.AutoSize = True
-        Me.PreviewLabel.BackColor = System.Drawing.Color.Black
-        Me.PreviewLabel.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PreviewLabel.ForeColor = System.Drawing.Color.MediumSpringGreen
-        Me.PreviewLabel.Location = New System.Drawing.Point(306, 34)
-        Me.PreviewLabel.Name = ResourceStrings.GetString(857910759)
-        Me.PreviewLabel.Size = New System.Drawing.Size(112, 27)
-        Me.PreviewLabel.TabIndex = 94
-        Me.PreviewLabel.Text = ResourceStrings.GetString(857910737)
-        Me.PreviewLabel.UseCompatibleTextRendering = True
+        Me.DeriveKeysLabel.AutoSize = True
+        Me.DeriveKeysLabel.BackColor = System.Drawing.Color.Black
+        Me.DeriveKeysLabel.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.DeriveKeysLabel.ForeColor = System.Drawing.Color.MediumSpringGreen
+        Me.DeriveKeysLabel.Location = New System.Drawing.Point(306, 34)
+        Me.DeriveKeysLabel.Name = ResourceStrings.GetString(857910759)
+        Me.DeriveKeysLabel.Size = New System.Drawing.Size(112, 27)
+        Me.DeriveKeysLabel.TabIndex = 94
+        Me.DeriveKeysLabel.Text = ResourceStrings.GetString(857910737)
+        Me.DeriveKeysLabel.UseCompatibleTextRendering = True
         '
-        'ResultLabel
+        'FirstKeyLabel
         '
-        Me.ResultLabel.BackColor = System.Drawing.Color.Black
-        Me.ResultLabel.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ResultLabel.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ResultLabel.ForeColor = System.Drawing.Color.MediumSpringGreen
-        Me.ResultLabel.Location = New System.Drawing.Point(60, 105)
-        Me.ResultLabel.Name = ResourceStrings.GetString(857910730)
-        Me.ResultLabel.Size = New System.Drawing.Size(710, 41)
-        Me.ResultLabel.TabIndex = 93
-        Me.ResultLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ResultLabel.UseCompatibleTextRendering = True
+        Me.FirstKeyLabel.BackColor = System.Drawing.Color.Black
+        Me.FirstKeyLabel.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.FirstKeyLabel.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FirstKeyLabel.ForeColor = System.Drawing.Color.MediumSpringGreen
+        Me.FirstKeyLabel.Location = New System.Drawing.Point(60, 105)
+        Me.FirstKeyLabel.Name = ResourceStrings.GetString(857910730)
+        Me.FirstKeyLabel.Size = New System.Drawing.Size(710, 41)
+        Me.FirstKeyLabel.TabIndex = 93
+        Me.FirstKeyLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.FirstKeyLabel.UseCompatibleTextRendering = True
         '
-        'ClipboardLabel
+        'SecondKeyLabel
         '
-        Me.ClipboardLabel.BackColor = System.Drawing.Color.Black
-        Me.ClipboardLabel.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ClipboardLabel.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ClipboardLabel.ForeColor = System.Drawing.Color.MediumSpringGreen
-        Me.ClipboardLabel.Location = New System.Drawing.Point(58, 161)
-        Me.ClipboardLabel.Name = ResourceStrings.GetString(857910717)
-        Me.ClipboardLabel.Size = New System.Drawing.Size(712, 40)
-        Me.ClipboardLabel.TabIndex = 92
-        Me.ClipboardLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClipboardLabel.UseCompatibleTextRendering = True
+        Me.SecondKeyLabel.BackColor = System.Drawing.Color.Black
+        Me.SecondKeyLabel.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.SecondKeyLabel.Font = New System.Drawing.Font(ResourceStrings.GetString(857909186), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SecondKeyLabel.ForeColor = System.Drawing.Color.MediumSpringGreen
+        Me.SecondKeyLabel.Location = New System.Drawing.Point(58, 161)
+        Me.SecondKeyLabel.Name = ResourceStrings.GetString(857910717)
+        Me.SecondKeyLabel.Size = New System.Drawing.Size(712, 40)
+        Me.SecondKeyLabel.TabIndex = 92
+        Me.SecondKeyLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.SecondKeyLabel.UseCompatibleTextRendering = True
         '
         'StatusLabel
         '
@@ -1072,36 +1072,36 @@ Partial Public Class Form1
         Me.StatusLabel.Text = ResourceStrings.GetString(857910277)
         Me.StatusLabel.UseCompatibleTextRendering = True
         '
-        'GetMenuItem10
+        'ParanoidEncryptMenuItem
         '
-        Me.GetMenuItem10.Name = ResourceStrings.GetString(857910687)
-        Me.GetMenuItem10.Size = New System.Drawing.Size(152, 22)
-        Me.GetMenuItem10.Text = ResourceStrings.GetString(857909202)
+        Me.ParanoidEncryptMenuItem.Name = ResourceStrings.GetString(857910687)
+        Me.ParanoidEncryptMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.ParanoidEncryptMenuItem.Text = ResourceStrings.GetString(857909202)
         '
-        'GetMenuItem11
+        'ParanoidDecryptMenuItem
         '
-        Me.GetMenuItem11.Name = ResourceStrings.GetString(857910653)
-        Me.GetMenuItem11.Size = New System.Drawing.Size(152, 22)
-        Me.GetMenuItem11.Text = ResourceStrings.GetString(857909163)
+        Me.ParanoidDecryptMenuItem.Name = ResourceStrings.GetString(857910653)
+        Me.ParanoidDecryptMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.ParanoidDecryptMenuItem.Text = ResourceStrings.GetString(857909163)
         '
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(914, 602)
-        Me.Controls.Add(Me.RunButton)
+        Me.Controls.Add(Me.WindowSkin)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = ResourceStrings.GetString(857910617)
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = ResourceStrings.GetString(857908806)
         Me.TransparencyKey = System.Drawing.Color.Fuchsia
-        Me.RunButton.ResumeLayout(False)
-        Me.RunButton.PerformLayout()
+        Me.WindowSkin.ResumeLayout(False)
+        Me.WindowSkin.PerformLayout()
         Me.SetGroupBox.ResumeLayout(False)
         Me.SetGroupBox.PerformLayout()
         Me.SettingsGroup.ResumeLayout(False)
         Me.SettingsGroup.PerformLayout()
-        CType(Me.ThresholdInput, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.KeyLengthInput, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.KeySizeInput, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ExportOptions.ResumeLayout(False)
         Me.ResumeLayout(False)
@@ -1111,13 +1111,13 @@ Partial Public Class Form1
     Friend WithEvents SaveDialog As System.Windows.Forms.SaveFileDialog
     Friend WithEvents OpenDialog As System.Windows.Forms.OpenFileDialog
     Friend WithEvents ExportDialog As System.Windows.Forms.SaveFileDialog
-    Friend WithEvents ClipboardTimer As System.Windows.Forms.Timer
+    Friend WithEvents ClockFontTimer As System.Windows.Forms.Timer
     Friend WithEvents SetBackgroundWorker As System.ComponentModel.BackgroundWorker
-    Friend WithEvents SetTimer As System.Windows.Forms.Timer
-    Friend WithEvents RunButton As SkinControl
+    Friend WithEvents KeyFontTimer As System.Windows.Forms.Timer
+    Friend WithEvents WindowSkin As SkinControl
     Friend WithEvents GetLabel18 As System.Windows.Forms.Label
     Friend WithEvents GetLabel17 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel16 As System.Windows.Forms.Label
+    Friend WithEvents TextLengthLabel As System.Windows.Forms.Label
     Friend WithEvents GetLabel15 As System.Windows.Forms.Label
     Friend WithEvents GetLabel13 As System.Windows.Forms.Label
     Friend WithEvents GetLabel10 As System.Windows.Forms.Label
@@ -1126,39 +1126,29 @@ Partial Public Class Form1
     Friend WithEvents SeparatorLabel As System.Windows.Forms.Label
     Friend WithEvents SetGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents GetLabel02 As System.Windows.Forms.Label
-    Friend WithEvents GetCheckBox01 As System.Windows.Forms.CheckBox
-    Friend WithEvents GetProgressBar As System.Windows.Forms.ProgressBar
     Friend WithEvents GetLabel03 As System.Windows.Forms.Label
     Friend WithEvents GetLabel04 As System.Windows.Forms.Label
-    Friend WithEvents GetTextBox01 As System.Windows.Forms.TextBox
-    Friend WithEvents GetTextBox02 As System.Windows.Forms.TextBox
     Friend WithEvents GetLabel05 As System.Windows.Forms.Label
     Friend WithEvents GetLabel06 As System.Windows.Forms.Label
-    Friend WithEvents SetTextBox03 As System.Windows.Forms.TextBox
-    Friend WithEvents SetTextBox04 As System.Windows.Forms.TextBox
     Friend WithEvents GetLabel07 As System.Windows.Forms.Label
-    Friend WithEvents GetCheckBox02 As System.Windows.Forms.CheckBox
-    Friend WithEvents GetTextBox05 As System.Windows.Forms.TextBox
-    Friend WithEvents GetTextBox06 As System.Windows.Forms.TextBox
     Friend WithEvents GetLabel08 As System.Windows.Forms.Label
-    Friend WithEvents GetComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents OptionLabel As System.Windows.Forms.Label
     Friend WithEvents SettingsGroup As System.Windows.Forms.GroupBox
-    Friend WithEvents CipherTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents KeyInputBox As System.Windows.Forms.TextBox
-    Friend WithEvents ThresholdInput As System.Windows.Forms.NumericUpDown
-    Friend WithEvents CipherModeSelector As System.Windows.Forms.DomainUpDown
-    Friend WithEvents ShowKeyCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents ShowIvCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents UseBase64CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents KeyShiftTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TextShiftTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents KeyLengthInput As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CipherSizeSelector As System.Windows.Forms.DomainUpDown
+    Friend WithEvents SmallLettersCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents CapitalLettersCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents DigitsCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents UpperCaseCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents AutoPadCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents SymbolsCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents KeySizeInput As System.Windows.Forms.NumericUpDown
-    Friend WithEvents GetLabel01 As System.Windows.Forms.Label
-    Friend WithEvents KeyTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents SaltLabel As System.Windows.Forms.Label
+    Friend WithEvents ThirdKeyLabel As System.Windows.Forms.Label
+    Friend WithEvents PadTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SecondLabel As System.Windows.Forms.Label
     Friend WithEvents NonceLabel As System.Windows.Forms.Label
-    Friend WithEvents TagLabel As System.Windows.Forms.Label
+    Friend WithEvents MinuteLabel As System.Windows.Forms.Label
     Friend WithEvents CounterLabel As System.Windows.Forms.Label
     Friend WithEvents FooterLabel As System.Windows.Forms.Label
     Friend WithEvents ValidationLabel As System.Windows.Forms.Label
@@ -1167,35 +1157,33 @@ Partial Public Class Form1
     Friend WithEvents PlainTextBox As System.Windows.Forms.RichTextBox
     Friend WithEvents ExportOptions As ContextMenuControl
     Friend WithEvents FileMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AboutMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GetMenuItem02 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GetMenuItem03 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HelpMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SavePadMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenKeysAndTextMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolsMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SetMenuItem01 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GetMenuItem09 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveAndExportMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileWindowMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GetMenuItem04 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GetMenuItem05 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SetMenuItem06 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GetMenuItem07 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SetMenuItem08 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SettingsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MappedEncryptMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MappedDecryptMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RestoreMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EditMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasteMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CopyMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents InputLabel As System.Windows.Forms.Label
-    Friend WithEvents OutputLabel As System.Windows.Forms.Label
-    Friend WithEvents ClearLabel As System.Windows.Forms.Label
+    Friend WithEvents GenerateKeysLabel As System.Windows.Forms.Label
+    Friend WithEvents HourLabel As System.Windows.Forms.Label
     Friend WithEvents DecryptLabel As System.Windows.Forms.Label
-    Friend WithEvents ActionLabel As System.Windows.Forms.Label
+    Friend WithEvents EncryptLabel As System.Windows.Forms.Label
+    Friend WithEvents ClearLabel As System.Windows.Forms.Label
     Friend WithEvents IvLabel As System.Windows.Forms.Label
     Friend WithEvents KeyLabel As System.Windows.Forms.Label
     Friend WithEvents HintLabel As System.Windows.Forms.Label
-    Friend WithEvents PreviewLabel As System.Windows.Forms.Label
-    Friend WithEvents ResultLabel As System.Windows.Forms.Label
-    Friend WithEvents ClipboardLabel As System.Windows.Forms.Label
+    Friend WithEvents DeriveKeysLabel As System.Windows.Forms.Label
+    Friend WithEvents FirstKeyLabel As System.Windows.Forms.Label
+    Friend WithEvents SecondKeyLabel As System.Windows.Forms.Label
     Friend WithEvents StatusLabel As System.Windows.Forms.Label
-    Friend WithEvents GetMenuItem10 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GetMenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ParanoidEncryptMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ParanoidDecryptMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -11,11 +11,11 @@ Partial Public Class Form1
 
         Try
 
-            ' Two Rijndael passes using ResultLabel as key. A parse or encode failure shows a
+            ' Two Rijndael passes using FirstKeyLabel as key. A parse or encode failure shows a
             ' message and skips EncodeSecondKey.
             For index = 1 To 2
 
-                ClipboardLabel.Text = _keyManager.Encrypt(ClipboardLabel.Text, ResultLabel.Text, Integer.Parse(CipherModeSelector.Text))
+                SecondKeyLabel.Text = _keyManager.Encrypt(SecondKeyLabel.Text, FirstKeyLabel.Text, Integer.Parse(CipherSizeSelector.Text))
 
             Next
 
@@ -30,11 +30,11 @@ Partial Public Class Form1
 
         Try
 
-            ' Three Rijndael passes keyed by the text of ClipboardLabel, so DeriveSecondKey must run
+            ' Three Rijndael passes keyed by the text of SecondKeyLabel, so DeriveSecondKey must run
             ' first.
             For index = 1 To 3
 
-                GetLabel01.Text = _keyManager.Encrypt(GetLabel01.Text, ClipboardLabel.Text, Integer.Parse(CipherModeSelector.Text))
+                ThirdKeyLabel.Text = _keyManager.Encrypt(ThirdKeyLabel.Text, SecondKeyLabel.Text, Integer.Parse(CipherSizeSelector.Text))
 
             Next
 
@@ -81,32 +81,32 @@ Partial Public Class Form1
 
     End Function
 
-    Private Sub PasteIntoSecondKey(sender As Object, e As MouseEventArgs) Handles ClipboardLabel.MouseClick
+    Private Sub PasteIntoSecondKey(sender As Object, e As MouseEventArgs) Handles SecondKeyLabel.MouseClick
 
         ' Clipboard.GetText returns an empty string when the clipboard holds no text.
-        ClipboardLabel.Text = Clipboard.GetText()
+        SecondKeyLabel.Text = Clipboard.GetText()
         MsgBox(ResourceStrings.GetString(857912676))
     End Sub
 
-    Private Sub PasteIntoThirdKey(sender As Object, e As MouseEventArgs) Handles GetLabel01.MouseClick
-        GetLabel01.Text = Clipboard.GetText()
+    Private Sub PasteIntoThirdKey(sender As Object, e As MouseEventArgs) Handles ThirdKeyLabel.MouseClick
+        ThirdKeyLabel.Text = Clipboard.GetText()
         MsgBox(ResourceStrings.GetString(857912676))
     End Sub
 
-    Private Sub OnDeriveKeysClick(sender As Object, e As EventArgs) Handles PreviewLabel.Click
-        ' Order matters: pass two uses ClipboardLabel's text, the output of pass one, as its key.
-        ' GetLabel01 then becomes the AES and hex XOR key.
+    Private Sub OnDeriveKeysClick(sender As Object, e As EventArgs) Handles DeriveKeysLabel.Click
+        ' Order matters: pass two uses SecondKeyLabel's text, the output of pass one, as its key.
+        ' ThirdKeyLabel then becomes the AES and hex XOR key.
         DeriveFirstKey()
         DeriveSecondKey()
         DeriveThirdKey()
-        PreviewLabel.Enabled = False
+        DeriveKeysLabel.Enabled = False
     End Sub
 
     Private Sub EncodeFirstKey()
         Try
             ' CInt throws on a non-numeric shift value; the message box shows the error and the
             ' field keeps its text.
-            ResultLabel.Text = _caesarEngine.codificar(ResultLabel.Text.Trim, CInt(CipherTextBox.Text.Trim))
+            FirstKeyLabel.Text = _caesarEngine.codificar(FirstKeyLabel.Text.Trim, CInt(KeyShiftTextBox.Text.Trim))
         Catch ex As Exception
             MessageBox.Show(ex.Message, ResourceStrings.GetString(857908935), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -114,7 +114,7 @@ Partial Public Class Form1
 
     Private Sub EncodeSecondKey()
         Try
-            ClipboardLabel.Text = _caesarEngine.codificar(ClipboardLabel.Text.Trim, CInt(CipherTextBox.Text.Trim))
+            SecondKeyLabel.Text = _caesarEngine.codificar(SecondKeyLabel.Text.Trim, CInt(KeyShiftTextBox.Text.Trim))
         Catch ex As Exception
             MessageBox.Show(ex.Message, ResourceStrings.GetString(857908935), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -122,7 +122,7 @@ Partial Public Class Form1
 
     Private Sub EncodeThirdKey()
         Try
-            GetLabel01.Text = _caesarEngine.codificar(GetLabel01.Text.Trim, CInt(CipherTextBox.Text.Trim))
+            ThirdKeyLabel.Text = _caesarEngine.codificar(ThirdKeyLabel.Text.Trim, CInt(KeyShiftTextBox.Text.Trim))
         Catch ex As Exception
             MessageBox.Show(ex.Message, ResourceStrings.GetString(857908935), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -130,7 +130,7 @@ Partial Public Class Form1
 
     Private Sub EncodeOutput()
         Try
-            PlainTextBox.Text = _caesarEngine.codificar(PlainTextBox.Text.Trim, CInt(KeyInputBox.Text.Trim))
+            PlainTextBox.Text = _caesarEngine.codificar(PlainTextBox.Text.Trim, CInt(TextShiftTextBox.Text.Trim))
         Catch ex As Exception
             MessageBox.Show(ex.Message, ResourceStrings.GetString(857908935), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -144,7 +144,7 @@ Partial Public Class Form1
             ' still goes on to the XOR step.
             For index = 1 To 1
 
-                PlainTextBox.Text = _chainCipher.EncryptString(PlainTextBox.Text, ResultLabel.Text, Integer.Parse(CipherModeSelector.Text))
+                PlainTextBox.Text = _chainCipher.EncryptString(PlainTextBox.Text, FirstKeyLabel.Text, Integer.Parse(CipherSizeSelector.Text))
 
             Next
 
@@ -156,7 +156,7 @@ Partial Public Class Form1
     Private Sub EncryptWithAes()
         Dim cipher As AesCipher
         Try
-            cipher = New AesCipher(AesCipher.KeySize.AES256, GetLabel01.Text)
+            cipher = New AesCipher(AesCipher.KeySize.AES256, ThirdKeyLabel.Text)
 
             If PlainTextBox.Text = vbNullString Then
                 MsgBox(ResourceStrings.GetString(857912659), MsgBoxStyle.Information, ResourceStrings.GetString(857912635))
@@ -214,7 +214,7 @@ Partial Public Class Form1
         Dim cipher As AesCipher
         Dim textoCifrado As String = PlainTextBox.Text
         Try
-            cipher = New AesCipher(AesCipher.KeySize.AES256, GetLabel01.Text)
+            cipher = New AesCipher(AesCipher.KeySize.AES256, ThirdKeyLabel.Text)
 
             If PlainTextBox.Text = vbNullString Then
                 MsgBox(ResourceStrings.GetString(857912020), MsgBoxStyle.Critical, ResourceStrings.GetString(857908935))
@@ -229,7 +229,7 @@ Partial Public Class Form1
                 FinishDecryption()
                 ' Clearing the pad makes XorEncryptOutput generate a new one on the next
                 ' encryption.
-                KeyTextBox.Clear()
+                PadTextBox.Clear()
             End If
         Catch fe As Exception
             ' The text goes back to the cipher text it was, and the program stays open.
@@ -240,47 +240,47 @@ Partial Public Class Form1
     End Sub
 
     Private Sub EncryptText()
-        PlainTextBox.Text = Encrypted(GetLabel01.Text, PlainTextBox.Text)
+        PlainTextBox.Text = Encrypted(ThirdKeyLabel.Text, PlainTextBox.Text)
 
     End Sub
 
     Private Sub DecryptText()
-        PlainTextBox.Text = Decrypted(GetLabel01.Text, PlainTextBox.Text)
+        PlainTextBox.Text = Decrypted(ThirdKeyLabel.Text, PlainTextBox.Text)
 
     End Sub
 
     Private Sub CompressText()
-        ' Encoding.GetEncoding throws ArgumentException for an unknown name in GetComboBox.
-        Dim extractor As TextExtractor = New TextExtractor(Encoding.GetEncoding(GetComboBox.Text.ToLower()))
+        ' Encoding.GetEncoding throws ArgumentException for an unknown name in encodingComboBox.
+        Dim extractor As TextExtractor = New TextExtractor(Encoding.GetEncoding(encodingComboBox.Text.ToLower()))
 
-        If GetCheckBox01.Checked Then
-            extractor.SetExtra(GetTextBox01.Text)
+        If useEncryptionCheck.Checked Then
+            extractor.SetExtra(passphraseBox.Text)
         End If
 
-        If GetCheckBox02.Checked Then
-            extractor.SetPrefix(GetTextBox06.Text)
-            extractor.SetSuffix(SetTextBox03.Text)
+        If usePrefixSuffixCheck.Checked Then
+            extractor.SetPrefix(prefixBox.Text)
+            extractor.SetSuffix(suffixBox.Text)
         End If
 
         extractor.PlainText(PlainTextBox.Text)
 
 
         PlainTextBox.Text = extractor.EncodedText()
-        GetTextBox05.Text = extractor.InputLength().ToString
-        SetTextBox04.Text = extractor.OutputLength().ToString
-        GetTextBox02.Text = extractor.Ratio().ToString
+        uncompressedSizeBox.Text = extractor.InputLength().ToString
+        compressedSizeBox.Text = extractor.OutputLength().ToString
+        compressionRatioBox.Text = extractor.Ratio().ToString
         ' The bar shows only for ratios in (0, 1]. A ratio of 0.42 gives a value of 42.
         If extractor.Ratio() <= 1 And extractor.Ratio() > 0 Then
-            GetProgressBar.Visible = True
-            GetProgressBar.Maximum = 100
-            GetProgressBar.Value = Int(extractor.Ratio() * 100)
+            compressionProgressBar.Visible = True
+            compressionProgressBar.Maximum = 100
+            compressionProgressBar.Value = Int(extractor.Ratio() * 100)
         Else
-            GetProgressBar.Visible = False
+            compressionProgressBar.Visible = False
         End If
 
     End Sub
 
-    Private Sub OnTrialTick(sender As Object, e As EventArgs) Handles DecryptLabel.Click
+    Private Sub OnTrialTick(sender As Object, e As EventArgs) Handles EncryptLabel.Click
         ' The use is counted and saved before the check, so it stays spent even if the following
         ' encryption ends the process.
         My.Settings.trial -= 1
@@ -292,14 +292,14 @@ Partial Public Class Form1
             MsgBox(ResourceStrings.GetString(857911994), MsgBoxStyle.Information, ResourceStrings.GetString(857911931))
             Close()
         Else
-            DecryptLabel.Enabled = False
+            EncryptLabel.Enabled = False
             EncryptWithAes()
         End If
     End Sub
 
     Private Sub DecodeOutput()
         Try
-            PlainTextBox.Text = _caesarEngine.Decodificar(PlainTextBox.Text.Trim, CInt(KeyInputBox.Text.Trim))
+            PlainTextBox.Text = _caesarEngine.Decodificar(PlainTextBox.Text.Trim, CInt(TextShiftTextBox.Text.Trim))
         Catch ex As Exception
             MessageBox.Show(ex.Message, ResourceStrings.GetString(857908935), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -311,7 +311,7 @@ Partial Public Class Form1
 
             For index = 1 To 1
 
-                PlainTextBox.Text = _chainCipher.DecryptString(PlainTextBox.Text, ResultLabel.Text, Integer.Parse(CipherModeSelector.Text))
+                PlainTextBox.Text = _chainCipher.DecryptString(PlainTextBox.Text, FirstKeyLabel.Text, Integer.Parse(CipherSizeSelector.Text))
 
             Next
 
@@ -321,26 +321,26 @@ Partial Public Class Form1
     End Sub
 
     Private Sub FinishDecryption()
-        Dim extractor As TextExtractor = New TextExtractor(Encoding.GetEncoding(GetComboBox.Text.ToLower()))
+        Dim extractor As TextExtractor = New TextExtractor(Encoding.GetEncoding(encodingComboBox.Text.ToLower()))
 
-        If GetCheckBox01.Checked Then
-            extractor.SetExtra(GetTextBox01.Text)
+        If useEncryptionCheck.Checked Then
+            extractor.SetExtra(passphraseBox.Text)
         End If
 
-        If GetCheckBox02.Checked Then
-            extractor.SetPrefix(GetTextBox06.Text)
-            extractor.SetSuffix(SetTextBox03.Text)
+        If usePrefixSuffixCheck.Checked Then
+            extractor.SetPrefix(prefixBox.Text)
+            extractor.SetSuffix(suffixBox.Text)
         End If
 
         extractor.EncodedText(PlainTextBox.Text)
 
         PlainTextBox.Text = extractor.PlainText()
-        GetTextBox05.Text = extractor.InputLength().ToString
-        GetProgressBar.Value = 0
+        uncompressedSizeBox.Text = extractor.InputLength().ToString
+        compressionProgressBar.Value = 0
 
     End Sub
 
-    Private Sub OnTrialCheck(sender As Object, e As EventArgs) Handles ClearLabel.Click
+    Private Sub OnTrialCheck(sender As Object, e As EventArgs) Handles DecryptLabel.Click
         My.Settings.trial -= 1
         My.Settings.Save()
         GetLabel10.Text = My.Settings.trial
@@ -351,17 +351,17 @@ Partial Public Class Form1
         Else
             DecryptWithAes()
             ' Encrypt is re-enabled only after a decryption, since OnDeriveKeysClick disables it.
-            PreviewLabel.Enabled = True
-            DecryptLabel.Enabled = True
+            DeriveKeysLabel.Enabled = True
+            EncryptLabel.Enabled = True
         End If
     End Sub
 
     Private Sub UpdateClock(sender As Object, e As EventArgs) Handles RefreshTimer.Tick
 
-        OutputLabel.Text = Hour(TimeOfDay)
+        HourLabel.Text = Hour(TimeOfDay)
 
-        TagLabel.Text = Minute(TimeOfDay)
-        SaltLabel.Text = Second(TimeOfDay)
+        MinuteLabel.Text = Minute(TimeOfDay)
+        SecondLabel.Text = Second(TimeOfDay)
 
     End Sub
 
@@ -411,8 +411,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub InitializeForm(sender As Object, e As EventArgs) Handles MyBase.Load
-        ClipboardTimer.Start()
-        SetTimer.Start()
+        ClockFontTimer.Start()
+        KeyFontTimer.Start()
 
         ApplyFonts()
 
@@ -432,8 +432,8 @@ Partial Public Class Form1
         GetLabel10.Text = My.Settings.trial
     End Sub
 
-    Private Sub PasteIntoFirstKey(sender As Object, e As MouseEventArgs) Handles ResultLabel.MouseClick
-        ResultLabel.Text = Clipboard.GetText()
+    Private Sub PasteIntoFirstKey(sender As Object, e As MouseEventArgs) Handles FirstKeyLabel.MouseClick
+        FirstKeyLabel.Text = Clipboard.GetText()
         MsgBox(ResourceStrings.GetString(857912676))
     End Sub
 
@@ -527,26 +527,26 @@ Partial Public Class Form1
     Private Sub XorEncryptOutput()
         Dim calculoxor As String = TextToBinary(PlainTextBox.Text)
 
-        If KeyTextBox.TextLength < calculoxor.Length Then
+        If PadTextBox.TextLength < calculoxor.Length Then
             ' Ten pad symbols per character, matching the ten-character groups BinaryToText reads.
-            ' 30 characters get a 300-symbol pad. A pad already in KeyTextBox is reused when it is
+            ' 30 characters get a 300-symbol pad. A pad already in PadTextBox is reused when it is
             ' long enough for the text.
-            KeyTextBox.Text = createpad(PlainTextBox.TextLength * 10)
+            PadTextBox.Text = createpad(PlainTextBox.TextLength * 10)
         End If
-        PlainTextBox.Text = xorcode(calculoxor, KeyTextBox.Text)
+        PlainTextBox.Text = xorcode(calculoxor, PadTextBox.Text)
     End Sub
     Private Sub XorDecryptOutput()
         ' If the pad is missing or too short, the XOR layer cannot be undone: the message is
         ' followed by an exception, and DecryptWithAes stops and puts the cipher text back.
-        If KeyTextBox.Text = String.Empty Then
+        If PadTextBox.Text = String.Empty Then
             MessageBox.Show(ResourceStrings.GetString(857908935))
             Throw New InvalidOperationException(ResourceStrings.GetString(857908935))
         Else
-            If PlainTextBox.TextLength > KeyTextBox.TextLength Then
+            If PlainTextBox.TextLength > PadTextBox.TextLength Then
                 MessageBox.Show(ResourceStrings.GetString(857911832))
                 Throw New InvalidOperationException(ResourceStrings.GetString(857911832))
             Else
-                PlainTextBox.Text = xorcode(PlainTextBox.Text, KeyTextBox.Text)
+                PlainTextBox.Text = xorcode(PlainTextBox.Text, PadTextBox.Text)
                 PlainTextBox.Text = BinaryToText(PlainTextBox.Text)
             End If
         End If

@@ -72,19 +72,19 @@ Partial Public Class Form1
         Dim MyChar As String = ""
         Dim Final As String = ""
 
-        If ShowKeyCheckBox.CheckState = CheckState.Checked Then
+        If SmallLettersCheckBox.CheckState = CheckState.Checked Then
             MyChar &= "abcdefghijklmnopqrstuvwxyz"
         End If
 
-        If ShowIvCheckBox.CheckState = CheckState.Checked Then
+        If CapitalLettersCheckBox.CheckState = CheckState.Checked Then
             MyChar &= "ABCDEFGHIJKLMNOPQRSTUVWXYZ"
         End If
 
-        If UseBase64CheckBox.CheckState = CheckState.Checked Then
+        If DigitsCheckBox.CheckState = CheckState.Checked Then
             MyChar &= "0123456789"
         End If
 
-        If AutoPadCheckBox.CheckState = CheckState.Checked Then
+        If SymbolsCheckBox.CheckState = CheckState.Checked Then
             MyChar &= "~!@#$%^&*()_+=-{}[]:;'<>?,./|\"""
         End If
 
@@ -96,34 +96,34 @@ Partial Public Class Form1
         End If
 
         Randomize()
-        ' This runs ThresholdInput.Value times. A value of zero leaves Final empty and clears the
+        ' This runs KeyLengthInput.Value times. A value of zero leaves Final empty and clears the
         ' target.
-        For i As Integer = 0 To CInt(ThresholdInput.Value) - 1
+        For i As Integer = 0 To CInt(KeyLengthInput.Value) - 1
             ' Mid is 1-based, so the 0-based index is shifted by one.
             Final &= Mid(MyChar, RandomIndex(Len(MyChar)) + 1, 1)
         Next
 
-        ClipboardLabel.Text = Final
+        SecondKeyLabel.Text = Final
 
     End Function
 
     ''' <summary>
-    ''' This omits the symbol set, so the key written to GetLabel01 holds only letters and
+    ''' This omits the symbol set, so the key written to ThirdKeyLabel holds only letters and
     ''' digits.
     ''' </summary>
     Private Function GenerateThirdKey() As Object
         Dim MyChar As String = ""
         Dim Final As String = ""
 
-        If ShowKeyCheckBox.CheckState = CheckState.Checked Then
+        If SmallLettersCheckBox.CheckState = CheckState.Checked Then
             MyChar &= "abcdefghijklmnopqrstuvwxyz"
         End If
 
-        If ShowIvCheckBox.CheckState = CheckState.Checked Then
+        If CapitalLettersCheckBox.CheckState = CheckState.Checked Then
             MyChar &= "ABCDEFGHIJKLMNOPQRSTUVWXYZ"
         End If
 
-        If UseBase64CheckBox.CheckState = CheckState.Checked Then
+        If DigitsCheckBox.CheckState = CheckState.Checked Then
             MyChar &= "0123456789"
         End If
 
@@ -132,11 +132,11 @@ Partial Public Class Form1
         End If
 
         Randomize()
-        For i As Integer = 0 To CInt(ThresholdInput.Value) - 1
+        For i As Integer = 0 To CInt(KeyLengthInput.Value) - 1
             Final &= Mid(MyChar, RandomIndex(Len(MyChar)) + 1, 1)
         Next
 
-        GetLabel01.Text = Final
+        ThirdKeyLabel.Text = Final
 
     End Function
 
@@ -145,15 +145,15 @@ Partial Public Class Form1
         Dim MyChar As String = ""
         Dim Final As String = ""
 
-        If ShowKeyCheckBox.CheckState = CheckState.Checked Then
+        If SmallLettersCheckBox.CheckState = CheckState.Checked Then
             MyChar &= "abcdefghijklmnopqrstuvwxyz"
         End If
 
-        If ShowIvCheckBox.CheckState = CheckState.Checked Then
+        If CapitalLettersCheckBox.CheckState = CheckState.Checked Then
             MyChar &= "ABCDEFGHIJKLMNOPQRSTUVWXYZ"
         End If
 
-        If UseBase64CheckBox.CheckState = CheckState.Checked Then
+        If DigitsCheckBox.CheckState = CheckState.Checked Then
             MyChar &= "0123456789"
         End If
 
@@ -163,22 +163,22 @@ Partial Public Class Form1
         End If
 
         Randomize()
-        For i As Integer = 0 To CInt(ThresholdInput.Value) - 1
+        For i As Integer = 0 To CInt(KeyLengthInput.Value) - 1
             Final &= Mid(MyChar, RandomIndex(Len(MyChar)) + 1, 1)
         Next
 
-        ResultLabel.Text = Final
+        FirstKeyLabel.Text = Final
 
     End Sub
 
     ''' <summary>
     ''' Each call draws on its own, so the three outputs differ even with the same settings.
     ''' </summary>
-    Private Sub OnGenerateClick(sender As Object, e As MouseEventArgs) Handles InputLabel.MouseClick
+    Private Sub OnGenerateClick(sender As Object, e As MouseEventArgs) Handles GenerateKeysLabel.MouseClick
         GenerateFirstKey()
         GenerateSecondKey()
         GenerateThirdKey()
-        PreviewLabel.Enabled = True
+        DeriveKeysLabel.Enabled = True
     End Sub
 
 
@@ -188,7 +188,7 @@ Partial Public Class Form1
             Do While i <= 3
                 ' Each round encrypts the previous round's output with the same key and mode. A
                 ' mode that isn't a number throws here.
-                ResultLabel.Text = _keyManager.Encrypt(ResultLabel.Text, GetLabel01.Text, Integer.Parse(CipherModeSelector.Text))
+                FirstKeyLabel.Text = _keyManager.Encrypt(FirstKeyLabel.Text, ThirdKeyLabel.Text, Integer.Parse(CipherSizeSelector.Text))
                 i = i + 1
             Loop
             EncodeFirstKey()

@@ -24,10 +24,10 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Writes the same full layout as SalvarToolStripMenuItem_Click. A second dialog then writes
-    ''' only the first header and ResultLabel, and it opens even when the first dialog is
+    ''' only the first header and FirstKeyLabel, and it opens even when the first dialog is
     ''' cancelled.
     ''' </summary>
-    Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SetMenuItem01.Click
+    Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveAndExportMenuItem.Click
 
         Dim result As DialogResult = SaveDialog.ShowDialog()
 
@@ -40,7 +40,7 @@ Partial Public Class Form1
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
-            w.Write(ResultLabel.Text)
+            w.Write(FirstKeyLabel.Text)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
@@ -48,14 +48,14 @@ Partial Public Class Form1
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
-            w.Write(ClipboardLabel.Text)
+            w.Write(SecondKeyLabel.Text)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(ResourceStrings.uc(857912214))
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
-            w.Write(GetLabel01.Text)
+            w.Write(ThirdKeyLabel.Text)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
@@ -70,7 +70,7 @@ Partial Public Class Form1
             w.Write(ResourceStrings.uc(857912174))
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
-            w.Write(KeyTextBox.Text)
+            w.Write(PadTextBox.Text)
             w.Close()
         End If
 
@@ -85,7 +85,7 @@ Partial Public Class Form1
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
-            w.Write(ResultLabel.Text)
+            w.Write(FirstKeyLabel.Text)
             w.Close()
         End If
 
@@ -116,7 +116,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub PegarToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles EditMenuItem.Click
+    Private Sub PegarToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles PasteMenuItem.Click
 
         Dim iData As IDataObject = Clipboard.GetDataObject()
         If iData.GetDataPresent(DataFormats.Text) Then
@@ -135,13 +135,13 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub LimparTudoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ActionLabel.Click
+    Private Sub LimparTudoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClearLabel.Click
 
 
         PlainTextBox.Clear()
-        KeyTextBox.Clear()
-        GetProgressBar.Value = 0
-        DecryptLabel.Enabled = True
+        PadTextBox.Clear()
+        compressionProgressBar.Value = 0
+        EncryptLabel.Enabled = True
 
 
     End Sub
@@ -157,11 +157,11 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Each value follows its header after blank lines. The values land on fixed lines:
-    ''' ResultLabel on 4, ClipboardLabel on 10, GetLabel01 on 15, PlainTextBox on 21 and KeyTextBox
-    ''' on 26. AbrirToolStripMenuItem_Click reads them from those lines. A line break inside any
-    ''' value shifts every later field.
+    ''' FirstKeyLabel on 4, SecondKeyLabel on 10, ThirdKeyLabel on 15, PlainTextBox on 21 and
+    ''' PadTextBox on 26. AbrirToolStripMenuItem_Click reads them from those lines. A line break
+    ''' inside any value shifts every later field.
     ''' </summary>
-    Private Sub SalvarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutMenuItem.Click
+    Private Sub SalvarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveMenuItem.Click
 
 
         Dim result As DialogResult = SaveDialog.ShowDialog()
@@ -175,7 +175,7 @@ Partial Public Class Form1
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
-            w.Write(ResultLabel.Text)
+            w.Write(FirstKeyLabel.Text)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
@@ -183,14 +183,14 @@ Partial Public Class Form1
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
-            w.Write(ClipboardLabel.Text)
+            w.Write(SecondKeyLabel.Text)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(ResourceStrings.uc(857912214))
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
-            w.Write(GetLabel01.Text)
+            w.Write(ThirdKeyLabel.Text)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
@@ -205,7 +205,7 @@ Partial Public Class Form1
             w.Write(ResourceStrings.uc(857912174))
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
-            w.Write(KeyTextBox.Text)
+            w.Write(PadTextBox.Text)
             w.Close()
         End If
 
@@ -225,7 +225,7 @@ Partial Public Class Form1
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
-            w.Write(ResultLabel.Text)
+            w.Write(FirstKeyLabel.Text)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
@@ -233,14 +233,14 @@ Partial Public Class Form1
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
-            w.Write(ClipboardLabel.Text)
+            w.Write(SecondKeyLabel.Text)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(ResourceStrings.uc(857912214))
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
-            w.Write(GetLabel01.Text)
+            w.Write(ThirdKeyLabel.Text)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
@@ -249,7 +249,7 @@ Partial Public Class Form1
             w.Write(ResourceStrings.uc(857912174))
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
-            w.Write(KeyTextBox.Text)
+            w.Write(PadTextBox.Text)
             w.Close()
         End If
 
@@ -259,7 +259,7 @@ Partial Public Class Form1
     ''' Reads by fixed line position to match the full save layout. Past the end of a shorter file,
     ''' ReadLine returns Nothing for the remaining fields.
     ''' </summary>
-    Private Sub AbrirToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HelpMenuItem.Click
+    Private Sub AbrirToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenKeysAndTextMenuItem.Click
 
         Dim result As DialogResult = OpenDialog.ShowDialog()
 
@@ -271,18 +271,18 @@ Partial Public Class Form1
             r.ReadLine()
             r.ReadLine()
             r.ReadLine()
-            ResultLabel.Text = r.ReadLine()
+            FirstKeyLabel.Text = r.ReadLine()
             r.ReadLine()
             r.ReadLine()
             r.ReadLine()
             r.ReadLine()
             r.ReadLine()
-            ClipboardLabel.Text = r.ReadLine()
+            SecondKeyLabel.Text = r.ReadLine()
             r.ReadLine()
             r.ReadLine()
             r.ReadLine()
             r.ReadLine()
-            GetLabel01.Text = r.ReadLine()
+            ThirdKeyLabel.Text = r.ReadLine()
             r.ReadLine()
             r.ReadLine()
             r.ReadLine()
@@ -293,23 +293,23 @@ Partial Public Class Form1
             r.ReadLine()
             r.ReadLine()
             r.ReadLine()
-            KeyTextBox.Text = r.ReadLine()
+            PadTextBox.Text = r.ReadLine()
             r.Close()
         End If
 
     End Sub
 
-    Private Sub AlterarFontsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClipboardTimer.Tick
+    Private Sub AlterarFontsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClockFontTimer.Tick
 
-        OutputLabel.Font = FontResources.GetFont(22, FontStyle.Regular)
-        TagLabel.Font = FontResources.GetFont(22, FontStyle.Regular)
+        HourLabel.Font = FontResources.GetFont(22, FontStyle.Regular)
+        MinuteLabel.Font = FontResources.GetFont(22, FontStyle.Regular)
 
-        SaltLabel.Font = FontResources.GetFont(22, FontStyle.Regular)
+        SecondLabel.Font = FontResources.GetFont(22, FontStyle.Regular)
         CounterLabel.Font = FontResources.GetFont(22, FontStyle.Regular)
 
         NonceLabel.Font = FontResources.GetFont(22, FontStyle.Regular)
-        InputLabel.Font = FontResources.GetFont(22, FontStyle.Regular)
-        ClipboardTimer.Stop()
+        GenerateKeysLabel.Font = FontResources.GetFont(22, FontStyle.Regular)
+        ClockFontTimer.Stop()
 
 
     End Sub
@@ -319,7 +319,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub RestaurarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SettingsMenuItem.Click
+    Private Sub RestaurarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RestoreMenuItem.Click
 
         My.Forms.Form1.Show()
     End Sub
@@ -347,7 +347,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub SalvarTextoCriptografadoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GetMenuItem02.Click
+    Private Sub SalvarTextoCriptografadoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles saveEncryptedTextMenuItem.Click
 
         Dim result As DialogResult = SaveDialog.ShowDialog()
 
@@ -370,7 +370,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub SalvarHexToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GetMenuItem03.Click
+    Private Sub SalvarHexToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SavePadMenuItem.Click
 
         Dim result As DialogResult = SaveDialog.ShowDialog()
 
@@ -387,7 +387,7 @@ Partial Public Class Form1
             w.Write(ResourceStrings.uc(857912174))
             w.Write(Environment.NewLine)
             w.Write(Environment.NewLine)
-            w.Write(KeyTextBox.Text)
+            w.Write(PadTextBox.Text)
             w.Close()
         End If
     End Sub
@@ -396,8 +396,8 @@ Partial Public Class Form1
     ''' Each character is looked up in the table built from itself. In effect, control codes 0–31
     ''' stay as they are, printable codes 32–126 become 158 minus the code ('A', 65, becomes ']',
     ''' 93), and codes 127 and above match no index and are dropped. The mapping is its own inverse,
-    ''' so Button9_Click runs this same routine to undo Button7_Click. Dropped characters cannot be
-    ''' restored.
+    ''' so MappedDecryptMenuItem_Click runs this same routine to undo MappedEncryptMenuItem_Click.
+    ''' Dropped characters cannot be restored.
     ''' </summary>
     Private Sub TransformOutput()
         Dim chars As String = PlainTextBox.Text
@@ -457,29 +457,30 @@ Partial Public Class Form1
         'nada
     End Sub
 
-    Private Sub AlterarFonteTextoCriptografadoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SetTimer.Tick
+    Private Sub AlterarFonteTextoCriptografadoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KeyFontTimer.Tick
 
-        DecryptLabel.Font = FontResources.GetFont(26, FontStyle.Regular)
-        ActionLabel.Font = FontResources.GetFont(26, FontStyle.Regular)
+        EncryptLabel.Font = FontResources.GetFont(26, FontStyle.Regular)
         ClearLabel.Font = FontResources.GetFont(26, FontStyle.Regular)
-        ResultLabel.Font = FontResources.GetFont(12, FontStyle.Regular)
-        ClipboardLabel.Font = FontResources.GetFont(12, FontStyle.Regular)
-        GetLabel01.Font = FontResources.GetFont(12, FontStyle.Regular)
-        PreviewLabel.Font = FontResources.GetFont(28, FontStyle.Regular)
-        SetTimer.Stop()
+        DecryptLabel.Font = FontResources.GetFont(26, FontStyle.Regular)
+        FirstKeyLabel.Font = FontResources.GetFont(12, FontStyle.Regular)
+        SecondKeyLabel.Font = FontResources.GetFont(12, FontStyle.Regular)
+        ThirdKeyLabel.Font = FontResources.GetFont(12, FontStyle.Regular)
+        DeriveKeysLabel.Font = FontResources.GetFont(28, FontStyle.Regular)
+        KeyFontTimer.Stop()
     End Sub
 
 
     ''' <summary>
-    ''' Button10_Click reverses these layers step for step (2 AES, DecryptText, 2 chain passes, 3
-    ''' AES). Changing a count or the order on one side needs the same change on the other. Both
-    ''' sides key AesCipher from GetLabel01.Text, so it must hold the same value when decrypting.
+    ''' ParanoidDecryptMenuItem_Click reverses these layers step for step (2 AES, DecryptText, 2
+    ''' chain passes, 3 AES). Changing a count or the order on one side needs the same change on the
+    ''' other. Both sides key AesCipher from ThirdKeyLabel.Text, so it must hold the same value when
+    ''' decrypting.
     ''' </summary>
-    Private Sub ButtonClick(sender As Object, e As EventArgs) Handles GetMenuItem10.Click
+    Private Sub ParanoidEncryptMenuItem_Click(sender As Object, e As EventArgs) Handles ParanoidEncryptMenuItem.Click
 
         'Encriptar
         Try
-            Dim cipher As New AesCipher(AesCipher.KeySize.AES256, GetLabel01.Text)
+            Dim cipher As New AesCipher(AesCipher.KeySize.AES256, ThirdKeyLabel.Text)
             ' In Visual Basic, = against Nothing is also true for "", so an empty box takes this
             ' branch.
             If PlainTextBox.Text = Nothing Then
@@ -523,14 +524,14 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles GetMenuItem11.Click
+    Private Sub ParanoidDecryptMenuItem_Click(sender As Object, e As EventArgs) Handles ParanoidDecryptMenuItem.Click
 
         'Descriptar
         Dim textoCifrado As String = PlainTextBox.Text
 
         Try
 
-            Dim cipher As New AesCipher(AesCipher.KeySize.AES256, GetLabel01.Text)
+            Dim cipher As New AesCipher(AesCipher.KeySize.AES256, ThirdKeyLabel.Text)
             If PlainTextBox.Text = Nothing Then
 
                 MsgBox(ResourceStrings.uc(857912020), MsgBoxStyle.Critical, ResourceStrings.uc(857908935))
@@ -571,12 +572,12 @@ Partial Public Class Form1
     Private Sub ToolStripTextBox1_Click(sender As Object, e As EventArgs)
 
         ' TextLength counts UTF-16 characters, not bytes.
-        GetLabel16.Text = CStr(PlainTextBox.TextLength)
+        TextLengthLabel.Text = CStr(PlainTextBox.TextLength)
 
 
     End Sub
 
-    Private Sub AbrirOutroToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GetMenuItem09.Click
+    Private Sub AbrirOutroToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FileWindowMenuItem.Click
 
         My.Forms.Form2.Show()
     End Sub
@@ -591,13 +592,14 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Lighter pair with Button9_Click: one AES round, one chain pass, then the character mapping.
-    ''' Button9_Click undoes them in reverse order and then clears KeyTextBox.
+    ''' Lighter pair with MappedDecryptMenuItem_Click: one AES round, one chain pass, then the
+    ''' character mapping. MappedDecryptMenuItem_Click undoes them in reverse order and then clears
+    ''' PadTextBox.
     ''' </summary>
-    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles GetMenuItem07.Click
+    Private Sub MappedEncryptMenuItem_Click(sender As Object, e As EventArgs) Handles MappedEncryptMenuItem.Click
 
         Try
-            Dim cipher As New AesCipher(AesCipher.KeySize.AES256, GetLabel01.Text)
+            Dim cipher As New AesCipher(AesCipher.KeySize.AES256, ThirdKeyLabel.Text)
             If PlainTextBox.Text = Nothing Then
 
                 MsgBox(ResourceStrings.uc(857912659), MsgBoxStyle.Information, ResourceStrings.uc(857912635))
@@ -623,12 +625,12 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles SetMenuItem08.Click
+    Private Sub MappedDecryptMenuItem_Click(sender As Object, e As EventArgs) Handles MappedDecryptMenuItem.Click
         Dim textoCifrado As String = PlainTextBox.Text
 
         Try
 
-            Dim cipher As New AesCipher(AesCipher.KeySize.AES256, GetLabel01.Text)
+            Dim cipher As New AesCipher(AesCipher.KeySize.AES256, ThirdKeyLabel.Text)
             If PlainTextBox.Text = Nothing Then
 
                 MsgBox(ResourceStrings.uc(857912020), MsgBoxStyle.Critical, ResourceStrings.uc(857908935))
@@ -639,7 +641,7 @@ Partial Public Class Form1
                 ChainDecryptOutput()
                 PlainTextBox.Text = cipher.Decrypt(PlainTextBox.Text)
                 FinishDecryption()
-                KeyTextBox.Clear()
+                PadTextBox.Clear()
 
             End If
 

@@ -6,8 +6,8 @@ Public Class Form1JobTests
     Public Sub PasteFromTheClipboardIntoAKeyRow()
         Dim window As Form1 = TestWindows.Main()
         Clipboard.SetText("clave pegada")
-        Assert.Equal(1, TestWindows.Answering(Sub() TestWindows.Raise(window.ClipboardLabel, "OnMouseClick", TestWindows.LeftClick())))
-        Assert.Equal("clave pegada", window.ClipboardLabel.Text)
+        Assert.Equal(1, TestWindows.Answering(Sub() TestWindows.Raise(window.SecondKeyLabel, "OnMouseClick", TestWindows.LeftClick())))
+        Assert.Equal("clave pegada", window.SecondKeyLabel.Text)
     End Sub
 
     <Fact>
@@ -15,19 +15,19 @@ Public Class Form1JobTests
         Dim window As Form1 = TestWindows.Main()
         Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".txt")
         window.PlainTextBox.Text = "texto guardado"
-        window.KeyTextBox.Text = "0101"
-        Dim keys = {window.ResultLabel.Text, window.ClipboardLabel.Text, window.GetLabel01.Text}
+        window.PadTextBox.Text = "0101"
+        Dim keys = {window.FirstKeyLabel.Text, window.SecondKeyLabel.Text, window.ThirdKeyLabel.Text}
         window.SaveDialog.FileName = file
-        Assert.Equal(1, TestWindows.Answering(Sub() window.AboutMenuItem.PerformClick()))
+        Assert.Equal(1, TestWindows.Answering(Sub() window.SaveMenuItem.PerformClick()))
         Assert.True(IO.File.Exists(file))
         window.PlainTextBox.Clear()
-        window.KeyTextBox.Clear()
-        window.ResultLabel.Text = String.Empty
+        window.PadTextBox.Clear()
+        window.FirstKeyLabel.Text = String.Empty
         window.OpenDialog.FileName = file
-        Assert.Equal(1, TestWindows.Answering(Sub() window.HelpMenuItem.PerformClick()))
-        Assert.Equal(keys, {window.ResultLabel.Text, window.ClipboardLabel.Text, window.GetLabel01.Text})
+        Assert.Equal(1, TestWindows.Answering(Sub() window.OpenKeysAndTextMenuItem.PerformClick()))
+        Assert.Equal(keys, {window.FirstKeyLabel.Text, window.SecondKeyLabel.Text, window.ThirdKeyLabel.Text})
         Assert.Equal("texto guardado", window.PlainTextBox.Text)
-        Assert.Equal("0101", window.KeyTextBox.Text)
+        Assert.Equal("0101", window.PadTextBox.Text)
     End Sub
 
     <Fact>
@@ -38,7 +38,7 @@ Public Class Form1JobTests
         Assert.Equal(1, TestWindows.Answering(Sub() window.CopyMenuItem.PerformClick()))
         Assert.Equal("texto copiado", Clipboard.GetText())
         window.PlainTextBox.Clear()
-        Assert.Equal(0, TestWindows.Answering(Sub() window.EditMenuItem.PerformClick()))
+        Assert.Equal(0, TestWindows.Answering(Sub() window.PasteMenuItem.PerformClick()))
         Assert.Equal("texto copiado", window.PlainTextBox.Text)
     End Sub
 End Class
@@ -47,41 +47,41 @@ Public Class Form1MoreJobTests
     <Fact>
     Public Sub GenerateANewKeySetChangesTheThreeRows()
         Dim window As Form1 = TestWindows.Main()
-        Dim before = {window.ResultLabel.Text, window.ClipboardLabel.Text, window.GetLabel01.Text}
-        window.PreviewLabel.Enabled = False
-        TestWindows.Raise(window.InputLabel, "OnMouseClick", TestWindows.LeftClick())
-        Dim after = {window.ResultLabel.Text, window.ClipboardLabel.Text, window.GetLabel01.Text}
+        Dim before = {window.FirstKeyLabel.Text, window.SecondKeyLabel.Text, window.ThirdKeyLabel.Text}
+        window.DeriveKeysLabel.Enabled = False
+        TestWindows.Raise(window.GenerateKeysLabel, "OnMouseClick", TestWindows.LeftClick())
+        Dim after = {window.FirstKeyLabel.Text, window.SecondKeyLabel.Text, window.ThirdKeyLabel.Text}
         For i As Integer = 0 To 2
             Assert.NotEmpty(after(i))
             Assert.NotEqual(before(i), after(i))
         Next
-        Assert.True(window.PreviewLabel.Enabled)
+        Assert.True(window.DeriveKeysLabel.Enabled)
     End Sub
 
     <Fact>
     Public Sub DeriveTheKeysChangesTheThreeRowsOrReportsAMissingMode()
         Dim window As Form1 = TestWindows.Main()
-        window.CipherTextBox.Text = "3"
-        window.CipherModeSelector.Text = String.Empty
-        Dim before = {window.ResultLabel.Text, window.ClipboardLabel.Text, window.GetLabel01.Text}
-        Assert.Equal(3, TestWindows.Answering(Sub() TestWindows.Raise(window.PreviewLabel, "OnClick", EventArgs.Empty)))
-        Assert.Equal(before, {window.ResultLabel.Text, window.ClipboardLabel.Text, window.GetLabel01.Text})
-        window.CipherModeSelector.Text = "256"
-        window.PreviewLabel.Enabled = True
-        Assert.Equal(0, TestWindows.Answering(Sub() TestWindows.Raise(window.PreviewLabel, "OnClick", EventArgs.Empty)))
-        Dim after = {window.ResultLabel.Text, window.ClipboardLabel.Text, window.GetLabel01.Text}
+        window.KeyShiftTextBox.Text = "3"
+        window.CipherSizeSelector.Text = String.Empty
+        Dim before = {window.FirstKeyLabel.Text, window.SecondKeyLabel.Text, window.ThirdKeyLabel.Text}
+        Assert.Equal(3, TestWindows.Answering(Sub() TestWindows.Raise(window.DeriveKeysLabel, "OnClick", EventArgs.Empty)))
+        Assert.Equal(before, {window.FirstKeyLabel.Text, window.SecondKeyLabel.Text, window.ThirdKeyLabel.Text})
+        window.CipherSizeSelector.Text = "256"
+        window.DeriveKeysLabel.Enabled = True
+        Assert.Equal(0, TestWindows.Answering(Sub() TestWindows.Raise(window.DeriveKeysLabel, "OnClick", EventArgs.Empty)))
+        Dim after = {window.FirstKeyLabel.Text, window.SecondKeyLabel.Text, window.ThirdKeyLabel.Text}
         For i As Integer = 0 To 2
             Assert.NotEqual(before(i), after(i))
         Next
-        Assert.False(window.PreviewLabel.Enabled)
+        Assert.False(window.DeriveKeysLabel.Enabled)
     End Sub
 
     <Fact>
     Public Sub ClockTickWritesTheTime()
         Dim window As Form1 = TestWindows.Main()
-        window.OutputLabel.Text = "x"
+        window.HourLabel.Text = "x"
         TestWindows.Raise(window.RefreshTimer, "OnTick", EventArgs.Empty)
-        Dim shown As New TimeSpan(CInt(window.OutputLabel.Text), CInt(window.TagLabel.Text), CInt(window.SaltLabel.Text))
+        Dim shown As New TimeSpan(CInt(window.HourLabel.Text), CInt(window.MinuteLabel.Text), CInt(window.SecondLabel.Text))
         Assert.InRange((DateTime.Now.TimeOfDay - shown).TotalSeconds, -1, 5)
     End Sub
 
@@ -107,42 +107,42 @@ Public Class Form1CipherJobTests
     Public Sub ClearAllEmptiesTextAndPad()
         Dim window As Form1 = TestWindows.Main()
         window.PlainTextBox.Text = "algo"
-        window.KeyTextBox.Text = "0110"
-        window.GetProgressBar.Value = 40
-        window.DecryptLabel.Enabled = False
-        TestWindows.Raise(window.ActionLabel, "OnClick", EventArgs.Empty)
+        window.PadTextBox.Text = "0110"
+        window.compressionProgressBar.Value = 40
+        window.EncryptLabel.Enabled = False
+        TestWindows.Raise(window.ClearLabel, "OnClick", EventArgs.Empty)
         Assert.Empty(window.PlainTextBox.Text)
-        Assert.Empty(window.KeyTextBox.Text)
-        Assert.Equal(0, window.GetProgressBar.Value)
-        Assert.True(window.DecryptLabel.Enabled)
+        Assert.Empty(window.PadTextBox.Text)
+        Assert.Equal(0, window.compressionProgressBar.Value)
+        Assert.True(window.EncryptLabel.Enabled)
     End Sub
 
     <Fact>
     Public Sub CharacterMappingUndoesItselfBetweenEncryptAndDecrypt()
         Dim window As Form1 = TestWindows.Main()
-        window.GetComboBox.Text = "utf-8"
-        window.CipherModeSelector.Text = "256"
+        window.encodingComboBox.Text = "utf-8"
+        window.CipherSizeSelector.Text = "256"
         window.PlainTextBox.Text = "texto secreto"
-        Assert.Equal(0, TestWindows.Answering(Sub() window.GetMenuItem07.PerformClick()))
+        Assert.Equal(0, TestWindows.Answering(Sub() window.MappedEncryptMenuItem.PerformClick()))
         Dim sealed As String = window.PlainTextBox.Text
         Assert.NotEqual("texto secreto", sealed)
-        Assert.Equal(0, TestWindows.Answering(Sub() window.SetMenuItem08.PerformClick()))
+        Assert.Equal(0, TestWindows.Answering(Sub() window.MappedDecryptMenuItem.PerformClick()))
         Assert.Equal("texto secreto", window.PlainTextBox.Text)
-        TestWindows.Answering(Sub() window.SetMenuItem08.PerformClick())
+        TestWindows.Answering(Sub() window.MappedDecryptMenuItem.PerformClick())
         Assert.Equal("texto secreto", window.PlainTextBox.Text)
     End Sub
 
     <Fact>
     Public Sub ParanoidEncryptMakesALongerTextAndDecryptKeepsATextItCannotOpen()
         Dim window As Form1 = TestWindows.Main()
-        window.GetComboBox.Text = "utf-8"
-        window.CipherModeSelector.Text = "256"
+        window.encodingComboBox.Text = "utf-8"
+        window.CipherSizeSelector.Text = "256"
         window.PlainTextBox.Text = "texto paranoico"
-        Assert.Equal(0, TestWindows.Answering(Sub() window.GetMenuItem10.PerformClick()))
+        Assert.Equal(0, TestWindows.Answering(Sub() window.ParanoidEncryptMenuItem.PerformClick()))
         Assert.NotEqual("texto paranoico", window.PlainTextBox.Text)
         Assert.True(window.PlainTextBox.Text.Length > "texto paranoico".Length)
         window.PlainTextBox.Text = "texto paranoico"
-        Assert.Equal(1, TestWindows.Answering(Sub() window.GetMenuItem11.PerformClick()))
+        Assert.Equal(1, TestWindows.Answering(Sub() window.ParanoidDecryptMenuItem.PerformClick()))
         Assert.Equal("texto paranoico", window.PlainTextBox.Text)
     End Sub
 
@@ -151,17 +151,17 @@ Public Class Form1CipherJobTests
         Dim window As Form1 = TestWindows.Main()
         Dim trial As Integer = Aes_Hacker_Edition.My.MySettings.Default.trial
         window.PlainTextBox.Clear()
-        Assert.Equal(1, TestWindows.Answering(Sub() TestWindows.Raise(window.DecryptLabel, "OnClick", EventArgs.Empty)))
+        Assert.Equal(1, TestWindows.Answering(Sub() TestWindows.Raise(window.EncryptLabel, "OnClick", EventArgs.Empty)))
         Assert.Equal(trial - 1, Aes_Hacker_Edition.My.MySettings.Default.trial)
         Assert.Equal((trial - 1).ToString(), window.GetLabel10.Text)
-        Assert.False(window.DecryptLabel.Enabled)
-        Assert.Equal(1, TestWindows.Answering(Sub() TestWindows.Raise(window.ClearLabel, "OnClick", EventArgs.Empty)))
+        Assert.False(window.EncryptLabel.Enabled)
+        Assert.Equal(1, TestWindows.Answering(Sub() TestWindows.Raise(window.DecryptLabel, "OnClick", EventArgs.Empty)))
         Assert.Equal((trial - 2).ToString(), window.GetLabel10.Text)
-        Assert.True(window.DecryptLabel.Enabled)
+        Assert.True(window.EncryptLabel.Enabled)
         window.PlainTextBox.Text = "texto cifrado"
         For Each pad As String In {"", "01"}
-            window.KeyTextBox.Text = pad
-            Assert.Equal(2, TestWindows.Answering(Sub() TestWindows.Raise(window.ClearLabel, "OnClick", EventArgs.Empty)))
+            window.PadTextBox.Text = pad
+            Assert.Equal(2, TestWindows.Answering(Sub() TestWindows.Raise(window.DecryptLabel, "OnClick", EventArgs.Empty)))
             Assert.Equal("texto cifrado", window.PlainTextBox.Text)
         Next
     End Sub

@@ -5,9 +5,9 @@ Public Class Form1Tests
     Public Sub MainWindowStartsWithThreeKeysAndTheTrialCount()
         Dim window As Form1 = TestWindows.Main()
         Assert.True(window.Visible)
-        Assert.NotEmpty(window.ResultLabel.Text)
-        Assert.NotEmpty(window.ClipboardLabel.Text)
-        Assert.NotEmpty(window.GetLabel01.Text)
+        Assert.NotEmpty(window.FirstKeyLabel.Text)
+        Assert.NotEmpty(window.SecondKeyLabel.Text)
+        Assert.NotEmpty(window.ThirdKeyLabel.Text)
         Assert.Equal(Aes_Hacker_Edition.My.MySettings.Default.trial.ToString(), window.GetLabel10.Text)
     End Sub
 End Class

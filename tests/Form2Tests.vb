@@ -3,7 +3,7 @@ Imports Aes_Hacker_Edition
 
 Public Class Form2Tests
     Private Shared Function OpenFileWindow() As Form2
-        TestWindows.Main().GetMenuItem09.PerformClick()
+        TestWindows.Main().FileWindowMenuItem.PerformClick()
         Return Application.OpenForms.OfType(Of Form2)().Single()
     End Function
 
