@@ -7,17 +7,17 @@ Public Class Form2
     Dim ArchiveAddDecrypt As String
     Dim RanName As String
     Dim FileName As String
-    Dim ps, old As FileStream
+    Dim inputStream, outputStream As FileStream
 #Region " Creates a sha512 password with the string given "
     Private Function hashsha512(ByVal skey As String) As Byte()
         Dim sKeyArray As Char() = skey.ToCharArray()
-        Dim qbArray((sKeyArray.GetUpperBound(0))) As System.Byte
+        Dim passwordBytes((sKeyArray.GetUpperBound(0))) As System.Byte
         For i As Integer = 0 To sKeyArray.GetUpperBound(0)
-            qbArray(i) = CByte(Asc(sKeyArray(i)))
+            passwordBytes(i) = CByte(Asc(sKeyArray(i)))
         Next i
         ' Go and encode it to SHA512 
         Dim sha As New System.Security.Cryptography.SHA512Managed()
-        Dim bOut As Byte() = sha.ComputeHash(qbArray)
+        Dim bOut As Byte() = sha.ComputeHash(passwordBytes)
         ' Copy the first 32 bytes of the result to our array for the key
         Dim key(31) As Byte
         For i As Integer = 0 To 31
@@ -27,15 +27,15 @@ Public Class Form2
     End Function
 #End Region
 #Region " Creates an IV from the sha512 hash of the string given "
-    Private Function hashmd5(ByVal skey As String) As Byte()
+    Private Function hashsha512iv(ByVal skey As String) As Byte()
         Dim sKeyArray As Char() = skey.ToCharArray()
-        Dim qbArray((sKeyArray.GetUpperBound(0))) As System.Byte
+        Dim passwordBytes((sKeyArray.GetUpperBound(0))) As System.Byte
         For i As Integer = 0 To sKeyArray.GetUpperBound(0)
-            qbArray(i) = CByte(Asc(sKeyArray(i)))
+            passwordBytes(i) = CByte(Asc(sKeyArray(i)))
         Next i
         ' Go and encode it to SHA512 
         Dim sha As New System.Security.Cryptography.SHA512Managed()
-        Dim bOut As Byte() = sha.ComputeHash(qbArray)
+        Dim bOut As Byte() = sha.ComputeHash(passwordBytes)
         ' Copy the bytes 32 to 47 of the result to our array for the IV
         Dim key(15) As Byte
         For i As Integer = 32 To 47
@@ -48,48 +48,48 @@ Public Class Form2
                     ByVal outputfile As String, _
                     ByVal Key() As Byte, _
                     ByVal IV() As Byte, _
-                    ByVal ext As CryptOperation)
+                    ByVal operation As CryptOperation)
         'I use a progress bar to present how is the file progression when decrypts or encrypts.
         Try
-            ps = New FileStream(inputfile, FileMode.Open, FileAccess.Read)
-            old = New FileStream(outputfile, FileMode.OpenOrCreate, FileAccess.Write)
-            old.SetLength(0)
+            inputStream = New FileStream(inputfile, FileMode.Open, FileAccess.Read)
+            outputStream = New FileStream(outputfile, FileMode.OpenOrCreate, FileAccess.Write)
+            outputStream.SetLength(0)
             Dim buffer(4096) As Byte
             Dim data_read As Integer
             Dim total_readed As Long = 0
-            Dim file_length As Long = ps.Length
-            Dim criptled As CryptoStream
-            Dim nRijn As New RijndaelManaged
+            Dim file_length As Long = inputStream.Length
+            Dim crypto As CryptoStream
+            Dim rijndael As New RijndaelManaged
             ProgressBar.Value = 0
             ProgressBar.Maximum = 100
 
-            Select Case ext
+            Select Case operation
                 Case CryptOperation.Decrypt    'when callback 2 is decrypt the file.
-                    criptled = New CryptoStream(old, nRijn.CreateDecryptor(Key, IV), CryptoStreamMode.Write)
+                    crypto = New CryptoStream(outputStream, rijndael.CreateDecryptor(Key, IV), CryptoStreamMode.Write)
                 Case CryptOperation.Encrypt         'when callback 1 is encrypt the file.
-                    criptled = New CryptoStream(old, nRijn.CreateEncryptor(Key, IV), CryptoStreamMode.Write)
+                    crypto = New CryptoStream(outputStream, rijndael.CreateEncryptor(Key, IV), CryptoStreamMode.Write)
             End Select
 
             While total_readed < file_length
-                data_read = ps.Read(buffer, 0, 4096)
-                criptled.Write(buffer, 0, data_read)
+                data_read = inputStream.Read(buffer, 0, 4096)
+                crypto.Write(buffer, 0, data_read)
                 total_readed += data_read
                 ProgressBar.Value = CInt((total_readed / file_length) * 100)                  'Here is the progress of the bar.
             End While
-            criptled.Close()
-            ps.Close()
-            old.Close()
-            If ext = CryptOperation.Encrypt Then
+            crypto.Close()
+            inputStream.Close()
+            outputStream.Close()
+            If operation = CryptOperation.Encrypt Then
                 Dim FiEncrypted As New IO.FileInfo(ArchiveAddEncrypt)
                 FiEncrypted.Delete()
             End If
 
-            If ext = CryptOperation.Decrypt Then
+            If operation = CryptOperation.Decrypt Then
                 Dim FiDecrypted As New IO.FileInfo(ArchiveAddDecrypt)
                 FiDecrypted.Delete()
             End If
             Dim siMessage As String = """) in 5 seconds :p"
-            If ext = CryptOperation.Encrypt Then
+            If operation = CryptOperation.Encrypt Then
                 MsgBox("The file size " & siMessage & siMessage & """" & total_readed.ToString, MsgBoxStyle.Information, "The file has been decrypted") 'And here the display for encrypt
                 ProgressBar.Value = 0
                 txtFileToEncrypt.Text = ("SELECT A FILE...")
@@ -108,10 +108,10 @@ Public Class Form2
         Catch When Err.Number = 53 ' Error Control 
             MsgBox("The file or the afiliate path don´t exist,is possible that the file path has been changed.....", MsgBoxStyle.Exclamation, "The path don´t exist..")
         Catch ex As Exception
-            If ps IsNot Nothing Then ps.Close()
-            If old IsNot Nothing Then old.Close()
+            If inputStream IsNot Nothing Then inputStream.Close()
+            If outputStream IsNot Nothing Then outputStream.Close()
 
-            If ext = CryptOperation.Decrypt Then
+            If operation = CryptOperation.Decrypt Then
                 If File.Exists(DecryptDestinationBox.Text) Then
                     Dim FiDecrypted As New IO.FileInfo(DecryptDestinationBox.Text)
                     FiDecrypted.Delete()
@@ -137,21 +137,21 @@ Public Class Form2
 
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim BinFile As Byte()                                                                                           ' We declare the variables
+        Dim Key As Byte()                                                                                           ' We declare the variables
         Dim IV As Byte()
 
         If ConfirmEncryptPasswordBox.Text = EncryptPasswordBox.Text Then
-            BinFile = hashsha512(EncryptPasswordBox.Text)
-            IV = hashmd5(EncryptPasswordBox.Text)
+            Key = hashsha512(EncryptPasswordBox.Text)
+            IV = hashsha512iv(EncryptPasswordBox.Text)
 
-            Crypt_decrypt(ArchiveAddEncrypt, DestinationEncryptBox.Text, BinFile, IV, CryptOperation.Encrypt)
+            Crypt_decrypt(ArchiveAddEncrypt, DestinationEncryptBox.Text, Key, IV, CryptOperation.Encrypt)
         End If
     End Sub
     Private Sub Form2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.UpdateTimer.Start()
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateTimer.Tick
+    Private Sub UpdateTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateTimer.Tick
         Me.SourceLabel.Font = FontResources.GetFont(14.0F, FontStyle.Regular)
         Me.EncryptDestinationLabel.Font = FontResources.GetFont(14.0F, FontStyle.Regular)
         Me.TertiaryLabel.Font = FontResources.GetFont(12.0F, FontStyle.Regular)
@@ -164,14 +164,14 @@ Public Class Form2
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim BinFile As Byte()
+        Dim Key As Byte()
         Dim IV As Byte()
 
         If ConfirmDecryptPasswordBox.Text = DecryptPasswordBox.Text Then
-            BinFile = hashsha512(DecryptPasswordBox.Text)
-            IV = hashmd5(DecryptPasswordBox.Text)
+            Key = hashsha512(DecryptPasswordBox.Text)
+            IV = hashsha512iv(DecryptPasswordBox.Text)
 
-            Crypt_decrypt(ArchiveAddDecrypt, DecryptDestinationBox.Text, BinFile, IV, CryptOperation.Decrypt)
+            Crypt_decrypt(ArchiveAddDecrypt, DecryptDestinationBox.Text, Key, IV, CryptOperation.Decrypt)
 
         Else
 
@@ -196,29 +196,29 @@ Public Class Form2
 
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EncryptButton.Click
-        Dim BinFile As Byte()
+    Private Sub EncryptButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EncryptButton.Click
+        Dim Key As Byte()
         Dim IV As Byte()
 
         If ConfirmEncryptPasswordBox.Text = EncryptPasswordBox.Text Then
-            BinFile = hashsha512(EncryptPasswordBox.Text)
-            IV = hashmd5(EncryptPasswordBox.Text)
+            Key = hashsha512(EncryptPasswordBox.Text)
+            IV = hashsha512iv(EncryptPasswordBox.Text)
 
-            Crypt_decrypt(ArchiveAddEncrypt, DestinationEncryptBox.Text, BinFile, IV, CryptOperation.Encrypt)
+            Crypt_decrypt(ArchiveAddEncrypt, DestinationEncryptBox.Text, Key, IV, CryptOperation.Encrypt)
         End If
 
 
     End Sub
 
-    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DecryptButton.Click
-        Dim BinFile As Byte()
+    Private Sub DecryptButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DecryptButton.Click
+        Dim Key As Byte()
         Dim IV As Byte()
 
         If ConfirmDecryptPasswordBox.Text = DecryptPasswordBox.Text Then
-            BinFile = hashsha512(DecryptPasswordBox.Text)
-            IV = hashmd5(DecryptPasswordBox.Text)
+            Key = hashsha512(DecryptPasswordBox.Text)
+            IV = hashsha512iv(DecryptPasswordBox.Text)
 
-            Crypt_decrypt(ArchiveAddDecrypt, DecryptDestinationBox.Text, BinFile, IV, CryptOperation.Decrypt)
+            Crypt_decrypt(ArchiveAddDecrypt, DecryptDestinationBox.Text, Key, IV, CryptOperation.Decrypt)
 
         Else
             MsgBox("Incorrect password, try again.", MsgBoxStyle.Exclamation)
@@ -262,7 +262,7 @@ Public Class Form2
             DestinationEncryptBox.Text = (folderPath + RanName + ".aes")
         End If
     End Sub
-    Private Sub pb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProgressBar.Click
+    Private Sub ProgressBar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProgressBar.Click
 
     End Sub
     Private Sub txtFileToEncrypt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFileToEncrypt.TextChanged
