@@ -254,7 +254,7 @@ Partial Public Class Form1
         Dim extractor As TextExtractor = New TextExtractor(Encoding.GetEncoding(encodingComboBox.Text.ToLower()))
 
         If useEncryptionCheck.Checked Then
-            extractor.SetExtra(passphraseBox.Text)
+            extractor.SetPassphrase(passphraseBox.Text)
         End If
 
         If usePrefixSuffixCheck.Checked Then
@@ -324,7 +324,7 @@ Partial Public Class Form1
         Dim extractor As TextExtractor = New TextExtractor(Encoding.GetEncoding(encodingComboBox.Text.ToLower()))
 
         If useEncryptionCheck.Checked Then
-            extractor.SetExtra(passphraseBox.Text)
+            extractor.SetPassphrase(passphraseBox.Text)
         End If
 
         If usePrefixSuffixCheck.Checked Then

@@ -12,14 +12,13 @@ Public NotInheritable Class RijndaelCipher
             Dim cs As CryptoStream = New CryptoStream(ms, alg.CreateEncryptor(), CryptoStreamMode.Write)
             cs.Write(data, 0, data.Length)
             cs.Close()
-            Dim result() As Byte = ms.ToArray()
-            Return result
+            Return ms.ToArray()
         Catch ex As Exception
             MsgBox(ResourceStrings.uc(857908935), MsgBoxStyle.Information, ResourceStrings.uc(857900235))
         End Try
     End Function
 
-    Public Function EncryptString(ByVal strMensaje As String, ByVal strPassword As String, ByVal strCipherBits As Integer) As String
+    Public Function EncryptString(ByVal strMensaje As String, ByVal strPassword As String, ByVal intCipherBits As Integer) As String
         Try
             Dim messageBytes() As Byte = Text.Encoding.Unicode.GetBytes(strMensaje)
 
@@ -27,25 +26,25 @@ Public NotInheritable Class RijndaelCipher
             ' requiere .Net Framework 2.0
             Dim deriveBytes As New PasswordDeriveBytes(strPassword, Text.Encoding.ASCII.GetBytes("SALT_PLACEHOLDER"))
 
-            If strCipherBits = 128 Then
+            If intCipherBits = 128 Then
                 ' Se genera clave de 128 bits y que usa un vector de inicializacion de 128 bits
                 Dim cipherBytes() As Byte = EncryptBytes(messageBytes, deriveBytes.GetBytes(16), deriveBytes.GetBytes(16))
                 Return Convert.ToBase64String(cipherBytes)
             End If
 
-            If strCipherBits = 192 Then
+            If intCipherBits = 192 Then
                 ' Se genera clave de 192 bits y que usa un vector de inicializacion de 128 bits
                 Dim cipherBytes() As Byte = EncryptBytes(messageBytes, deriveBytes.GetBytes(24), deriveBytes.GetBytes(16))
                 Return Convert.ToBase64String(cipherBytes)
             End If
 
-            If strCipherBits = 256 Then
+            If intCipherBits = 256 Then
                 ' Se genera clave de 256 bits y que usa un vector de inicializacion de 128 bits
                 Dim cipherBytes() As Byte = EncryptBytes(messageBytes, deriveBytes.GetBytes(32), deriveBytes.GetBytes(16))
                 Return Convert.ToBase64String(cipherBytes)
             End If
 
-            Return CStr(strCipherBits)
+            Return CStr(intCipherBits)
 
         Catch ex As Exception
             MsgBox(ResourceStrings.uc(857900199), MsgBoxStyle.Information, ResourceStrings.uc(857908935))
@@ -69,9 +68,7 @@ Public NotInheritable Class RijndaelCipher
 
             cs.Close()
 
-            Dim result() As Byte = ms.ToArray()
-
-            Return result
+            Return ms.ToArray()
 
         Catch ex As Exception
             MsgBox(ResourceStrings.uc(857900173), MsgBoxStyle.Information, ResourceStrings.uc(857900143))
@@ -81,7 +78,7 @@ Public NotInheritable Class RijndaelCipher
 
     End Function
 
-    Public Function DecryptString(ByVal strMensaje As String, ByVal strPassword As String, ByVal strCipherBits As Integer) As String
+    Public Function DecryptString(ByVal strMensaje As String, ByVal strPassword As String, ByVal intCipherBits As Integer) As String
         Try
             Dim messageBytes() As Byte = Convert.FromBase64String(strMensaje)
 
@@ -90,25 +87,25 @@ Public NotInheritable Class RijndaelCipher
             ' requiere .Net Framework 2.0
             Dim deriveBytes As New PasswordDeriveBytes(strPassword, Text.Encoding.ASCII.GetBytes("SALT_PLACEHOLDER"))
 
-            If strCipherBits = 128 Then
+            If intCipherBits = 128 Then
                 ' Se genera clave de 128 bits y que usa un vector de inicializacion de 128 bits
                 Dim plainBytes() As Byte = DecryptBytes(messageBytes, deriveBytes.GetBytes(16), deriveBytes.GetBytes(16))
                 Return Text.Encoding.Unicode.GetString(plainBytes)
             End If
 
-            If strCipherBits = 192 Then
+            If intCipherBits = 192 Then
                 ' Se genera clave de 192 bits y que usa un vector de inicializacion de 128 bits
                 Dim plainBytes() As Byte = DecryptBytes(messageBytes, deriveBytes.GetBytes(24), deriveBytes.GetBytes(16))
                 Return Text.Encoding.Unicode.GetString(plainBytes)
             End If
 
-            If strCipherBits = 256 Then
+            If intCipherBits = 256 Then
                 ' Se genera clave de 256 bits y que usa un vector de inicializacion de 128 bits
                 Dim plainBytes() As Byte = DecryptBytes(messageBytes, deriveBytes.GetBytes(32), deriveBytes.GetBytes(16))
                 Return Text.Encoding.Unicode.GetString(plainBytes)
             End If
 
-            Return CStr(strCipherBits)
+            Return CStr(intCipherBits)
 
         Catch ex As Exception
             MsgBox(ResourceStrings.uc(857900102), MsgBoxStyle.Information, ResourceStrings.uc(857908935))

@@ -14,7 +14,7 @@ End Enum
 Partial Public NotInheritable Class TextExtractor
     Private _passphrase As String = String.Empty
 
-    Public Sub SetExtra(ByVal passphrase As String)
+    Public Sub SetPassphrase(ByVal passphrase As String)
         _passphrase = passphrase
     End Sub
 
