@@ -183,7 +183,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub HighlightMatches()
-        Dim len As Integer
+        Dim position As Integer
         Dim BufferInicial As String = PlainTextBox.Text
 
         ' Clearing and reassigning the text drops earlier highlight colours before new ones are
@@ -194,19 +194,19 @@ Partial Public Class Form1
         Try
             searchText = ResourceStrings.GetString(857912695)
 
-            ' With no match, LastIndexOf is -1 and the loop does not run. Each pass moves len one
-            ' past the match just found.
-            While len <= PlainTextBox.Text.LastIndexOf(searchText)
+            ' With no match, LastIndexOf is -1 and the loop does not run. Each pass moves position
+            ' one past the match just found.
+            While position <= PlainTextBox.Text.LastIndexOf(searchText)
 
-                PlainTextBox.Find(searchText, len, PlainTextBox.TextLength, RichTextBoxFinds.None)
+                PlainTextBox.Find(searchText, position, PlainTextBox.TextLength, RichTextBoxFinds.None)
 
                 PlainTextBox.SelectionBackColor = Color.MediumSpringGreen
 
-                len = PlainTextBox.Text.IndexOf(searchText, len) + 1
+                position = PlainTextBox.Text.IndexOf(searchText, position) + 1
             End While
 
-        Catch app As Exception
-            MsgBox(app.Message)
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -365,15 +365,15 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub SetControlVisibility(a As Control, b As Boolean)
+    Private Sub SetControlVisibility(target As Control, makeVisible As Boolean)
 
-        If TypeOf a Is TextBox Then
-            a.ResetText()
+        If TypeOf target Is TextBox Then
+            target.ResetText()
         Else
-            a.BackgroundImage = Nothing
+            target.BackgroundImage = Nothing
         End If
 
-        a.Visible = b
+        target.Visible = makeVisible
 
     End Sub
 
